@@ -1,0 +1,52 @@
+Partial Class CallSystem
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ComboQueue As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents DataGridCalls As System.Windows.Forms.DataGridView
+    Friend WithEvents Data1 As Global.EvviVex.Data
+    Friend WithEvents CALLHISTBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CALLHISTTableAdapter As Global.EvviVex.DataTableAdapters.CALLHISTTableAdapter
+    Friend WithEvents QUEUESBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents QUEUESTableAdapter As Global.EvviVex.DataTableAdapters.QUEUESTableAdapter
+    Friend WithEvents PROBNUM As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SCID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PRBSEV As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CALLSTATUS As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ABSTRACT As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CUSNME As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CUSCON As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PRODUCT As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents COMCNTDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CALLTYPEDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxCalls As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonRefresh As System.Windows.Forms.Button
+    Friend WithEvents CallcodeTableAdapter As Global.EvviVex.DataTableAdapters.callcodeTableAdapter
+    Friend WithEvents CALLTYPEDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SprdataTableAdapter As Global.EvviVex.DataTableAdapters.SPRDATATableAdapter
+    Friend WithEvents SPRDATABindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Context As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents UnlockBusyCallToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TM1 As System.Windows.Forms.Timer
+    Friend WithEvents ButtonFilterCalls As System.Windows.Forms.Button
+    Friend WithEvents Labellastrefresh As System.Windows.Forms.Label
+    Friend WithEvents CALLHISTBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents ButtonPrintRls As System.Windows.Forms.Button
+    Friend WithEvents ButtonAdd As System.Windows.Forms.Button
+    Friend WithEvents ButtonSearch As System.Windows.Forms.Button
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents ButtonNewQueue As System.Windows.Forms.Button
+    Friend WithEvents ChangeSeverityToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChangeQueueToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ButtonSort As System.Windows.Forms.Button
+    Friend WithEvents ButtonNotifications As System.Windows.Forms.Button
+    Friend WithEvents ButtonStats As System.Windows.Forms.Button
+    Friend WithEvents BackgroundWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents PrintCallToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChangeProductToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetDueDateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetTargetDateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HoldCallsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ButtonHideColumns As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,4 @@
+Partial Class FilterCalls
+    Inherits System.Windows.Forms.Form
+
+End Class

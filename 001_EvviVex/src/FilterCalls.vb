@@ -1,0 +1,25 @@
+Imports System.Data.OleDb
+Imports CDDObjects
+Imports ADODB
+Imports CDDUtils
+Partial Public Class FilterCalls
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' This handler only calls SaveProds. It sets no DialogResult and does not close the form
+    ''' itself.
+    ''' </summary>
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        SaveProds()
+    End Sub
+    ''' <summary>
+    ''' Cancel never calls SaveProds, so the chosen products are left unsaved.
+    ''' </summary>
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
+        ' The result is set before Close so that code which opened the form with ShowDialog gets
+        ' Cancel back and can tell that nothing was saved.
+        Me.DialogResult = DialogResult.Cancel
+        Me.Close()
+    End Sub
+
+End Class
