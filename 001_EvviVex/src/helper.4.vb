@@ -17,7 +17,7 @@ Partial Public Class helper
             cmd = New OleDbCommand(source, _con)
             _con.Open()
 
-            cmd.CommandType = Data.CommandType.StoredProcedure
+            cmd.CommandType = CommandType.StoredProcedure
             cmd.Parameters.Add("@CALLNBR", OleDbType.Integer).Direction = ParameterDirection.Input
             cmd.Parameters.Add("@VRM", OleDbType.Char, 6).Direction = ParameterDirection.Input
 
@@ -42,7 +42,7 @@ Partial Public Class helper
 
             source = "ptflib.testtime"
             Dim cmd As New OleDbCommand(source, con)
-            cmd.CommandType = Data.CommandType.StoredProcedure
+            cmd.CommandType = CommandType.StoredProcedure
             cmd.Parameters.Add("@OBJECT", OleDbType.VarChar, 256).Direction = ParameterDirection.InputOutput
             cmd.Parameters.Add("@NEEDSPROM", OleDbType.Char, 1).Direction = ParameterDirection.InputOutput
             cmd.Parameters.Add("@LVL", OleDbType.VarChar, 10).Direction = ParameterDirection.InputOutput
@@ -140,7 +140,7 @@ Partial Public Class helper
             Dim source As String
             source = "CALLEDIT"
             Dim cmd As New OleDbCommand(source, con)
-            cmd.CommandType = Data.CommandType.StoredProcedure
+            cmd.CommandType = CommandType.StoredProcedure
             ' The procedure's parameters are filled by index below, so inserting or reordering an
             ' Add here shifts every later Value assignment onto the wrong parameter.
             cmd.Parameters.Add("@PRBNBR", OleDbType.Integer).Direction = ParameterDirection.Input
