@@ -32,4 +32,25 @@ fi
 for f in "$here"/sql/*.sql "$root"/001_EvviVex/src/Data.sql; do
   [ -f "$f" ] && mariadb --socket="$sock" -uroot < "$f"
 done
+
+# HTTP stand-in on port 80: the update server (files under $http/www) and the message-board scripts.
+http=${EVVIVEX_HTTP_DIR:-/tmp/evvivex-http}
+exe=$here/http/bin/Debug/net48/HttpStandIn.exe
+mkdir -p "$http/www/CMS" "$http/uploads"
+[ "$exe" -nt "$here/http/HttpStandIn.vb" ] ||
+  dotnet build "$here/http/HttpStandIn.vbproj" -nologo -v q >"$http/build.log" || { cat "$http/build.log"; exit 1; }
+bin=$root/001_EvviVex/src/bin/Debug/net48
+[ -f "$bin/EvviVex.exe" ] && cp -u "$bin/EvviVex.exe" "$http/www/CMS/"
+[ -f "$http/www/CMS/cmsnotifier.exe" ] || echo "placeholder: the notifier program is not part of this repository" > "$http/www/CMS/cmsnotifier.exe"
+[ -f "$http/www/CMS/rlsdoc.csv" ] || echo "release,document" > "$http/www/CMS/rlsdoc.csv"
+[ -f "$http/www/CMS/queuedoc.csv" ] || echo "queue,document" > "$http/www/CMS/queuedoc.csv"
+for d in Test beta test2; do ln -sfn . "$http/www/CMS/$d"; done
+if ! { [ -f "$http/pid" ] && kill -0 "$(cat "$http/pid")" 2>/dev/null; }; then
+  setsid mono "$exe" "$http/www" "$http/uploads" </dev/null >"$http/log" 2>&1 &
+  echo $! > "$http/pid"
+  for i in $(seq 1 30); do
+    (exec 3<>/dev/tcp/127.0.0.1/80) 2>/dev/null && break
+    sleep 0.5
+  done
+fi
 echo "stand-ins ready"

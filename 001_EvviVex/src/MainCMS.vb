@@ -3,6 +3,10 @@ Public Class MainCMS
 
     Private Sub MainCMS_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
+            ' settings.xml beside the program gives the settings where the config file can't (Mono).
+            Dim st As New Settings
+            st.ImportMySettings()
+
             If My.Settings.InitialLoad Or My.Settings.InitSynch Then
                 Dim dc As New DownloadCalls
                 dc.ShowDialog()
@@ -32,6 +36,9 @@ Public Class MainCMS
         Dim dc As New DownloadCalls
         dc.reload = True
         dc.ShowDialog()
+        For Each f As Form In MdiChildren
+            If TypeOf f Is CallSystem Then CType(f, CallSystem).ButtonRefresh.PerformClick()
+        Next
     End Sub
 
     Private Sub ArchiveCallsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ArchiveCallsToolStripMenuItem.Click

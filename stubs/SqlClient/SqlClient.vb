@@ -94,9 +94,9 @@ Namespace Global.System.Data.SqlClient
         Public Property CommandType As CommandType = CommandType.Text
         Public ReadOnly Property Parameters As New SqlParameterCollection
 
-        ' [names] become `names`; @names and batches go to MySql.Data as they are.
+        ' [names] and the column release (a MariaDB keyword) become `names`; @names and batches go to MySql.Data as they are.
         Friend Function Db() As MySqlCommand
-            Dim c As New MySqlCommand(Regex.Replace(CommandText, "'(?:[^']|'')*'|\[([^\]]*)\]", Function(m) If(m.Groups(1).Success, "`" & m.Groups(1).Value & "`", m.Value)), Connection.Db)
+            Dim c As New MySqlCommand(Regex.Replace(CommandText, "'(?:[^']|'')*'|\[([^\]]*)\]|\b(release)\b", Function(m) If(m.Groups(1).Success Or m.Groups(2).Success, "`" & m.Groups(1).Value & m.Groups(2).Value & "`", m.Value), RegexOptions.IgnoreCase), Connection.Db)
             For Each p In Parameters
                 c.Parameters.Add(New MySqlParameter With {.ParameterName = p.ParameterName, .Direction = p.Direction, .SourceColumn = p.SourceColumn,
                                  .SourceVersion = p.SourceVersion, .SourceColumnNullMapping = p.SourceColumnNullMapping, .Value = p.Value})

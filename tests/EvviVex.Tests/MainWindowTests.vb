@@ -1,0 +1,225 @@
+Imports System.IO
+Imports System.Linq
+Imports System.Reflection
+Imports MySql.Data.MySqlClient
+
+' The main window's own forms, driven through their controls against the stand-ins. Modal dialogs (ShowDialog,
+' message boxes, the file dialog) block the test thread: Answer starts a WinForms timer, which ticks inside the
+' dialog's own message loop and answers it.
+Public Class MainWindowTests
+    Private ReadOnly S As EvviVex.My.MySettings = EvviVex.My.MySettings.Default
+    Private Shared said As String
+
+    Private Shared Function Sql(text As String, Optional db As String = "coadata") As Object
+        Using c As New MySqlConnection("Server=127.0.0.1;Uid=CMSUSER;Pwd=CMSUSER;Database=" & db)
+            c.Open()
+            Return New MySqlCommand(text, c).ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Sub Answer(pick As Func(Of Form, Boolean), act As Action(Of Form))
+        Dim tm As New Timer With {.Interval = 100}
+        AddHandler tm.Tick, Sub()
+                                Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso pick(x))
+                                If f Is Nothing Then Return
+                                tm.Stop()
+                                act(f)
+                            End Sub
+        tm.Start()
+    End Sub
+
+    ' Closes the next message box, keeping its text in said.
+    Private Shared Sub AnswerMessage()
+        Answer(Function(f) f.GetType().Name = "MessageBoxForm",
+               Sub(f)
+                   said = CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                   f.Close()
+               End Sub)
+    End Sub
+
+    Private Function ShowMain() As EvviVex.MainCMS
+        S.InitialLoad = False
+        S.InitSynch = False
+        Dim m As New EvviVex.MainCMS
+        m.Show()
+        Return m
+    End Function
+
+    <Fact>
+    Sub Download_menu_copies_pending_calls_and_stores_the_sync_timestamps()
+        Sql("insert into callhist (prbnbr, cusnum, calsts, queue, calinf) select 9990031, cscno, 'P', 'SUPPRT', 'download test' from u4cstmr where csact <> 'I' limit 1")
+        Try
+            S.updatets = "2000-01-01-00.00.00.000000"
+            Dim m As New EvviVex.MainCMS
+            m.DownloadCallsToolStripMenuItem.PerformClick()
+            Assert.Equal("2000-01-01-00.00.00.000000", S.prevts)
+            Assert.Equal(Sql("select date_format(max(chgts), '%Y-%m-%d-%H.%i.%s.%f') from callhistts"), S.updatets)
+            Assert.Equal(1L, Sql("select count(*) from callhist where prbnbr = 9990031", "data"))
+        Finally
+            Sql("delete from callhist where prbnbr = 9990031")
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Archive_copies_calls_dated_through_the_cutoff_and_no_later()
+        Sql("insert into callhist (prbnbr, `date`, calsts) values (9990001, 1000101, 'C'), (9990002, 1000102, 'C')")
+        Sql("insert into calltrack (prbnbr, tcount, datmth) values (9990001, 1, 200001)")
+        Try
+            Dim f As New EvviVex.ArchiveCalls
+            f.Show()
+            f.TextArchDate.Text = "1000101"
+            f.ButtonCallCounts.PerformClick()
+            Assert.Equal(FormatNumber(Sql("select count(*) from callhist where `date` <= 1000101"), 0), f.LabelCallHistcnt.Text)
+            f.ButtonArchive.PerformClick()
+            f.Close()
+            Assert.Equal(1L, Sql("select count(*) from cmscallarc where prbnbr = 9990001"))
+            Assert.Equal(0L, Sql("select count(*) from cmscallarc where prbnbr = 9990002"))
+            Assert.Equal(1L, Sql("select count(*) from cmstrkarc where prbnbr = 9990001"))
+        Finally
+            Sql("delete from callhist where prbnbr in (9990001, 9990002); delete from calltrack where prbnbr = 9990001; delete from cmscallarc; delete from cmstrkarc")
+        End Try
+    End Sub
+
+    <Fact>
+    Sub About_shows_the_version_and_Ctrl_T_switches_to_the_test_channel()
+        Dim dir = Environment.CurrentDirectory
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Try
+            Dim f As New EvviVex.AboutBox
+            f.Show()
+            Assert.Equal("Version " & FileVersionInfo.GetVersionInfo("EvviVex.exe").ProductVersion, f.LabelVersion.Text)
+            Assert.Equal("Release Build", f.LabelCompanyName.Text)
+            AnswerMessage()
+            GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {New KeyEventArgs(Keys.Control Or Keys.T)})
+            f.Close()
+            Assert.Contains("Test Build", said)
+            f = New EvviVex.AboutBox
+            f.Show()
+            Assert.Equal("Test Build", f.LabelCompanyName.Text)
+            f.Close()
+        Finally
+            File.Delete("test.txt")
+            Environment.CurrentDirectory = dir
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Closing_asks_first_and_dont_ask_clears_the_prompt()
+        S.ClosePrompt = True
+        Dim m = ShowMain()
+        Answer(Function(f) TypeOf f Is EvviVex.CloseApp, Sub(f) CType(f, EvviVex.CloseApp).Cancel_Button.PerformClick())
+        m.Close()
+        Assert.False(m.IsDisposed)
+        Answer(Function(f) TypeOf f Is EvviVex.CloseApp,
+               Sub(f)
+                   CType(f, EvviVex.CloseApp).CheckPrompt.Checked = True
+                   CType(f, EvviVex.CloseApp).OK_Button.PerformClick()
+               End Sub)
+        m.Close()
+        Assert.True(m.IsDisposed)
+        Assert.False(S.ClosePrompt)
+    End Sub
+
+    <Fact>
+    Sub PULSE_validation_lists_pending_notices_and_approves_or_denies_them()
+        Sql("insert into callhist (prbnbr, queue) values (9990011, 'SUPPRT'), (9990012, 'SUPPRT')")
+        Sql("insert into msgbpost (mbpost, mbsub) values (9990011, 'one'), (9990012, 'two')")
+        Try
+            Dim m = ShowMain()
+            m.PULSEValidationToolStripMenuItem.PerformClick()
+            Dim pv = m.MdiChildren.OfType(Of EvviVex.PULSEvalidation)().Single()
+            Assert.Equal("SUPPRT", pv.PULSE.Rows.Find(9990011)("postQueue"))
+            Pick(pv.DataGridNotifications, 9990011)
+            pv.ApproveToolStripMenuItem.PerformClick()
+            Pick(pv.DataGridNotifications, 9990012)
+            pv.DenyToolStripMenuItem.PerformClick()
+            Assert.Equal("Y", Sql("select mbapprove from msgbpost where mbpost = 9990011"))
+            Assert.Equal("N", Sql("select mbapprove from msgbpost where mbpost = 9990012"))
+            Assert.Null(pv.PULSE.Rows.Find(9990011))
+            Assert.Null(pv.PULSE.Rows.Find(9990012))
+            m.Dispose()
+        Finally
+            Sql("delete from callhist where prbnbr in (9990011, 9990012); delete from msgbpost where mbpost in (9990011, 9990012)")
+        End Try
+    End Sub
+
+    Private Shared Sub Pick(g As DataGridView, id As Long)
+        g.ClearSelection()
+        g.Rows.Cast(Of DataGridViewRow)().First(Function(r) CLng(r.Cells(0).Value) = id).Selected = True
+    End Sub
+
+    <Fact>
+    Sub Notification_loads_saves_keeps_files_and_approves()
+        Sql("insert into cmsprods (prod, entitl) values ('ZZTEST', 'ZZT')")
+        Sql("insert into msgbpost (mbpost, mbsub, mbbody, mbprod, mbtype, mbversion) values (9990021, 'Subject', 'Body', 'ZZT', 'FIX', 'V8.1')")
+        Dim file = Path.Combine(Path.GetTempPath(), "pulse-note.txt")
+        System.IO.File.WriteAllText(file, "notes")
+        Try
+            Dim f As New EvviVex.Notifications With {.PRBNBR = 9990021, .MsgboardTopic = "9990021", .Approval = True}
+            f.Show()
+            Assert.Equal("Subject", f.TextSubject.Text)
+            Assert.True(f.RadioFix.Checked)
+            Assert.Equal("ZZT", f.ComboProduct.SelectedValue)
+            f.TextBody.Text = "Body two"
+            AnswerMessage()
+            f.ButtonSavePost.PerformClick()
+            Assert.Equal("Body two", Sql("select mbbody from msgbpost where mbpost = 9990021"))
+
+            Answer(Function(x) x.GetType().Name = "DialogForm",
+                   Sub(x)
+                       x.Controls.OfType(Of ComboBox)().First(Function(c) c.Name = "" OrElse True).Text = file
+                       x.Controls.OfType(Of Button)().First(Function(b) b.Text.Contains("Open")).PerformClick()
+                   End Sub)
+            f.ButtonAddFile.PerformClick()
+            Assert.Equal("https://docs.example:10090/pulse/pulse-note.txt", f.DataGridFiles.Rows(0).Cells("FileURL").Value)
+            Assert.Equal(1L, Sql("select count(*) from qgpl.runcmd_log where rccmd like '%pfcall=9990021 %'"))
+            f.DataGridFiles.ClearSelection()
+            f.DataGridFiles.Rows(0).Selected = True
+            f.ButtonDeleteFile.PerformClick()
+            Assert.Equal(0L, Sql("select count(*) from msgbfiles where mfid = 9990021"))
+
+            AnswerMessage()
+            f.ButtonApprove.PerformClick()
+            Assert.True(f.isApproved)
+            Assert.Equal("Y", Sql("select mbapprove from msgbpost where mbpost = 9990021"))
+            f.Dispose()
+        Finally
+            System.IO.File.Delete(file)
+            Sql("delete from cmsprods where prod = 'ZZTEST'; delete from msgbpost where mbpost = 9990021; delete from msgbfiles where mfid = 9990021")
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Message_board_categories_list_boards_and_save_the_choice()
+        Sql("insert into cmsprods (prod) values ('ZZTEST')")
+        Try
+            Dim f As New EvviVex.msgBoardCats With {.CMSProduct = "zztest "}
+            f.Show()
+            Assert.Equal({"General", "Support", "Releases", "Documentation"}, f.msgBoard.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("msgBoardText"))))
+            f.ComboCat.SelectedValue = 2L
+            f.ButtonOK.PerformClick()
+            f.Dispose()
+            Assert.Equal(2D, Sql("select prdflg from cmsprods where prod = 'ZZTEST'"))
+        Finally
+            Sql("delete from cmsprods where prod = 'ZZTEST'")
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Settings_export_and_import_through_settings_xml()
+        Dim keep = S.dftusr
+        Try
+            S.dftusr = "EXPORTED"
+            Dim st As New EvviVex.Settings
+            st.ExportMySettings()
+            S.dftusr = "CHANGED"
+            st.ImportMySettings()
+            Assert.Equal("EXPORTED", S.dftusr)
+            Assert.DoesNotContain("DataConnectionString", File.ReadAllText("settings.xml"))
+        Finally
+            S.dftusr = keep
+            S.Save()
+            File.Delete("settings.xml")
+        End Try
+    End Sub
+End Class
