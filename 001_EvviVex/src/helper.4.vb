@@ -4,8 +4,8 @@ Imports System.IO
 Imports System.Net
 
 Partial Public Class helper
-    Private JSON As System.Web.Script.Serialization.JavaScriptSerializer
-    Private parms As Parms
+    Private JSON As New System.Web.Script.Serialization.JavaScriptSerializer
+    Private parms As New Parms
 
     Public token As String
 

@@ -6,7 +6,7 @@ Imports System.IO
 Partial Public Class helper
 
     Public filename As String
-    Dim err As ErrorWriter
+    Dim err As New ErrorWriter
 
     ''' <summary>
     ''' Returns the board for an active product, meaning qcinac is not Y. The newNotifications

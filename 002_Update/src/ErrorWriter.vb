@@ -27,7 +27,7 @@ Public Class ErrorWriter
     ''' <summary>
     ''' The routine name appears only in the dialog title, never in the log.
     ''' </summary>
-    Public Sub Trap(ex As Exception, routine As String, Optional surpress As Boolean = False)
+    Public Sub Trap(ex As Exception, routine As String, Optional surpress As Boolean = False, Optional sql As String = Nothing, Optional details As String = Nothing)
 
         ' Appends in ASCII, so non-ASCII characters become question marks; an open failure is
         ' thrown before the Try.
@@ -40,6 +40,8 @@ Public Class ErrorWriter
                 .WriteLine()
                 .WriteLine(ex.Message)
                 .WriteLine(ex.ToString)
+                If Not IsNothing(sql) Then .WriteLine(sql)
+                If Not IsNothing(details) Then .WriteLine(details)
                 .WriteLine()
                 ' Closed before the dialog, so the entry is saved while the modal box waits.
                 .Close()

@@ -1,0 +1,126 @@
+Imports System.Drawing.Printing
+
+''' <summary>
+''' A print layout built line by line: text placed at x positions on the current line, vertical gaps
+''' and horizontal rules. Print lays the lines out on pages, starting a new page when one is full.
+''' </summary>
+Public Class Document
+    Inherits PrintDocument
+
+    Private Class Item
+        Public Text As String
+        Public Font As Font
+        Public Brush As Brush
+        Public Format As StringFormat
+        Public Pen As Pen
+        Public X, X2, Y As Single
+    End Class
+
+    Private Class Row
+        Public Height As Single
+        Public Items As New List(Of Item)
+    End Class
+
+    Private rows As New List(Of Row)
+    Private line As Row
+    Private nextRow As Integer
+
+    ''' <summary>
+    ''' Places text at x on the current line; the line is as high as its highest lineHeight. newLine
+    ''' ends the line after this text.
+    ''' </summary>
+    Public Overloads Sub Add(text As Object, font As Font, brush As Brush, x As Single, lineHeight As Single, format As StringFormat, Optional newLine As Boolean = False)
+        If IsNothing(line) Then
+            line = New Row
+            rows.Add(line)
+        End If
+        line.Items.Add(New Item With {.Text = Convert.ToString(text), .Font = font, .Brush = brush, .X = x, .Format = format})
+        line.Height = Math.Max(line.Height, lineHeight)
+        If newLine Then line = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' Ends the current line and leaves a gap of that height.
+    ''' </summary>
+    Public Overloads Sub Add(gap As Integer)
+        line = Nothing
+        rows.Add(New Row With {.Height = gap})
+    End Sub
+
+    ''' <summary>
+    ''' Ends the current line and draws a rule from x1 to x2, y below the current position.
+    ''' </summary>
+    Public Overloads Sub Add(pen As Pen, x1 As Single, x2 As Single, y As Single)
+        line = Nothing
+        Dim r As New Row
+        r.Items.Add(New Item With {.Pen = pen, .X = x1, .X2 = x2, .Y = y})
+        rows.Add(r)
+    End Sub
+
+    Public Overloads Sub Print(copies As Integer, landscape As Boolean, printerName As String, preview As Boolean)
+        If preview Or PrinterSettings.InstalledPrinters.Count = 0 Then
+            ShowPages(landscape)
+        Else
+            If printerName <> "" Then PrinterSettings.PrinterName = printerName
+            PrinterSettings.Copies = copies
+            DefaultPageSettings.Landscape = landscape
+            MyBase.Print()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The print preview. PrintPreviewDialog needs a valid printer, so with none installed it cannot
+    ''' run; the pages are drawn on letter-size images (1/100 inch to the pixel) shown in a window.
+    ''' </summary>
+    Private Sub ShowPages(landscape As Boolean)
+        Dim w As Integer = If(landscape, 1100, 850)
+        Dim h As Integer = If(landscape, 850, 1100)
+        Dim pages As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True}
+        nextRow = 0
+        Do
+            Dim bmp As New Bitmap(w, h)
+            Dim g As Graphics = Graphics.FromImage(bmp)
+            g.Clear(Color.White)
+            Dim e As New PrintPageEventArgs(g, New Rectangle(100, 100, w - 200, h - 200), New Rectangle(0, 0, w, h), Nothing)
+            OnPrintPage(e)
+            g.Dispose()
+            pages.Controls.Add(New PictureBox With {.Image = bmp, .SizeMode = PictureBoxSizeMode.AutoSize})
+            If Not e.HasMorePages Then Exit Do
+        Loop
+        Dim f As New Form With {.Text = "Print Preview", .Width = w + 60, .Height = 700}
+        f.Controls.Add(pages)
+        f.ShowDialog()
+        f.Dispose()
+    End Sub
+
+    Protected Overrides Sub OnBeginPrint(e As PrintEventArgs)
+        MyBase.OnBeginPrint(e)
+        nextRow = 0
+    End Sub
+
+    Protected Overrides Sub OnPrintPage(e As PrintPageEventArgs)
+        MyBase.OnPrintPage(e)
+        Dim y As Single = e.MarginBounds.Top
+        Dim first As Boolean = True
+        While nextRow < rows.Count
+            Dim r As Row = rows(nextRow)
+            ' A row that does not fit goes to the next page, unless it is the first on this one.
+            If Not first And y + r.Height > e.MarginBounds.Bottom Then
+                e.HasMorePages = True
+                Exit Sub
+            End If
+            For Each i As Item In r.Items
+                If IsNothing(i.Pen) Then
+                    e.Graphics.DrawString(i.Text, i.Font, i.Brush, i.X, y, i.Format)
+                Else
+                    e.Graphics.DrawLine(i.Pen, i.X, y + i.Y, i.X2, y + i.Y)
+                End If
+            Next
+            y += r.Height
+            nextRow += 1
+            first = False
+        End While
+        e.HasMorePages = False
+    End Sub
+
+End Class
