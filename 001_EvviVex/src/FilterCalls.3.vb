@@ -12,7 +12,7 @@ Partial Public Class FilterCalls
     ''' sets boxes to checked and never clears one, so any box already ticked stays ticked. An empty
     ''' list leaves every box as it was.
     ''' </summary>
-    Private Sub FilterCalls_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FilterCalls_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         
 
         ' Any exception is caught and dropped. Boxes ticked before the error stay ticked, and the

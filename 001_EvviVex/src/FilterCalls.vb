@@ -21,5 +21,13 @@ Partial Public Class FilterCalls
         Me.DialogResult = DialogResult.Cancel
         Me.Close()
     End Sub
+    ''' <summary>
+    ''' Clears every tick; the empty list is saved only by OK.
+    ''' </summary>
+    Private Sub ButtonReset_Click(sender As Object, e As EventArgs) Handles ButtonReset.Click
+        For Each c As Control In Me.Controls
+            If TypeOf c Is CheckBox Then CType(c, CheckBox).Checked = False
+        Next
+    End Sub
 
 End Class

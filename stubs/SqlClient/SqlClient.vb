@@ -96,10 +96,13 @@ Namespace Global.System.Data.SqlClient
 
         ' [names] and the column release (a MariaDB keyword) become `names`; @names and batches go to MySql.Data as they are.
         Friend Function Db() As MySqlCommand
-            Dim c As New MySqlCommand(Regex.Replace(CommandText, "'(?:[^']|'')*'|\[([^\]]*)\]|\b(release)\b", Function(m) If(m.Groups(1).Success Or m.Groups(2).Success, "`" & m.Groups(1).Value & m.Groups(2).Value & "`", m.Value), RegexOptions.IgnoreCase), Connection.Db)
+            Dim c As New MySqlCommand(Regex.Replace(CommandText, "'(?:[^']|'')*'|\[([^\]]*)\]|(?<!@)\b(release)\b", Function(m) If(m.Groups(1).Success Or m.Groups(2).Success, "`" & m.Groups(1).Value & m.Groups(2).Value & "`", m.Value), RegexOptions.IgnoreCase), Connection.Db)
             For Each p In Parameters
-                c.Parameters.Add(New MySqlParameter With {.ParameterName = p.ParameterName, .Direction = p.Direction, .SourceColumn = p.SourceColumn,
-                                 .SourceVersion = p.SourceVersion, .SourceColumnNullMapping = p.SourceColumnNullMapping, .Value = p.Value})
+                Dim mp As New MySqlParameter With {.ParameterName = p.ParameterName, .Direction = p.Direction, .SourceColumn = p.SourceColumn,
+                                 .SourceVersion = p.SourceVersion, .SourceColumnNullMapping = p.SourceColumnNullMapping, .Value = p.Value}
+                ' An @IsNull_ parameter holds 1 or 0, whatever its column's type.
+                If p.SourceColumnNullMapping Then mp.MySqlDbType = MySqlDbType.Int32
+                c.Parameters.Add(mp)
             Next
             Return c
         End Function

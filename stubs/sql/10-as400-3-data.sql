@@ -4,13 +4,13 @@ USE coadata;
 INSERT INTO U4CSTMR (CSCNO, CSCONM, CSFRNM, CSLSNM, CSLKNM, CSPHON, CSFPHN, CSAD1, CSAD2, CSCITY, CSSTAT, CSZIP, CSZIP2,
   CSMILE, CSPORQ, CSDSC1, CSDSC2, CSDSC3, CSDSC4, CSDSC5, CSMEMO, CSCRLM, CSACT) VALUES
  (10001, 'PRAIRIE VALLEY COOP', 'ANNA', 'BERG', 'PRAIRIE', 5551234567, 5551234599, '100 MAIN ST', '', 'FARGO', 'ND', 58102, 0,
-  81, 'N', 'CMU', 'COADATA', 'PRAIRIE.EXAMPLE', '', '', 'Month end close on the 5th', 50000, 'A'),
+  81, 'N', 'CMU', 'A', 'PRAIRIE.EXAMPLE', '', '', 'Month end close on the 5th', 50000, 'A'),
  (10002, 'HILLSIDE GRAIN LLC', 'TOM', 'REED', 'HILLSIDE', 5552223333, 0, '42 ELEVATOR RD', 'SUITE 2', 'AMES', 'IA', 50010, 1234,
-  81, 'Y', 'JSM', 'COBDATA', 'HILLSIDE.EXAMPLE', 'IASP1', 'HGL', '', 25000, 'A'),
+  81, 'Y', 'JSM', 'B', 'HILLSIDE.EXAMPLE', 'IASP1', 'HGL', '', 25000, 'A'),
  (10003, 'OLD MILL FEED', 'SAM', 'HOLT', 'OLDMILL', 5556667777, 0, '3 MILL ST', '', 'TOPEKA', 'KS', 66603, 0,
-  75, 'N', '', 'COCDATA', '', '', '', 'Closed 2023', 0, 'I'),
+  75, 'N', '', 'C', '', '', '', 'Closed 2023', 0, 'I'),
  (17850, 'GREEN GATE COOPERATIVE', 'LISA', 'PARK', 'GREENGATE', 5554445555, 5554445556, '7 COOP WAY', '', 'SALINA', 'KS', 67401, 0,
-  80, 'N', 'MJO', 'COGDATA', 'GREENGATE.EXAMPLE', '', '', 'Call the manager before data fixes', 100000, 'A');
+  80, 'N', 'MJO', 'G', 'GREENGATE.EXAMPLE', '', '', 'Call the manager before data fixes', 100000, 'A');
 
 INSERT INTO CUSTOMER VALUES ('10001', 'PRAIRIE VALLEY COOP'), ('10002', 'HILLSIDE GRAIN LLC'), ('10003', 'OLD MILL FEED'),
  ('17850', 'GREEN GATE COOPERATIVE');
@@ -69,23 +69,23 @@ INSERT INTO CALLHIST (PRBNBR, CUSNUM, CUSNME, CUSCON, CUSPHN, PHNEXT, MCHTYP, CA
   SCID, CHANAM, CHAUID, CHADPT, CHDOPN, CHTOPN, `DATE`, `TIME`, CHMAIL, MAJOR, `CH#EFA`, `CH#EFB`, CHUDF1, CHUDF2, CHUDF3,
   CHUDF4, CHUDF5, CHUDF7, CHUDF9, `CH#EF1`, `CH#EF2`, `CH#EF3`, `CH#EF4`, APRBNR, INTCNT, CHSTRN, CHBRKL, CHRTCC, CUSARA,
   OPTFL1, OPTFL2, RMTOWN) VALUES
- (510001, '10001', 'PRAIRIE VALLEY COOP', 'ANNA BERG', '(555) 123-4567', 12, 'GL', 'PR', 'SUPPRT',
+ (510001, '10001', 'PRAIRIE VALLEY COOP', 'ANNA BERG', '5551234567', 12, 'GL', 'PR', 'SUPPRT',
   'Trial balance out of balance after month end', 'P', 2, 2, 'JSM', 'JSMITH', 'JSM', 'SUP', 1241210, 91500, 1241216, 140530,
-  'Y', 'COOP', 0, 0, '', '', 'RESEARCH', '', 'GL20', '', 0, '', '', '', '', '', 0, '', 2, '', 1, '', '', ''),
- (510002, '10002', 'HILLSIDE GRAIN LLC', 'TOM REED', '(555) 222-3333', 0, 'GRAIN', 'PR', 'PROG',
+  'Y', 'CP', 0, 0, '', '', 'RESEARCH', '', 'GL20', '', 0, '', '', '', '', '', 0, '', 2, '', 1, '', '', ''),
+ (510002, '10002', 'HILLSIDE GRAIN LLC', 'TOM REED', '5552223333', 0, 'GRAIN', 'PR', 'PROG',
   'Settlement report prints the wrong discount', 'P', 3, 3, 'MJO', 'MJONES', 'MJO', 'PRG', 1241212, 103000, 1241217, 112000,
-  'N', 'LLC', 124365, 1250110, 'V8R1', 'JSMITH', 'CODING', 'SETTLE', 'GR10', 'GRSETRPT', 0, 'MJONES', 'JSMITH', '', '', '', 2,
-  '0', 1, '1', 0, '1', '2025', '0'),
- (510003, '17850', 'GREEN GATE COOPERATIVE', 'LISA PARK', '(555) 444-5555', 3, 'ENERGY', 'PR', 'NEWCLS',
+  'N', 'LC', 124365, 1250110, 'V8R1', 'JSMITH', 'CODING', 'SETTLE', 'GR10', 'GRSETRPT', 0, 'MJONES', 'JSMITH', '', '', '', 2,
+  '0', 1, '1', 0, '1', '25', '0'),
+ (510003, '17850', 'GREEN GATE COOPERATIVE', 'LISA PARK', '5554445555', 3, 'ENERGY', 'PR', 'NEWCLS',
   'Dispatch tickets not printing', 'P', 1, 1, 'CMU', '', '', '', 1241216, 80211, 1241216, 80211,
-  'N', 'COOP', 0, 0, '', '', '', '', '', '', 0, '', '', '', '', '', 0, '', 1, '', 0, '', '', ''),
- (510004, '10001', 'PRAIRIE VALLEY COOP', 'ANNA BERG', '(555) 123-4567', 12, 'QUERY', 'EN', 'RLS',
+  'N', 'CP', 0, 0, '', '', '', '', '', '', 0, '', '', '', '', '', 0, '', 1, '', 0, '', '', ''),
+ (510004, '10001', 'PRAIRIE VALLEY COOP', 'ANNA BERG', '5551234567', 12, 'QUERY', 'EN', 'RLS',
   'Add aging columns to the customer query', 'P', 4, 2, 'MJO', 'MJONES', 'MJO', 'PRG', 1241120, 134500, 1241202, 100000,
-  'N', 'COOP', 0, 0, 'V8R1', '', 'READY', '', '', 'CUSQRY', 1250131, 'MJONES', '', '4512', '509870', '', 0, '1', 1, '0', 0,
-  'Q1', '2025', '1'),
- (510005, '10002', 'HILLSIDE GRAIN LLC', 'TOM REED', '(555) 222-3333', 0, 'GL', 'QU', 'SUPPRT',
+  'N', 'CP', 0, 0, 'V8R1', '', 'READY', '', '', 'CUSQRY', 1250131, 'MJONES', '', '4512', '509870', '', 0, '1', 1, '0', 0,
+  'Q1', '25', '1'),
+ (510005, '10002', 'HILLSIDE GRAIN LLC', 'TOM REED', '5552223333', 0, 'GL', 'QU', 'SUPPRT',
   'Password reset for the payables clerk', 'C', 3, 2, 'JSM', 'JSMITH', 'JSM', 'SUP', 1241105, 83000, 1241105, 85000,
-  'N', 'LLC', 0, 0, '', '', '', '', '', '', 0, '', '', '', '', '', 0, '', 1, '', 0, '', '', '');
+  'N', 'LC', 0, 0, '', '', '', '', '', '', 0, '', '', '', '', '', 0, '', 1, '', 0, '', '', '');
 
 INSERT INTO CALLTRACK VALUES
  (510001, 1, 'O', 202412, 10, 91500, 15, 'CMSUSER', 'SUP', 2, 'SUPPRT', '', '10001', 'CMU', ''),
