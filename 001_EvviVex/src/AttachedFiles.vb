@@ -120,6 +120,16 @@ Public Class AttachedFiles
             ' The message board post is created only once. Later clicks reuse the stored ID.
             If _msgBoardPostID = 0 Then
                 Dim m_result As String = helper.updateMessageBoard(prbnbr, _callAbstract, cusnum, 0)
+                ' No board for the product: it is picked for the product, then the post is made.
+                If m_result = "Failed,8" Then
+                    Dim dt As New Data.CALLHISTDataTable
+                    Dim ta As New DataTableAdapters.CALLHISTTableAdapter
+                    ta.Fill_Prbnbr(dt, prbnbr)
+                    Dim cats As New msgBoardCats
+                    cats.CMSProduct = dt(0).PRODUCT
+                    If cats.ShowDialog() <> DialogResult.OK Then Return
+                    m_result = helper.updateMessageBoard(prbnbr, _callAbstract, cusnum, 0)
+                End If
                 ' The reply must hold at least two comma-separated fields, and the second is the
                 ' post ID. A shorter reply throws and is trapped below.
                 Dim m_results() As String = m_result.Split(",")
@@ -367,7 +377,7 @@ RetryAttachment:
             GetFile(filename, sequence, True)
 
 
-            CopyFile(String.Format("{0}\{1}", outpath, cpypath))
+            CopyFile(String.Format("{0}\{1}", outpath, filename))
             ' The window closes after the copy, so the paste is done from another call's window.
             Me.Dispose()
         End If

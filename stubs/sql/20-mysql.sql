@@ -22,6 +22,12 @@ CREATE TABLE smf2.smf_messages (
   approved tinyint NOT NULL DEFAULT 1, PRIMARY KEY (id_msg));
 INSERT INTO smf2.smf_boards (id_board, name) VALUES
   (1, 'General'), (12, 'General Ledger'), (15, 'Grain Accounting'), (18, 'Energy Dispatch'), (87, 'Staff'), (88, 'Archive');
+INSERT INTO smf2.smf_topics (id_topic, id_board, id_first_msg, id_last_msg) VALUES (1, 1, 1, 2), (2, 87, 3, 3);
+INSERT INTO smf2.smf_messages (id_msg, id_topic, id_board, subject, poster_name, body) VALUES
+  (1, 1, 1, 'Welcome', 'admin', 'Welcome to the support board.'), (2, 1, 1, 'Re: Welcome', 'admin', 'Thanks.'),
+  (3, 2, 87, 'Staff notes', 'admin', 'Notes for staff.');
+UPDATE smf2.smf_boards SET id_last_msg = 2, id_msg_updated = 2, num_topics = 1, num_posts = 2 WHERE id_board = 1;
+UPDATE smf2.smf_boards SET id_last_msg = 3, id_msg_updated = 3, num_topics = 1, num_posts = 1 WHERE id_board = 87;
 
 -- Licensing: program_access is always empty, so every key is refused.
 DROP DATABASE IF EXISTS alderiapc;
