@@ -70,7 +70,7 @@ Public Class AddIFS2
                 Dim s As String
                 Do While rdr.Read()
                     s = Trim(rdr("NAME"))
-                    If TVIFS.Nodes.ContainsKey(s) = False Then
+                    If node.Nodes.ContainsKey(s) = False Then
                         nn = New TreeNode(s)
                         nn.Name = s
                         node.Nodes.Add(nn)
@@ -91,7 +91,7 @@ Public Class AddIFS2
                     Do While rdr.Read()
                         Dim s As String
                         s = Trim(rdr("NAME"))
-                        If TVIFS.Nodes.ContainsKey(s) = False Then
+                        If subnode.Nodes.ContainsKey(s) = False Then
                             Dim nn As New TreeNode(s)
                             nn.Name = s
                             subnode.Nodes.Add(nn)

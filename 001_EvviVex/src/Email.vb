@@ -37,6 +37,9 @@ Public Class Email
     Private Sub ButtonSend_Click(sender As Object, e As EventArgs) Handles ButtonSend.Click
         SendEmail()
     End Sub
+    Private Sub ButtonCancel_Click(sender As Object, e As EventArgs) Handles ButtonCancel.Click
+        Me.Close()
+    End Sub
 
     Private Sub setTheme()
         Dim h As New helper

@@ -37,8 +37,9 @@ INSERT INTO CMSQNAMES VALUES ('NEWCLS', 'New calls', 'CMSUSER', 'NEW', 'N', ''),
  ('PROG', 'Programming', 'MJONES', 'PROGRAM', 'P', ''), ('RLS', 'Release', 'MJONES', 'RELEASE', 'R', ''),
  ('OLDQ', 'Retired queue', '', '', 'S', 'I');
 
-INSERT INTO CMSSUPID VALUES ('CMSUSER', 'CMU', 'SUP', '01', 'NEWCLS', 'Y', 'Y'), ('JSMITH', 'JSM', 'SUP', '02', 'SUPPRT', 'N', 'Y'),
- ('MJONES', 'MJO', 'PRG', '03', 'PROG', 'N', 'Y'), ('RETIRED', 'RET', 'SUP', '04', 'SUPPRT', 'N', 'N');
+-- TERNUM is the user's 3-character id that calls carry in SCID (SPRDATA.Assigned looks it up).
+INSERT INTO CMSSUPID VALUES ('CMSUSER', 'CMU', 'SUP', 'CMU', 'NEWCLS', 'Y', 'Y'), ('JSMITH', 'JSM', 'SUP', 'JSM', 'SUPPRT', 'N', 'Y'),
+ ('MJONES', 'MJO', 'PRG', 'MJO', 'PROG', 'N', 'Y'), ('RETIRED', 'RET', 'SUP', 'RET', 'SUPPRT', 'N', 'N');
 
 INSERT INTO CMSCTYPES VALUES ('PR', 'Problem'), ('QU', 'Question'), ('EN', 'Enhancement'), ('IN', 'Installation'), ('TR', 'Training');
 
