@@ -20,7 +20,7 @@ Public Class ArchiveCalls
     End Sub
 
     Private Sub ButtonArchive_Click(sender As Object, e As System.EventArgs) Handles ButtonArchive.Click
-
+        helper.ArchCalls(TextArchDate.Text)
     End Sub
     Private Sub setTheme()
         Dim h As New helper

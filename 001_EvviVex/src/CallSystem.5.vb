@@ -293,7 +293,7 @@ Partial Public Class CallSystem
     End Sub
 
     ''' <summary>
-    ''' CH#EFB holds the due date as CYYMMDD and CH#EFA the target date as CYYDDD, the forms
+    ''' CH#EFB holds the due date as YYYYMMDD and CH#EFA the target date as YYYYDDD, the forms
     ''' DecodeDate and Julian2Gregorian read.
     ''' </summary>
     Private Sub SetCallDate(field As String, column As String, title As String)
@@ -307,7 +307,7 @@ Partial Public Class CallSystem
             conn.Open()
             helper.Uasetlibl(conn)
             Dim cmd As New OleDbCommand(String.Format("UPDATE CALLHIST SET {0} = ? WHERE PRBNBR = ?", field), conn)
-            cmd.Parameters.Add("@" & field, OleDbType.Decimal).Value = If(field = "CH#EFA", (d.Year - 1900) * 1000 + d.DayOfYear, (d.Year - 1900) * 10000 + d.Month * 100 + d.Day)
+            cmd.Parameters.Add("@" & field, OleDbType.Decimal).Value = If(field = "CH#EFA", d.Year * 1000 + d.DayOfYear, d.Year * 10000 + d.Month * 100 + d.Day)
             cmd.Parameters.Add("@PRBNBR", OleDbType.Decimal).Value = CInt(r.PROBNUM)
             cmd.ExecuteNonQuery()
             ' As LockCall does, CALLHISTTS is stamped so the refresh picks the call up.

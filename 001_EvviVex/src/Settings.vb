@@ -44,7 +44,7 @@ Public Class Settings
 
                         ' This setting is application-scoped and read-only at run time, so it is
                         ' left out of the file.
-                        If p.Name = "dataConnectionString" Then
+                        If p.Name = "DataConnectionString" Then
                             Continue For
                         End If
 

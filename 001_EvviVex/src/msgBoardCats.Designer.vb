@@ -36,15 +36,15 @@ Partial Class msgBoardCats
         '
         'ComboCat
         '
-        Me.ComboCat.DataSource = Me.ds1
-        Me.ComboCat.DisplayMember = "msgBoard.msgBoardText"
+        Me.ComboCat.DataSource = Me.msgBoard
+        Me.ComboCat.DisplayMember = "msgBoardText"
         Me.ComboCat.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboCat.FormattingEnabled = True
         Me.ComboCat.Location = New System.Drawing.Point(32, 84)
         Me.ComboCat.Name = "ComboCat"
         Me.ComboCat.Size = New System.Drawing.Size(279, 21)
         Me.ComboCat.TabIndex = 0
-        Me.ComboCat.ValueMember = "msgBoard.msgBoardValue"
+        Me.ComboCat.ValueMember = "msgBoardValue"
         '
         'ds1
         '

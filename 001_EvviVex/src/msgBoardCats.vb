@@ -36,8 +36,8 @@ Public Class msgBoardCats
 
             For Each c As String In oneCat
                 Dim row As DataRow = msgBoard.NewRow
-                row("msgBoardText") = c(0)
-                row("msgBoardValue") = c(1)
+                row("msgBoardText") = c.Split(";")(1)
+                row("msgBoardValue") = c.Split(";")(0)
                 msgBoard.Rows.Add(row)
             Next
 

@@ -54,7 +54,7 @@ INSERT INTO UAINIFILE VALUES ('CMS', 'ZendPath', '/www/zendsvr6/htdocs'), ('CMS'
 INSERT INTO U4CONST VALUES ('SUPPORT CENTER');
 
 -- Open receivables dated back from today, so BALANCES shows several buckets.
-INSERT INTO U4TRNH SELECT s.c, s.i, (YEAR(s.x) - 1900) * 10000 + MONTH(s.x) * 100 + DAY(s.x), s.a FROM (
+INSERT INTO U4TRNH SELECT s.c, s.i, YEAR(s.x) * 10000 + MONTH(s.x) * 100 + DAY(s.x), s.a FROM (
   SELECT 10001 c, 7001 i, CURDATE() - INTERVAL 10 DAY x, 1250.00 a
   UNION ALL SELECT 10001, 7002, CURDATE() - INTERVAL 45 DAY, 800.00
   UNION ALL SELECT 10001, 6990, CURDATE() - INTERVAL 100 DAY, 300.00
@@ -71,21 +71,21 @@ INSERT INTO CALLHIST (PRBNBR, CUSNUM, CUSNME, CUSCON, CUSPHN, PHNEXT, MCHTYP, CA
   CHUDF4, CHUDF5, CHUDF7, CHUDF9, `CH#EF1`, `CH#EF2`, `CH#EF3`, `CH#EF4`, APRBNR, INTCNT, CHSTRN, CHBRKL, CHRTCC, CUSARA,
   OPTFL1, OPTFL2, RMTOWN) VALUES
  (510001, '10001', 'PRAIRIE VALLEY COOP', 'ANNA BERG', '5551234567', 12, 'GL', 'PR', 'SUPPRT',
-  'Trial balance out of balance after month end', 'P', 2, 2, 'JSM', 'JSMITH', 'JSM', 'SUP', 1241210, 91500, 1241216, 140530,
+  'Trial balance out of balance after month end', 'P', 2, 2, 'JSM', 'JSMITH', 'JSM', 'SUP', 20241210, 91500, 20241216, 140530,
   'Y', 'CP', 0, 0, '', '', 'RESEARCH', '', 'GL20', '', 0, '', '', '', '', '', 0, '', 2, '', 1, '', '', ''),
  (510002, '10002', 'HILLSIDE GRAIN LLC', 'TOM REED', '5552223333', 0, 'GRAIN', 'PR', 'PROG',
-  'Settlement report prints the wrong discount', 'P', 3, 3, 'MJO', 'MJONES', 'MJO', 'PRG', 1241212, 103000, 1241217, 112000,
-  'N', 'LC', 124365, 1250110, 'V8R1', 'JSMITH', 'CODING', 'SETTLE', 'GR10', 'GRSETRPT', 0, 'MJONES', 'JSMITH', '', '', '', 2,
+  'Settlement report prints the wrong discount', 'P', 3, 3, 'MJO', 'MJONES', 'MJO', 'PRG', 20241212, 103000, 20241217, 112000,
+  'N', 'LC', 2024365, 20250110, 'V8R1', 'JSMITH', 'CODING', 'SETTLE', 'GR10', 'GRSETRPT', 0, 'MJONES', 'JSMITH', '', '', '', 2,
   '0', 1, '1', 0, '1', '25', '0'),
  (510003, '17850', 'GREEN GATE COOPERATIVE', 'LISA PARK', '5554445555', 3, 'ENERGY', 'PR', 'NEWCLS',
-  'Dispatch tickets not printing', 'P', 1, 1, 'CMU', '', '', '', 1241216, 80211, 1241216, 80211,
+  'Dispatch tickets not printing', 'P', 1, 1, 'CMU', '', '', '', 20241216, 80211, 20241216, 80211,
   'N', 'CP', 0, 0, '', '', '', '', '', '', 0, '', '', '', '', '', 0, '', 1, '', 0, '', '', ''),
  (510004, '10001', 'PRAIRIE VALLEY COOP', 'ANNA BERG', '5551234567', 12, 'QUERY', 'EN', 'RLS',
-  'Add aging columns to the customer query', 'P', 4, 2, 'MJO', 'MJONES', 'MJO', 'PRG', 1241120, 134500, 1241202, 100000,
-  'N', 'CP', 0, 0, 'V8R1', '', 'READY', '', '', 'CUSQRY', 1250131, 'MJONES', '', '4512', '509870', '', 0, '1', 1, '0', 0,
+  'Add aging columns to the customer query', 'P', 4, 2, 'MJO', 'MJONES', 'MJO', 'PRG', 20241120, 134500, 20241202, 100000,
+  'N', 'CP', 0, 0, 'V8R1', '', 'READY', '', '', 'CUSQRY', 20250131, 'MJONES', '', '4512', '509870', '', 0, '1', 1, '0', 0,
   'Q1', '25', '1'),
  (510005, '10002', 'HILLSIDE GRAIN LLC', 'TOM REED', '5552223333', 0, 'GL', 'QU', 'SUPPRT',
-  'Password reset for the payables clerk', 'C', 3, 2, 'JSM', 'JSMITH', 'JSM', 'SUP', 1241105, 83000, 1241105, 85000,
+  'Password reset for the payables clerk', 'C', 3, 2, 'JSM', 'JSMITH', 'JSM', 'SUP', 20241105, 83000, 20241105, 85000,
   'N', 'LC', 0, 0, '', '', '', '', '', '', 0, '', '', '', '', '', 0, '', 1, '', 0, '', '', '');
 
 INSERT INTO CALLTRACK VALUES
@@ -134,9 +134,9 @@ INSERT INTO UPDATE_SERVER2 VALUES ('http://updates.example/', 'update_user', AES
 USE ptflib;
 
 INSERT INTO PTFOBJ VALUES
- ('P24101', 'UGRAIN', '*BAS', 'V8R1M0', 'GRSETRPT', 'UGRAINPGM', '*PGM', 1241215, 1241216, 'QRPGLESRC',
+ ('P24101', 'UGRAIN', '*BAS', 'V8R1M0', 'GRSETRPT', 'UGRAINPGM', '*PGM', 20241215, 20241216, 'QRPGLESRC',
   'Settlement report discount fix', '', '', 'MJONES', '510002'),
- ('P24101', 'UGRAIN', '*BAS', 'V8R1M0', 'settle.php', '', '*IFS', 1241216, 1241216, '', 'Settlement web page',
+ ('P24101', 'UGRAIN', '*BAS', 'V8R1M0', 'settle.php', '', '*IFS', 20241216, 20241216, '', 'Settlement web page',
   '/www/zendsvr6/htdocs/grain', '/www/zendsvr6/htdocs/grain', 'MJONES', '510002');
 
 INSERT INTO UAIFSTOKEN VALUES ('/www/zendsvr6/htdocs/grain', 'GRAIN'), ('/www/zendsvr6/htdocs/cms', 'CMS');

@@ -294,8 +294,8 @@ Public Class CallSystemTests
         Answer(New Date(2025, 2, 3).ToShortDateString)
         Click(cs.SetTargetDateToolStripMenuItem)
         Pull()
-        Assert.Equal(1250120D, CDec(Value("SELECT `CH#EFB` FROM coadata.CALLHIST WHERE PRBNBR = 510001")))
-        Assert.Equal(125034D, CDec(Value("SELECT `CH#EFA` FROM coadata.CALLHIST WHERE PRBNBR = 510001")))
+        Assert.Equal(20250120D, CDec(Value("SELECT `CH#EFB` FROM coadata.CALLHIST WHERE PRBNBR = 510001")))
+        Assert.Equal(2025034D, CDec(Value("SELECT `CH#EFA` FROM coadata.CALLHIST WHERE PRBNBR = 510001")))
         Assert.Equal(New Date(2025, 1, 20), cs.DataGridCalls.Rows(0).Cells("DueDate").Value)
         Assert.Equal(New Date(2025, 2, 3), cs.DataGridCalls.Rows(0).Cells("TargetDate").Value)
     End Sub

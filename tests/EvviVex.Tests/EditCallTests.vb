@@ -435,6 +435,6 @@ Public Class EditCallTests
     Sub Phone_and_date_conversions_the_call_rests_on()
         Assert.Equal("(555) 123-4567", EvviVex.helper.cPhone("5551234567"))
         Assert.Equal("5551234567", EvviVex.helper.dPhone("(555) 123-4567"))
-        Assert.Equal("2024-12-10 09:15:00", EvviVex.helper.DecodeDate(1241210) & " " & EvviVex.helper.DecodeTime(91500))
+        Assert.Equal("2024-12-10 09:15:00", EvviVex.helper.DecodeDate(20241210) & " " & EvviVex.helper.DecodeTime(91500))
     End Sub
 End Class

@@ -30,6 +30,7 @@ Public Class MainWindowTests
 
     ' Closes the next message box, keeping its text in said.
     Private Shared Sub AnswerMessage()
+        said = Nothing
         Answer(Function(f) f.GetType().Name = "MessageBoxForm",
                Sub(f)
                    said = CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
@@ -37,11 +38,15 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
+    ' The main window without its start-up download.
     Private Function ShowMain() As EvviVex.MainCMS
+        Dim load = S.InitialLoad, synch = S.InitSynch
         S.InitialLoad = False
         S.InitSynch = False
         Dim m As New EvviVex.MainCMS
         m.Show()
+        S.InitialLoad = load
+        S.InitSynch = synch
         Return m
     End Function
 
@@ -53,8 +58,9 @@ Public Class MainWindowTests
             Dim m As New EvviVex.MainCMS
             m.DownloadCallsToolStripMenuItem.PerformClick()
             Assert.Equal("2000-01-01-00.00.00.000000", S.prevts)
-            Assert.Equal(Sql("select date_format(max(chgts), '%Y-%m-%d-%H.%i.%s.%f') from callhistts"), S.updatets)
-            Assert.Equal(1L, Sql("select count(*) from callhist where prbnbr = 9990031", "data"))
+            ' MaxTimeStamp drops the stamp's last digit.
+            Assert.Equal(Left(Sql("select date_format(max(chgts), '%Y-%m-%d-%H.%i.%s.%f') from callhistts"), 25), S.updatets)
+            Assert.Equal(1L, Sql("select count(*) from callhist where probnum = 9990031", "data"))
         Finally
             Sql("delete from callhist where prbnbr = 9990031")
         End Try
@@ -62,14 +68,14 @@ Public Class MainWindowTests
 
     <Fact>
     Sub Archive_copies_calls_dated_through_the_cutoff_and_no_later()
-        Sql("insert into callhist (prbnbr, `date`, calsts) values (9990001, 1000101, 'C'), (9990002, 1000102, 'C')")
+        Sql("insert into callhist (prbnbr, `date`, calsts) values (9990001, 20000101, 'C'), (9990002, 20000102, 'C')")
         Sql("insert into calltrack (prbnbr, tcount, datmth) values (9990001, 1, 200001)")
         Try
             Dim f As New EvviVex.ArchiveCalls
             f.Show()
-            f.TextArchDate.Text = "1000101"
+            f.TextArchDate.Text = "20000101"
             f.ButtonCallCounts.PerformClick()
-            Assert.Equal(FormatNumber(Sql("select count(*) from callhist where `date` <= 1000101"), 0), f.LabelCallHistcnt.Text)
+            Assert.Equal(FormatNumber(Sql("select count(*) from callhist where `date` <= 20000101"), 0), f.LabelCallHistcnt.Text)
             f.ButtonArchive.PerformClick()
             f.Close()
             Assert.Equal(1L, Sql("select count(*) from cmscallarc where prbnbr = 9990001"))
@@ -107,25 +113,54 @@ Public Class MainWindowTests
     Sub Closing_asks_first_and_dont_ask_clears_the_prompt()
         S.ClosePrompt = True
         Dim m = ShowMain()
-        Answer(Function(f) TypeOf f Is EvviVex.CloseApp, Sub(f) CType(f, EvviVex.CloseApp).Cancel_Button.PerformClick())
-        m.Close()
-        Assert.False(m.IsDisposed)
-        Answer(Function(f) TypeOf f Is EvviVex.CloseApp,
-               Sub(f)
-                   CType(f, EvviVex.CloseApp).CheckPrompt.Checked = True
-                   CType(f, EvviVex.CloseApp).OK_Button.PerformClick()
-               End Sub)
-        m.Close()
-        Assert.True(m.IsDisposed)
-        Assert.False(S.ClosePrompt)
+        Try
+            Answer(Function(f) TypeOf f Is EvviVex.CloseApp, Sub(f) CType(f, EvviVex.CloseApp).Cancel_Button.PerformClick())
+            m.Close()
+            Assert.False(m.IsDisposed)
+            Answer(Function(f) TypeOf f Is EvviVex.CloseApp,
+                   Sub(f)
+                       CType(f, EvviVex.CloseApp).CheckPrompt.Checked = True
+                       CType(f, EvviVex.CloseApp).OK_Button.PerformClick()
+                   End Sub)
+            m.Close()
+            Assert.True(m.IsDisposed)
+            Assert.False(S.ClosePrompt)
+        Finally
+            m.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Register_grants_nothing_and_the_licensing_server_refuses_any_key()
+        Try
+            S.breg = True
+            Dim m As New EvviVex.MainCMS
+            m.RegisterToolStripMenuItem.PerformClick()
+            Assert.False(S.breg)
+            ' KeyCreator closes itself as it loads, so its Register button is clicked through OnClick; only a
+            ' registered PC sends the key on.
+            S.breg = True
+            S.company = "Registered Co"
+            Dim k As New EvviVex.KeyCreator With {.ErrorWriter = New EvviVex.ErrorWriter}
+            k.TextKey.Text = "ANY-KEY-123"
+            AnswerMessage()
+            GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(k.ButtonRegister, {EventArgs.Empty})
+            Assert.Contains("could not be verified", said)
+            Assert.Equal("Registered Co", S.company)
+            Assert.Equal(0L, Sql("select count(*) from program_access", "alderiapc"))
+        Finally
+            S.breg = False
+            S.company = ""
+            S.Save()
+        End Try
     End Sub
 
     <Fact>
     Sub PULSE_validation_lists_pending_notices_and_approves_or_denies_them()
         Sql("insert into callhist (prbnbr, queue) values (9990011, 'SUPPRT'), (9990012, 'SUPPRT')")
         Sql("insert into msgbpost (mbpost, mbsub) values (9990011, 'one'), (9990012, 'two')")
+        Dim m = ShowMain()
         Try
-            Dim m = ShowMain()
             m.PULSEValidationToolStripMenuItem.PerformClick()
             Dim pv = m.MdiChildren.OfType(Of EvviVex.PULSEvalidation)().Single()
             Assert.Equal("SUPPRT", pv.PULSE.Rows.Find(9990011)("postQueue"))
@@ -137,8 +172,8 @@ Public Class MainWindowTests
             Assert.Equal("N", Sql("select mbapprove from msgbpost where mbpost = 9990012"))
             Assert.Null(pv.PULSE.Rows.Find(9990011))
             Assert.Null(pv.PULSE.Rows.Find(9990012))
-            m.Dispose()
         Finally
+            m.Dispose()
             Sql("delete from callhist where prbnbr in (9990011, 9990012); delete from msgbpost where mbpost in (9990011, 9990012)")
         End Try
     End Sub
@@ -159,16 +194,17 @@ Public Class MainWindowTests
             f.Show()
             Assert.Equal("Subject", f.TextSubject.Text)
             Assert.True(f.RadioFix.Checked)
-            Assert.Equal("ZZT", f.ComboProduct.SelectedValue)
+            Assert.Equal("ZZT", Trim(f.ComboProduct.SelectedValue))
             f.TextBody.Text = "Body two"
             AnswerMessage()
             f.ButtonSavePost.PerformClick()
             Assert.Equal("Body two", Sql("select mbbody from msgbpost where mbpost = 9990021"))
 
+            ' The file dialog: its editable combo is the file name.
             Answer(Function(x) x.GetType().Name = "DialogForm",
                    Sub(x)
-                       x.Controls.OfType(Of ComboBox)().First(Function(c) c.Name = "" OrElse True).Text = file
-                       x.Controls.OfType(Of Button)().First(Function(b) b.Text.Contains("Open")).PerformClick()
+                       x.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                       x.Controls.OfType(Of Button)().First(Function(c) c.Text = "Open").PerformClick()
                    End Sub)
             f.ButtonAddFile.PerformClick()
             Assert.Equal("https://docs.example:10090/pulse/pulse-note.txt", f.DataGridFiles.Rows(0).Cells("FileURL").Value)
@@ -185,7 +221,7 @@ Public Class MainWindowTests
             f.Dispose()
         Finally
             System.IO.File.Delete(file)
-            Sql("delete from cmsprods where prod = 'ZZTEST'; delete from msgbpost where mbpost = 9990021; delete from msgbfiles where mfid = 9990021")
+            Sql("delete from cmsprods where prod = 'ZZTEST'; delete from msgbpost where mbpost = 9990021; delete from msgbfiles where mfid = 9990021; delete from qgpl.runcmd_log where rccmd like '%pfcall=9990021 %'")
         End Try
     End Sub
 
@@ -195,11 +231,13 @@ Public Class MainWindowTests
         Try
             Dim f As New EvviVex.msgBoardCats With {.CMSProduct = "zztest "}
             f.Show()
-            Assert.Equal({"General", "Support", "Releases", "Documentation"}, f.msgBoard.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("msgBoardText"))))
-            f.ComboCat.SelectedValue = 2L
+            Assert.Equal(Sql("select group_concat(name order by id_board) from smf_boards where id_board not in (87, 88)", "smf2"),
+                         String.Join(",", f.msgBoard.Rows.Cast(Of DataRow)().Select(Function(r) r("msgBoardText"))))
+            Dim board = Sql("select max(id_board) from smf_boards where id_board not in (87, 88)", "smf2")
+            f.ComboCat.SelectedValue = CLng(board)
             f.ButtonOK.PerformClick()
             f.Dispose()
-            Assert.Equal(2D, Sql("select prdflg from cmsprods where prod = 'ZZTEST'"))
+            Assert.Equal(CDec(board), Sql("select prdflg from cmsprods where prod = 'ZZTEST'"))
         Finally
             Sql("delete from cmsprods where prod = 'ZZTEST'")
         End Try
