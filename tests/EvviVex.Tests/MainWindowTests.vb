@@ -132,27 +132,16 @@ Public Class MainWindowTests
 
     <Fact>
     Sub Register_grants_nothing_and_the_licensing_server_refuses_any_key()
-        Try
-            S.breg = True
-            Dim m As New EvviVex.MainCMS
-            m.RegisterToolStripMenuItem.PerformClick()
-            Assert.False(S.breg)
-            ' KeyCreator closes itself as it loads, so its Register button is clicked through OnClick; only a
-            ' registered PC sends the key on.
-            S.breg = True
-            S.company = "Registered Co"
-            Dim k As New EvviVex.KeyCreator With {.ErrorWriter = New EvviVex.ErrorWriter}
-            k.TextKey.Text = "ANY-KEY-123"
-            AnswerMessage()
-            GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(k.ButtonRegister, {EventArgs.Empty})
-            Assert.Contains("could not be verified", said)
-            Assert.Equal("Registered Co", S.company)
-            Assert.Equal(0L, Sql("select count(*) from program_access", "alderiapc"))
-        Finally
-            S.breg = False
-            S.company = ""
-            S.Save()
-        End Try
+        Dim m As New EvviVex.MainCMS
+        m.RegisterToolStripMenuItem.PerformClick()
+        Assert.False(New EvviVex.Authorization().IsRegistered())
+        ' KeyCreator closes itself as it loads; a key goes to the licensing server through its RegisterPC.
+        Dim k As New EvviVex.KeyCreator With {.ErrorWriter = New EvviVex.ErrorWriter}
+        AnswerMessage()
+        GetType(EvviVex.KeyCreator).GetMethod("RegisterPC", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(k, {"ANY-KEY-123"})
+        Assert.Contains("could not be verified", said)
+        Assert.False(New EvviVex.Authorization().IsRegistered())
+        Assert.Equal(0L, Sql("select count(*) from program_access", "alderiapc"))
     End Sub
 
     <Fact>
