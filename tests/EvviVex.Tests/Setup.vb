@@ -1,3 +1,5 @@
+Imports MySql.Data.MySqlClient
+
 ' The tests share one set of stand-in servers, so they run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -11,4 +13,12 @@ Public Module Stand
         st.ImportMySettings()
         imported = True
     End Sub
+
+    ''' <summary>Runs SQL on a stand-in database and gives the first value back.</summary>
+    Public Function Query(text As String, Optional db As String = "coadata") As Object
+        Using c As New MySqlConnection("Server=127.0.0.1;Uid=CMSUSER;Pwd=CMSUSER;Database=" & db)
+            c.Open()
+            Return New MySqlCommand(text, c).ExecuteScalar()
+        End Using
+    End Function
 End Module
