@@ -1,7 +1,6 @@
 Imports System.IO
 Imports System.Linq
 Imports System.Reflection
-Imports MySql.Data.MySqlClient
 
 ' A call's attached files (CMSDOCS) and its message-board post, driven through AttachedFiles against the stand-ins.
 ' Dialogs block the test thread: a WinForms timer ticks inside their message loop and answers them (message boxes
@@ -47,13 +46,6 @@ Public Class AttachedFilesTests
             End If
         Next
     End Sub
-
-    Private Shared Function Sql(text As String, Optional db As String = "coadata") As Object
-        Using c As New MySqlConnection("Server=127.0.0.1;Uid=CMSUSER;Pwd=CMSUSER;Database=" & db)
-            c.Open()
-            Return New MySqlCommand(text, c).ExecuteScalar()
-        End Using
-    End Function
 
     Private Function Show(prbnbr As Integer, cusnum As Integer) As EvviVex.AttachedFiles
         tm.Start()

@@ -14,9 +14,9 @@ Public Class DataTests
             .BackgroundThread = New ComponentModel.BackgroundWorker With {.WorkerReportsProgress = True}}
         gd.filltables(New EvviVex.Data, True)
         gd.GetCallData()
-        Assert.Equal(1L, CLng(Query("select count(*) from customer_master where customernumber = 10001", "data")))
-        Assert.Equal(1L, CLng(Query("select count(*) from products where prodid = 'GL'", "data")))
-        Assert.Equal(1L, CLng(Query("select count(*) from queues where queue = 'SUPPRT'", "data")))
+        Assert.Equal(1L, CLng(Sql("select count(*) from customer_master where customernumber = 10001", "data")))
+        Assert.Equal(1L, CLng(Sql("select count(*) from products where prodid = 'GL'", "data")))
+        Assert.Equal(1L, CLng(Sql("select count(*) from queues where queue = 'SUPPRT'", "data")))
         Dim calls As New EvviVex.Data.CALLHISTDataTable
         Dim da As New EvviVex.DataTableAdapters.CALLHISTTableAdapter
         da.Fill(calls)
@@ -43,10 +43,10 @@ Public Class DataTests
             Dim r = calls.FindByPROBNUM(CStr(nbr))
             Assert.Equal("Written by the data test", Trim(r.ABSTRACT))
             Assert.Equal("(555) 123-4567", EvviVex.helper.cPhone(Trim(r.cusphn)))
-            Assert.Equal(1L, CLng(Query("select count(*) from calltrack where prbnbr = " & nbr)))
-            Assert.Equal("First comment", CStr(Query("select cmmnt from callcomment where prbnbr = " & nbr)))
+            Assert.Equal(1L, CLng(Sql("select count(*) from calltrack where prbnbr = " & nbr)))
+            Assert.Equal("First comment", CStr(Sql("select cmmnt from callcomment where prbnbr = " & nbr)))
         Finally
-            Query("delete from callhist where prbnbr = " & nbr & "; delete from calltrack where prbnbr = " & nbr &
+            Sql("delete from callhist where prbnbr = " & nbr & "; delete from calltrack where prbnbr = " & nbr &
                   "; delete from callcomment where prbnbr = " & nbr & "; delete from callhistts where prbnbr = " & nbr)
         End Try
     End Sub

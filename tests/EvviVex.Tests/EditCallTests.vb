@@ -3,7 +3,6 @@ Imports System.Linq
 Imports System.Net
 Imports System.Net.Sockets
 Imports System.Reflection
-Imports MySql.Data.MySqlClient
 
 ' EditCall's jobs, driven through its controls against the stand-ins, on copies (9902xx) of the sample calls.
 ' Modal dialogs are answered by a WinForms timer that ticks inside the dialog's own message loop.
@@ -18,13 +17,6 @@ Public Class EditCallTests
         dc.ShowDialog()
         downloaded = True
     End Sub
-
-    Private Shared Function Sql(text As String, Optional db As String = "coadata") As Object
-        Using c As New MySqlConnection("Server=127.0.0.1;Uid=CMSUSER;Pwd=CMSUSER;Database=" & db)
-            c.Open()
-            Return New MySqlCommand(text, c).ExecuteScalar()
-        End Using
-    End Function
 
     ' A copy of a sample call (header, tracking, comments) under a new number.
     Private Shared Sub CopyCall(from As Integer, nbr As Integer)

@@ -1,7 +1,6 @@
 Imports System.IO
 Imports System.Linq
 Imports System.Reflection
-Imports MySql.Data.MySqlClient
 
 ' The main window's own forms, driven through their controls against the stand-ins. Modal dialogs (ShowDialog,
 ' message boxes, the file dialog) block the test thread: Answer starts a WinForms timer, which ticks inside the
@@ -9,13 +8,6 @@ Imports MySql.Data.MySqlClient
 Public Class MainWindowTests
     Private ReadOnly S As EvviVex.My.MySettings = EvviVex.My.MySettings.Default
     Private Shared said As String
-
-    Private Shared Function Sql(text As String, Optional db As String = "coadata") As Object
-        Using c As New MySqlConnection("Server=127.0.0.1;Uid=CMSUSER;Pwd=CMSUSER;Database=" & db)
-            c.Open()
-            Return New MySqlCommand(text, c).ExecuteScalar()
-        End Using
-    End Function
 
     Private Shared Sub Answer(pick As Func(Of Form, Boolean), act As Action(Of Form))
         Dim tm As New Timer With {.Interval = 100}

@@ -15,7 +15,7 @@ Public Module Stand
     End Sub
 
     ''' <summary>Runs SQL on a stand-in database and gives the first value back.</summary>
-    Public Function Query(text As String, Optional db As String = "coadata") As Object
+    Public Function Sql(text As String, Optional db As String = "coadata") As Object
         Using c As New MySqlConnection("Server=127.0.0.1;Uid=CMSUSER;Pwd=CMSUSER;Database=" & db)
             c.Open()
             Return New MySqlCommand(text, c).ExecuteScalar()

@@ -2,7 +2,6 @@ Imports System.IO
 Imports System.Linq
 Imports System.Net
 Imports System.Reflection
-Imports MySql.Data.MySqlClient
 
 ' Update's FormMain against the IBM i and HTTP stand-ins. Its Load downloads into the program folder (the folder of
 ' Update.exe: the test's bin) and ends in Shell("EvviVex.exe") and End; the tests run in an empty current folder, so
@@ -11,13 +10,6 @@ Public Class UpdateTests
     Private ReadOnly dir As String = Global.Update.My.MyProject.Application.Info.DirectoryPath
     Private ReadOnly exe As String = Path.Combine(dir, "EvviVex.exe")
     Private said As String
-
-    Private Shared Sub Sql(text As String)
-        Using c As New MySqlConnection("Server=127.0.0.1;Uid=CMSUSER;Pwd=CMSUSER;Database=coadata")
-            c.Open()
-            Call New MySqlCommand(text, c).ExecuteNonQuery()
-        End Using
-    End Sub
 
     ' Shows the form and pumps its messages until done (at most 30 s), keeping the last message box's text in said.
     Private Sub Run(f As Global.Update.FormMain, done As Func(Of Boolean))
