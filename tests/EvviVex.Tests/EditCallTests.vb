@@ -8,14 +8,10 @@ Imports System.Reflection
 ' Modal dialogs are answered by a WinForms timer that ticks inside the dialog's own message loop.
 Public Class EditCallTests
     Private ReadOnly S As EvviVex.My.MySettings = EvviVex.My.MySettings.Default
-    Private Shared downloaded As Boolean
     Private Shared said As String
 
     Public Sub New()
-        If downloaded Then Return
-        Dim dc As New EvviVex.DownloadCalls With {.reload = True}
-        dc.ShowDialog()
-        downloaded = True
+        Stand.Ready()
     End Sub
 
     ' A copy of a sample call (header, tracking, comments) under a new number.
@@ -129,8 +125,8 @@ Public Class EditCallTests
     <Fact>
     Sub Call_held_by_another_user_opens_for_time_only_and_keeps_their_lock()
         CopyCall(510001, 990201)
-        Sql("insert into busycall (prbnbr, `user`) values ('990201', 'JSMITH')")
         Try
+            Sql("insert into busycall (prbnbr, `user`) values ('990201', 'JSMITH')")
             Dim asked As String = Nothing
             Answer(Of EvviVex.BusyCall)(Sub(b)
                                             asked = b.LabelUser.Text
@@ -186,10 +182,10 @@ Public Class EditCallTests
 
     <Fact>
     Sub Customer_tab_shows_and_saves_customer_and_contact_and_a_new_customer_moves_the_call()
-        CopyCall(510001, 990211)
-        Sql("insert into cmsdocs (cdcno, cdseq, cdprob, cdfname, cdfile, cdsize) values (10001, 1, 990211, 'a.txt', 'a', 1)")
         Dim keep = Sql("select csdsc3 from u4cstmr where cscno = 10001")
+        CopyCall(510001, 990211)
         Try
+            Sql("insert into cmsdocs (cdcno, cdseq, cdprob, cdfname, cdfile, cdsize) values (10001, 1, 990211, 'a.txt', 'a', 1)")
             Dim f = Open(990211)
             f.TabControl1.SelectedTab = f.TabCustomer
             Assert.Equal("CMU|A|(555) 123-4567|81", String.Join("|", f.TextSupID.Text, f.TextLibrary.Text, f.TextCustPhone.Text, f.TextVersion.Text))
@@ -223,8 +219,8 @@ Public Class EditCallTests
     <Fact>
     Sub Eval_tab_loads_and_saves_eval_instance_detail_and_test_plan()
         CopyCall(510001, 990221)
-        Sql("insert into instcdtl select 990221, ifield, idata from instcdtl where prbnbr = 510001")
         Try
+            Sql("insert into instcdtl select 990221, ifield, idata from instcdtl where prbnbr = 510001")
             Dim f = Open(990221)
             f.TabControl1.SelectedTab = f.TabEval
             Assert.Equal("os=V7R4|release=V8R1", String.Join("|", f.DataGridInstance.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(0).Value & "=" & r.Cells(1).Value)))
@@ -252,8 +248,8 @@ Public Class EditCallTests
     <Fact>
     Sub Files_opens_for_the_call_and_its_count_marks_the_call()
         CopyCall(510001, 990231)
-        Sql("update callhist set cusara = 0 where prbnbr = 990231; insert into cmsdocs (cdcno, cdseq, cdprob, cdfname, cdfile, cdsize) values (10001, 1, 990231, 'a.txt', 'a', 1)")
         Try
+            Sql("update callhist set cusara = 0 where prbnbr = 990231; insert into cmsdocs (cdcno, cdseq, cdprob, cdfname, cdfile, cdsize) values (10001, 1, 990231, 'a.txt', 'a', 1)")
             Dim f = Open(990231)
             Dim listed As String = Nothing
             Answer(Of EvviVex.AttachedFiles)(Sub(a)
@@ -302,7 +298,6 @@ Public Class EditCallTests
 
     <Fact>
     Sub Email_sends_the_call_through_the_SMTP_server_of_the_settings_and_cancel_closes_it()
-        CopyCall(510001, 990251)
         ' A one-message SMTP sink on the port the settings name.
         Dim sink As New TcpListener(IPAddress.Loopback, CInt(S.smtpport))
         sink.Start()
@@ -324,6 +319,7 @@ Public Class EditCallTests
                                      Loop
                                  End Using
                              End Sub)
+        CopyCall(510001, 990251)
         Try
             Dim f = Open(990251)
             f.ButtonEmail.PerformClick()

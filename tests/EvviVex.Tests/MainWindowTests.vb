@@ -9,6 +9,10 @@ Public Class MainWindowTests
     Private ReadOnly S As EvviVex.My.MySettings = EvviVex.My.MySettings.Default
     Private Shared said As String
 
+    Sub New()
+        Stand.Ready()
+    End Sub
+
     Private Shared Sub Answer(pick As Func(Of Form, Boolean), act As Action(Of Form))
         Dim tm As New Timer With {.Interval = 100}
         AddHandler tm.Tick, Sub()
@@ -39,6 +43,11 @@ Public Class MainWindowTests
         m.Show()
         S.InitialLoad = load
         S.InitSynch = synch
+        ' Waits out the queue window's first refresh, which stores the sync timestamps.
+        Dim cs = m.MdiChildren.OfType(Of EvviVex.CallSystem)().Single(), until = Now.AddSeconds(30)
+        Do Until cs.Labellastrefresh.Text.StartsWith("Last Updated") AndAlso Not cs.BackgroundWorker.IsBusy OrElse Now > until
+            Application.DoEvents()
+        Loop
         Return m
     End Function
 
@@ -119,6 +128,26 @@ Public Class MainWindowTests
             Assert.False(S.ClosePrompt)
         Finally
             m.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Start_imports_settings_xml_only_while_the_program_has_no_settings_of_its_own()
+        Dim dir = Environment.CurrentDirectory, other = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(other)
+        File.WriteAllText(Path.Combine(other, "settings.xml"), "<Settings><othersystem Type=""System.String"" Value=""as400.example"" /><ColumnWidths Type=""System.String"" Value=""99"" /></Settings>")
+        Environment.CurrentDirectory = other
+        Try
+            S.othersystem = ""
+            ShowMain().Dispose()
+            Assert.Equal("as400.example|99", S.othersystem & "|" & S.ColumnWidths)
+            S.ColumnWidths = ""
+            S.Save()
+            ShowMain().Dispose()
+            Assert.Equal("", S.ColumnWidths)
+        Finally
+            Environment.CurrentDirectory = dir
+            Directory.Delete(other, True)
         End Try
     End Sub
 

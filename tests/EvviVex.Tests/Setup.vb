@@ -6,11 +6,13 @@ Imports MySql.Data.MySqlClient
 Public Module Stand
     Private imported As Boolean
 
-    ''' <summary>The settings of settings.xml, imported as MainCMS does at start.</summary>
+    ''' <summary>The settings of settings.xml, imported as MainCMS does at the first start, and the download that follows.</summary>
     Public Sub Ready()
         If imported Then Return
         Dim st As New EvviVex.Settings
         st.ImportMySettings()
+        Dim dc As New EvviVex.DownloadCalls
+        dc.ShowDialog()
         imported = True
     End Sub
 
