@@ -9,6 +9,8 @@ Public Module Stand
     ''' <summary>The settings of settings.xml, imported as MainCMS does at the first start, and the download that follows.</summary>
     Public Sub Ready()
         If imported Then Return
+        ' The program runs in its own folder, where settings.xml lies.
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
         Dim st As New EvviVex.Settings
         st.ImportMySettings()
         Dim dc As New EvviVex.DownloadCalls
