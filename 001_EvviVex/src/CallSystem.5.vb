@@ -203,9 +203,12 @@ Partial Public Class CallSystem
         End With
     End Sub
 
+    ' A copy of the current call: the timed refresh fills the table again while a handler's box is open.
     Private Function CurrentCall() As Data.CALLHISTRow
         If DataGridCalls.CurrentRow Is Nothing Then Return Nothing
-        Return CType(DataGridCalls.CurrentRow.DataBoundItem, DataRowView).Row
+        Dim t As Data.CALLHISTDataTable = Data1.CALLHIST.Clone()
+        t.ImportRow(CType(DataGridCalls.CurrentRow.DataBoundItem, DataRowView).Row)
+        Return t(0)
     End Function
 
 #End Region

@@ -249,7 +249,13 @@ Public Class CallSystemTests
     <Fact>
     Public Sub ChangeSeverity_WritesThroughCallEditAndShowsAfterTheRefresh()
         Open("SUPPRT")
-        Answer("1")
+        ' The timed refresh fills the table again while the box is open.
+        Answer(Sub(f)
+                   cs.TM1.GetType.GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(cs.TM1, {EventArgs.Empty})
+                   WaitFor(Function() Not cs.BackgroundWorker.IsBusy)
+                   f.Controls.OfType(Of TextBox).First.Text = "1"
+                   f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "OK").PerformClick()
+               End Sub)
         Click(cs.ChangeSeverityToolStripMenuItem)
         Pull()
         Assert.Equal(1D, CDec(Value("SELECT PRBSEV FROM coadata.CALLHIST WHERE PRBNBR = 510001")))
