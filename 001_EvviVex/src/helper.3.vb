@@ -257,12 +257,12 @@ Partial Public Class helper
             End If
             reader.Close()
 
-            ' Uses the same archDate as the callhist copy, compared against datmth, so both
+            ' datmth is a year and month, compared against archDate's year and month, so both
             ' archives share one cut-off. The two inserts are separate statements with no
             ' transaction between them. If the second fails, the first copy remains.
             qString = String.Format("insert into cmstrkarc (Select * from calltrack where datmth <= ? )")
             command = New OleDbCommand(qString, parmsConnection)
-            command.Parameters.AddWithValue("@archDate", archDate)
+            command.Parameters.AddWithValue("@archDate", Left(archDate, 6))
             command.Prepare()
             reader = command.ExecuteReader
             If reader.HasRows = True Then
@@ -316,7 +316,7 @@ Partial Public Class helper
 
             qString = String.Format("Select count(*) from calltrack where datmth <= ?")
             command = New OleDbCommand(qString, parmsConnection)
-            command.Parameters.AddWithValue("@archDate", archDate)
+            command.Parameters.AddWithValue("@archDate", Left(archDate, 6))
             command.Prepare()
             reader = command.ExecuteReader
             If reader.HasRows = True Then

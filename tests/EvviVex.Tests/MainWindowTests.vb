@@ -70,20 +70,22 @@ Public Class MainWindowTests
     <Fact>
     Sub Archive_copies_calls_dated_through_the_cutoff_and_no_later()
         Sql("insert into callhist (prbnbr, `date`, calsts) values (9990001, 20000101, 'C'), (9990002, 20000102, 'C')")
-        Sql("insert into calltrack (prbnbr, tcount, datmth) values (9990001, 1, 200001)")
+        Sql("insert into calltrack (prbnbr, tcount, datmth) values (9990001, 1, 200001), (9990002, 1, 200002)")
         Try
             Dim f As New EvviVex.ArchiveCalls
             f.Show()
             f.TextArchDate.Text = "20000101"
             f.ButtonCallCounts.PerformClick()
             Assert.Equal(FormatNumber(Sql("select count(*) from callhist where `date` <= 20000101"), 0), f.LabelCallHistcnt.Text)
+            Assert.Equal(FormatNumber(Sql("select count(*) from calltrack where datmth <= 200001"), 0), f.LabelcalltrackCnt.Text)
             f.ButtonArchive.PerformClick()
             f.Close()
             Assert.Equal(1L, Sql("select count(*) from cmscallarc where prbnbr = 9990001"))
             Assert.Equal(0L, Sql("select count(*) from cmscallarc where prbnbr = 9990002"))
             Assert.Equal(1L, Sql("select count(*) from cmstrkarc where prbnbr = 9990001"))
+            Assert.Equal(0L, Sql("select count(*) from cmstrkarc where prbnbr = 9990002"))
         Finally
-            Sql("delete from callhist where prbnbr in (9990001, 9990002); delete from calltrack where prbnbr = 9990001; delete from cmscallarc; delete from cmstrkarc")
+            Sql("delete from callhist where prbnbr in (9990001, 9990002); delete from calltrack where prbnbr in (9990001, 9990002); delete from cmscallarc; delete from cmstrkarc")
         End Try
     End Sub
 
