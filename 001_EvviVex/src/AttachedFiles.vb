@@ -379,7 +379,7 @@ RetryAttachment:
 
             CopyFile(String.Format("{0}\{1}", outpath, filename))
             ' The window closes after the copy, so the paste is done from another call's window.
-            Me.Dispose()
+            Close()
         End If
 
     End Sub
@@ -498,6 +498,8 @@ RetryAttachment:
             ' as "OpenFile".
             Dim bytes() As Byte = CType(cmd.ExecuteScalar(), Byte())
             File.WriteAllBytes(fileToSave, bytes)
+            ' A copy is only written out, not opened.
+            If copy Then Exit Sub
 
             ' In .NET Framework UseShellExecute defaults to True, so the file opens in the program
             ' associated with its extension.
@@ -619,14 +621,10 @@ RetryAttachment:
         ' This sub copies a file to the clipboard for moving to another call
         ' *********************************************************************************
 
-        Dim fileData As DataObject = New DataObject
+        Dim fFilename As New System.Collections.Specialized.StringCollection
 
-        Dim fFilename As String() = New String(0) {}
-
-        fFilename(0) = filename
-        ' Passing True lets the data also be read in formats converted from FileDrop.
-        fileData.SetData(DataFormats.FileDrop, True, fFilename)
-        Clipboard.SetDataObject(fileData)
+        fFilename.Add(filename)
+        Clipboard.SetFileDropList(fFilename)
 
     End Sub
 

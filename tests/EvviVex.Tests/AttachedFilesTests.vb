@@ -106,11 +106,8 @@ Public Class AttachedFilesTests
         Pick(f, 1)
         f.CopyToolStripMenuItem.PerformClick()
         Assert.True(f.IsDisposed)
-        Dim copied = CType(Clipboard.GetData(DataFormats.FileDrop), String()).Single()
-        Assert.Equal(Sql("select cdfile from cmsdocs where cdprob = 510001"), File.ReadAllBytes(copied))
-        ' Mono's Clipboard.GetFileDropList casts the String array that Copy stores to a StringCollection and
-        ' throws, so the copied path is put back as the StringCollection that SetFileDropList stores.
-        Clipboard.SetFileDropList(New Specialized.StringCollection From {copied})
+        ' The file is written out and opened by nothing (an open fails here with a message).
+        Assert.Empty(said)
         f = Show(510002, 10002)
         f.PasteToolStripMenuItem.PerformClick()
         Assert.Equal("journal_register.txt", f.ListViewDocs.Items(0).SubItems(1).Text)
@@ -140,7 +137,7 @@ Public Class AttachedFilesTests
         Assert.Equal("1", Sql("select cdcomnt from cmsdocs where cdprob = 510001 and cdseq = 1"))
         Assert.Equal(Sql("select cdfile from cmsdocs where cdprob = 510001 and cdseq = 1"), File.ReadAllBytes(Path.Combine(uploads, "journal_register.txt")))
         Assert.Contains("topicid=9001 filename=journal_register.txt", File.ReadAllText(Path.Combine(uploads, "updatedb.log")))
-        Assert.Equal("Call files set for message board update.", said.Last())
+        Assert.Equal({"Call files set for message board update."}, said)
         f.Dispose()
     End Sub
 
