@@ -1,7 +1,7 @@
 #!/bin/bash
 # Starts the stand-in servers for EvviVex and Update on this machine (see README, "Stand-ins"):
 # one MariaDB on 127.0.0.1:3306 for the IBM i, the local SQL Server database and the MySQL servers,
-# the host names the code names mapped to 127.0.0.1, and the HTTP stand-in.
+# the host names the code names mapped to 127.0.0.1, the HTTP stand-in, and a PDF printer on CUPS.
 # Safe to run again: a running server is kept, the SQL is loaded afresh.
 set -e
 here=$(cd "$(dirname "$0")" && pwd)
@@ -53,4 +53,14 @@ if ! { [ -f "$http/pid" ] && kill -0 "$(cat "$http/pid")" 2>/dev/null; }; then
     sleep 0.5
   done
 fi
+# Printer: the CUPS server with a PDF printer "PDF" (cups-pdf), the default; printed pages land in ~/PDF.
+need=""
+for p in cups printer-driver-cups-pdf; do dpkg -s "$p" >/dev/null 2>&1 || need="$need $p"; done
+[ -z "$need" ] || { apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $need >/dev/null; }
+if ! lpstat -r 2>/dev/null | grep -q "is running"; then
+  cupsd
+  for i in $(seq 1 30); do lpstat -r 2>/dev/null | grep -q "is running" && break; sleep 0.5; done
+fi
+lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null
+lpadmin -d PDF
 echo "stand-ins ready"

@@ -58,39 +58,10 @@ Public Class Document
     End Sub
 
     Public Overloads Sub Print(copies As Integer, landscape As Boolean, printerName As String, preview As Boolean)
-        If preview Or PrinterSettings.InstalledPrinters.Count = 0 Then
-            ShowPages(landscape)
-        Else
-            If printerName <> "" Then PrinterSettings.PrinterName = printerName
-            PrinterSettings.Copies = copies
-            DefaultPageSettings.Landscape = landscape
-            MyBase.Print()
-        End If
-    End Sub
-
-    ''' <summary>
-    ''' The print preview. PrintPreviewDialog needs a valid printer, so with none installed it cannot
-    ''' run; the pages are drawn on letter-size images (1/100 inch to the pixel) shown in a window.
-    ''' </summary>
-    Private Sub ShowPages(landscape As Boolean)
-        Dim w As Integer = If(landscape, 1100, 850)
-        Dim h As Integer = If(landscape, 850, 1100)
-        Dim pages As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True}
-        nextRow = 0
-        Do
-            Dim bmp As New Bitmap(w, h)
-            Dim g As Graphics = Graphics.FromImage(bmp)
-            g.Clear(Color.White)
-            Dim e As New PrintPageEventArgs(g, New Rectangle(100, 100, w - 200, h - 200), New Rectangle(0, 0, w, h), Nothing)
-            OnPrintPage(e)
-            g.Dispose()
-            pages.Controls.Add(New PictureBox With {.Image = bmp, .SizeMode = PictureBoxSizeMode.AutoSize})
-            If Not e.HasMorePages Then Exit Do
-        Loop
-        Dim f As New Form With {.Text = "Print Preview", .Width = w + 60, .Height = 700}
-        f.Controls.Add(pages)
-        f.ShowDialog()
-        f.Dispose()
+        If printerName <> "" Then PrinterSettings.PrinterName = printerName
+        PrinterSettings.Copies = copies
+        DefaultPageSettings.Landscape = landscape
+        MyBase.Print()
     End Sub
 
     Protected Overrides Sub OnBeginPrint(e As PrintEventArgs)

@@ -89,9 +89,7 @@ Partial Public Class helper
             p.Add("Comments:", prntFontB10B, fBrush, 25, prntFontB10.GetHeight, sfLeft, True)
 
             Dim c As String = GetComments(prbnbr, False)
-            ' Where a Char is expected, vbCrLf supplies only its first character, carriage return.
-            ' Each piece after the first therefore keeps a leading line feed.
-            Dim lines As String() = c.Split(vbCrLf)
+            Dim lines As String() = c.Split(New String() {vbCrLf}, StringSplitOptions.None)
             For Each i As String In lines
                 If i <> vbCrLf Then
                     If i.Length > 95 Then

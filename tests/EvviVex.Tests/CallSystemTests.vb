@@ -327,12 +327,10 @@ Public Class CallSystemTests
         Assert.Equal("", Cell("fupind"))
     End Sub
 
-    ' No printer is installed here, so one is added to PrinterSelection's list; Document then shows
-    ' its own print preview.
+    ' The stand-in printer PDF, picked from PrinterSelection's list.
     Private Sub PickPrinter(f As Form)
         Dim ps As PrinterSelection = f
-        ps.ComboPrinter.Items.Add("Test Printer")
-        ps.ComboPrinter.SelectedIndex = 0
+        ps.ComboPrinter.SelectedItem = "PDF"
         ps.TextCopies.Text = "1"
         ps.ButtonPrint.PerformClick()
     End Sub
@@ -341,16 +339,24 @@ Public Class CallSystemTests
     Public Sub PrintCall_GoesFromPrinterSelectionToThePrinter()
         Open("SUPPRT")
         Answer(AddressOf PickPrinter)
-        Click(cs.PrintCallToolStripMenuItem)
-        Assert.Equal({"Select a Printer: ", "Print Preview: "}, seen)
+        Dim lines = Printed(Sub() Click(cs.PrintCallToolStripMenuItem))
+        Assert.Equal({"Select a Printer: "}, seen)
+        Assert.Contains(lines, Function(l) l.StartsWith("Call#:") And l.EndsWith(" 510001"))
+        Assert.Contains(lines, Function(l) l.StartsWith("Abstract ") And l.EndsWith(" Trial balance out of balance after month end"))
+        ' Each comment line on a line of its own, the one below the other.
+        Dim c = Array.FindIndex(lines, Function(l) l.StartsWith("Customer reports the trial balance is"))
+        Assert.Equal({"Asked for the journal register.", "CMSUSER    - 12/10/2024 09:30:00", "Found an unposted batch; walking the customer through posting it."}, lines.Skip(c + 1).Take(3))
     End Sub
 
     <Fact>
     Public Sub PrintEvalInformation_PrintsTheSelectedCalls()
         Open("RLS")
         Answer(AddressOf PickPrinter)
-        Click(cs.PrintEvalInformationToolStripMenuItem)
-        Assert.Equal({"Select a Printer: ", "Print Preview: "}, seen)
+        Dim lines = Printed(Sub() Click(cs.PrintEvalInformationToolStripMenuItem))
+        Assert.Equal({"Select a Printer: "}, seen)
+        Assert.Contains("Eval Details for Call 510004", lines)
+        Assert.Contains(lines, Function(l) l.StartsWith("Abstract:") And l.EndsWith(" Add aging columns to the customer query"))
+        Assert.Contains("Add 30/60/90 day aging to the customer query", lines)
     End Sub
 
     <Fact>
@@ -360,8 +366,9 @@ Public Class CallSystemTests
                    CType(f, RLSDoc).CheckAll.Checked = True
                    CType(f, RLSDoc).OK_Button.PerformClick()
                End Sub)
-        Click(cs.ButtonPrintRls)
-        Assert.Equal("Print Preview: ", seen.Last)
+        Dim lines = Printed(Sub() Click(cs.ButtonPrintRls))
+        Assert.Contains("Release Document - Queue SUPPRT", lines)
+        Assert.Contains(lines, Function(l) l.StartsWith("510001 ") And l.EndsWith(" Trial balance out of balance after month end"))
     End Sub
 
     <Fact>

@@ -267,28 +267,25 @@ Public Class EditCallTests
 
     <Fact>
     Sub Print_and_print_eval_lay_the_call_out_for_the_chosen_printer()
-        CopyCall(510001, 990241)
-        ' The printout names the last updater: the user whose terminal (TERNUM) is the call's SCID.
-        Sql("update callhist set scid = (select ternum from cmssupid where sprnme = 'JSMITH') where prbnbr = 990241")
         Dim keep = S.CMSPrinter
+        CopyCall(510001, 990241)
         Try
+            ' The printout names the last updater: the user whose terminal (TERNUM) is the call's SCID.
+            Sql("update callhist set scid = (select ternum from cmssupid where sprnme = 'JSMITH') where prbnbr = 990241")
             Dim f = Open(990241)
-            Dim pages As New List(Of String)
+            Dim lines As New List(Of String)
             For Each b As Button In {f.ButtonPrint, f.ButtonPrintEval}
                 f.TabControl1.SelectedTab = If(b Is f.ButtonPrint, f.TabCall, f.TabEval)
                 Answer(Of EvviVex.PrinterSelection)(Sub(p)
-                                                        p.ComboPrinter.Items.Add("desk")
-                                                        p.ComboPrinter.SelectedIndex = 0
+                                                        p.ComboPrinter.SelectedItem = "PDF"
                                                         p.ButtonPrint.PerformClick()
                                                     End Sub)
-                Answer(Function(x) x.Text = "Print Preview", Sub(x)
-                                                                 pages.Add(x.Controls(0).Controls.Count & " page")
-                                                                 x.Close()
-                                                             End Sub)
-                b.PerformClick()
+                lines.AddRange(Printed(Sub() b.PerformClick()))
             Next
-            Assert.Equal({"1 page", "1 page"}, pages)
-            Assert.Equal("desk", S.CMSPrinter)
+            Assert.Contains(lines, Function(l) l.StartsWith("Call#:") And l.EndsWith(" 990241"))
+            Assert.Contains(lines, Function(l) l.StartsWith("Last Updated By ") And l.Contains(" JSMITH "))
+            Assert.Contains("Eval Details for Call 990241", lines)
+            Assert.Equal("PDF", S.CMSPrinter)
             f.Close()
         Finally
             S.CMSPrinter = keep

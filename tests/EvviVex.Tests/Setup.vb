@@ -1,3 +1,4 @@
+Imports System.Linq
 Imports MySql.Data.MySqlClient
 
 ' The tests share one set of stand-in servers, so they run one at a time.
@@ -17,6 +18,26 @@ Public Module Stand
         dc.ShowDialog()
         imported = True
     End Sub
+
+    ''' <summary>Runs print and gives back the lines of the PDF that the stand-in printer writes into ~/PDF.</summary>
+    Public Function Printed(print As Action) As String()
+        Dim home = IO.File.ReadAllLines("/etc/passwd").Select(Function(l) l.Split(":"c)).First(Function(u) u(0) = Environment.UserName)(5)
+        Dim dir = IO.Path.Combine(home, "PDF")
+        Dim before = If(IO.Directory.Exists(dir), IO.Directory.GetFiles(dir), {})
+        print()
+        Dim until = Now.AddSeconds(60)
+        Do
+            Application.DoEvents()
+            Threading.Thread.Sleep(200)
+            Dim pdf = If(IO.Directory.Exists(dir), IO.Directory.GetFiles(dir).Except(before).FirstOrDefault(), Nothing)
+            If pdf Is Nothing Then Continue Do
+            Dim p = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim text = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            If p.ExitCode = 0 Then Return text.Split(vbLf).Select(Function(l) l.Trim()).ToArray()
+        Loop Until Now > until
+        Throw New TimeoutException("nothing printed")
+    End Function
 
     ''' <summary>Runs SQL on a stand-in database and gives the first value back.</summary>
     Public Function Sql(text As String, Optional db As String = "coadata") As Object
