@@ -19,6 +19,7 @@ Public Class CallSystemTests
     Private cs As CallSystem
 
     Public Sub New()
+        Stand.Ready()
         SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         AddHandler watcher.Tick, AddressOf Watch
         watcher.Start()
