@@ -3,8 +3,8 @@ Public Class MainCMS
 
     Private Sub MainCMS_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ' settings.xml beside the program gives the settings where the config file can't (Mono), on the
-            ' first start only: once the program has saved its own, they stand.
+            ' settings.xml beside the program gives the settings on the first start only: once the program
+            ' has saved its own, they stand.
             If My.Settings.othersystem = "" Then
                 Dim st As New Settings
                 st.ImportMySettings()
