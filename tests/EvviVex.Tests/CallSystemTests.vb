@@ -2,7 +2,6 @@ Imports System.Drawing
 Imports System.Linq
 Imports System.Threading
 Imports EvviVex
-Imports MySql.Data.MySqlClient
 
 ' The queue window (CallSystem) and the forms it opens, against the stand-in servers. Modal dialogs
 ' are answered from a timer that runs inside their own message loop (Answer); any other dialog
@@ -50,20 +49,6 @@ Public Class CallSystemTests
         Next
         watcher.Dispose()
     End Sub
-
-    Private Shared Sub Sql(text As String)
-        Using c As New MySqlConnection("Server=127.0.0.1;Uid=CMSUSER;Pwd=CMSUSER")
-            c.Open()
-            Call New MySqlCommand(text, c).ExecuteNonQuery()
-        End Using
-    End Sub
-
-    Private Shared Function Value(text As String) As Object
-        Using c As New MySqlConnection("Server=127.0.0.1;Uid=CMSUSER;Pwd=CMSUSER")
-            c.Open()
-            Return New MySqlCommand(text, c).ExecuteScalar()
-        End Using
-    End Function
 
     Private Sub Watch(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -146,7 +131,7 @@ Public Class CallSystemTests
         Open("SUPPRT")
         cs.ComboQueue.SelectedValue = "NEWCLS"
         Assert.Equal({"510003"}, Calls())
-        Dim lstupdt As Date = Value("SELECT LstUpdt FROM data.callhist WHERE PROBNUM = '510003'")
+        Dim lstupdt As Date = Sql("SELECT LstUpdt FROM data.callhist WHERE PROBNUM = '510003'")
         Assert.InRange(CLng(Cell("idleTime")), DateDiff(DateInterval.Minute, lstupdt, Now) - 1, DateDiff(DateInterval.Minute, lstupdt, Now))
     End Sub
 
@@ -225,7 +210,7 @@ Public Class CallSystemTests
         Answer("510005")
         Click(cs.ButtonSearch)
         Assert.Equal("510005", Trim(cs.DataGridCalls.CurrentRow.Cells(0).Value))
-        Assert.Equal("C", Value("SELECT CALSTS FROM data.callhist WHERE PROBNUM = '510005'"))
+        Assert.Equal("C", Sql("SELECT CALSTS FROM data.callhist WHERE PROBNUM = '510005'"))
     End Sub
 
     <Fact>
@@ -259,8 +244,8 @@ Public Class CallSystemTests
                End Sub)
         Click(cs.ChangeSeverityToolStripMenuItem)
         Pull()
-        Assert.Equal(1D, CDec(Value("SELECT PRBSEV FROM coadata.CALLHIST WHERE PRBNBR = 510001")))
-        Assert.Equal("U", Value("SELECT TRKSTS FROM coadata.CALLTRACK WHERE PRBNBR = 510001 ORDER BY TCOUNT DESC LIMIT 1"))
+        Assert.Equal(1D, CDec(Sql("SELECT PRBSEV FROM coadata.CALLHIST WHERE PRBNBR = 510001")))
+        Assert.Equal("U", Sql("SELECT TRKSTS FROM coadata.CALLTRACK WHERE PRBNBR = 510001 ORDER BY TCOUNT DESC LIMIT 1"))
         Assert.Equal("1.00", Cell("PRBSEVDataGridViewTextBoxColumn"))
     End Sub
 
@@ -274,8 +259,8 @@ Public Class CallSystemTests
         Answer("PROG")
         Click(cs.ChangeQueueToolStripMenuItem)
         Pull()
-        Assert.Equal("AP", Value("SELECT MCHTYP FROM coadata.CALLHIST WHERE PRBNBR = 510001"))
-        Assert.Equal("PROG", Value("SELECT QUEUE FROM coadata.CALLHIST WHERE PRBNBR = 510001"))
+        Assert.Equal("AP", Sql("SELECT MCHTYP FROM coadata.CALLHIST WHERE PRBNBR = 510001"))
+        Assert.Equal("PROG", Sql("SELECT QUEUE FROM coadata.CALLHIST WHERE PRBNBR = 510001"))
         Assert.Empty(Calls())
     End Sub
 
@@ -284,11 +269,11 @@ Public Class CallSystemTests
         Open("SUPPRT")
         Answer(Sub(f) CType(f, CloseCall).Cancel_Button.PerformClick())
         Click(cs.CloseCallToolStripMenuItem)
-        Assert.Equal("P", Value("SELECT CALSTS FROM coadata.CALLHIST WHERE PRBNBR = 510001"))
+        Assert.Equal("P", Sql("SELECT CALSTS FROM coadata.CALLHIST WHERE PRBNBR = 510001"))
         Answer(Sub(f) CType(f, CloseCall).OK_Button.PerformClick())
         Click(cs.CloseCallToolStripMenuItem)
         Pull()
-        Assert.Equal("C", Value("SELECT CALSTS FROM coadata.CALLHIST WHERE PRBNBR = 510001"))
+        Assert.Equal("C", Sql("SELECT CALSTS FROM coadata.CALLHIST WHERE PRBNBR = 510001"))
         Assert.Empty(Calls())
     End Sub
 
@@ -301,8 +286,8 @@ Public Class CallSystemTests
         Answer(New Date(2025, 2, 3).ToShortDateString)
         Click(cs.SetTargetDateToolStripMenuItem)
         Pull()
-        Assert.Equal(20250120D, CDec(Value("SELECT `CH#EFB` FROM coadata.CALLHIST WHERE PRBNBR = 510001")))
-        Assert.Equal(2025034D, CDec(Value("SELECT `CH#EFA` FROM coadata.CALLHIST WHERE PRBNBR = 510001")))
+        Assert.Equal(20250120D, CDec(Sql("SELECT `CH#EFB` FROM coadata.CALLHIST WHERE PRBNBR = 510001")))
+        Assert.Equal(2025034D, CDec(Sql("SELECT `CH#EFA` FROM coadata.CALLHIST WHERE PRBNBR = 510001")))
         Assert.Equal(New Date(2025, 1, 20), cs.DataGridCalls.Rows(0).Cells("DueDate").Value)
         Assert.Equal(New Date(2025, 2, 3), cs.DataGridCalls.Rows(0).Cells("TargetDate").Value)
     End Sub
@@ -324,7 +309,7 @@ Public Class CallSystemTests
         Assert.Equal("B", Cell("fupind"))
         Click(cs.UnlockBusyCallToolStripMenuItem)
         Pull()
-        Assert.Equal(0L, CLng(Value("SELECT COUNT(*) FROM coadata.BUSYCALL")))
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM coadata.BUSYCALL")))
         Assert.Equal("", Cell("fupind"))
     End Sub
 
@@ -399,12 +384,12 @@ Public Class CallSystemTests
         Click(g.ButtonSave)
         g.TextBody.Text = "Scheduled maintenance moved"
         Click(g.ButtonSave)
-        Assert.Equal("Scheduled maintenance moved", Value("SELECT EGBODY FROM coadata.EDGEGA WHERE EGID = 2"))
+        Assert.Equal("Scheduled maintenance moved", Sql("SELECT EGBODY FROM coadata.EDGEGA WHERE EGID = 2"))
         Click(g.ButtonStatus)
-        Assert.Equal(0L, CLng(Value("SELECT EGACTIVE FROM coadata.EDGEGA WHERE EGID = 2")))
+        Assert.Equal(0L, CLng(Sql("SELECT EGACTIVE FROM coadata.EDGEGA WHERE EGID = 2")))
         Answer("Yes")
         Click(g.ButtonDelete)
-        Assert.Equal(0L, CLng(Value("SELECT COUNT(*) FROM coadata.EDGEGA WHERE EGID = 2")))
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM coadata.EDGEGA WHERE EGID = 2")))
     End Sub
 
     <Fact>
@@ -417,7 +402,7 @@ Public Class CallSystemTests
                End Sub)
         Click(cs.ButtonNotifications)
         Assert.Equal("PROG", S.NotifyQueues)
-        Assert.Equal("PROG", Value("SELECT CNPRBQ FROM coadata.CMSNOTIFY WHERE CNPROB = 0 AND CNQUEUE = 'CMSUSER'"))
+        Assert.Equal("PROG", Sql("SELECT CNPRBQ FROM coadata.CMSNOTIFY WHERE CNPROB = 0 AND CNQUEUE = 'CMSUSER'"))
     End Sub
 
     <Fact>

@@ -30,21 +30,6 @@ Public Class EditCallTests
         Next
     End Sub
 
-    Private Shared Sub Answer(pick As Func(Of Form, Boolean), act As Action(Of Form))
-        Dim tm As New Timer With {.Interval = 100}
-        AddHandler tm.Tick, Sub()
-                                Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso pick(x))
-                                If f Is Nothing Then Return
-                                tm.Stop()
-                                act(f)
-                            End Sub
-        tm.Start()
-    End Sub
-
-    Private Shared Sub Answer(Of T As Form)(act As Action(Of T))
-        Answer(Function(f) TypeOf f Is T, Sub(f) act(CType(f, T)))
-    End Sub
-
     ' Closes the next message box, keeping its text in said.
     Private Shared Sub AnswerMessage()
         Answer(Function(f) f.GetType().Name = "MessageBoxForm",

@@ -39,6 +39,22 @@ Public Module Stand
         Throw New TimeoutException("nothing printed")
     End Function
 
+    ''' <summary>Answers the next visible form that pick chooses from a WinForms timer, which ticks inside a dialog's own message loop.</summary>
+    Public Sub Answer(pick As Func(Of Form, Boolean), act As Action(Of Form))
+        Dim tm As New Timer With {.Interval = 100}
+        AddHandler tm.Tick, Sub()
+                                Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso pick(x))
+                                If f Is Nothing Then Return
+                                tm.Stop()
+                                act(f)
+                            End Sub
+        tm.Start()
+    End Sub
+
+    Public Sub Answer(Of T As Form)(act As Action(Of T))
+        Answer(Function(f) TypeOf f Is T, Sub(f) act(CType(f, T)))
+    End Sub
+
     ''' <summary>Runs SQL on a stand-in database and gives the first value back.</summary>
     Public Function Sql(text As String, Optional db As String = "coadata") As Object
         Using c As New MySqlConnection("Server=127.0.0.1;Uid=CMSUSER;Pwd=CMSUSER;Database=" & db)
