@@ -71,6 +71,9 @@ Public Class Document
 
     Protected Overrides Sub OnPrintPage(e As PrintPageEventArgs)
         MyBase.OnPrintPage(e)
+        ' Mono's print Graphics takes a display unit (1/100 inch) for a point (1/72 inch) in text, not in lines: there
+        ' text alone is drawn scaled by 72/100, so the page prints whole.
+        Dim mono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
         Dim y As Single = e.MarginBounds.Top
         Dim first As Boolean = True
         While nextRow < rows.Count
@@ -82,7 +85,9 @@ Public Class Document
             End If
             For Each i As Item In r.Items
                 If IsNothing(i.Pen) Then
+                    If mono Then e.Graphics.ScaleTransform(0.72F, 0.72F)
                     e.Graphics.DrawString(i.Text, i.Font, i.Brush, i.X, y, i.Format)
+                    If mono Then e.Graphics.ScaleTransform(1 / 0.72F, 1 / 0.72F)
                 Else
                     e.Graphics.DrawLine(i.Pen, i.X, y + i.Y, i.X2, y + i.Y)
                 End If

@@ -184,7 +184,7 @@ Partial Public Class helper
                     Dim c As String = GetComments(prbnbr, False)
                     Dim lines As String()
                     If Not IsNothing(c) Then
-                        lines = c.Split(vbCrLf)
+                        lines = c.Split(New String() {vbCrLf}, StringSplitOptions.None)
                     Else
                         ' With no comments, the file is closed holding only the header.
                         .Flush()

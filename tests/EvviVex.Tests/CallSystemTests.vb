@@ -332,6 +332,18 @@ Public Class CallSystemTests
         ' Each comment line on a line of its own, the one below the other.
         Dim c = Array.FindIndex(lines, Function(l) l.StartsWith("Customer reports the trial balance is"))
         Assert.Equal({"Asked for the journal register.", "CMSUSER    - 12/10/2024 09:30:00", "Found an unposted batch; walking the customer through posting it."}, lines.Skip(c + 1).Take(3))
+        ' The whole page prints: the right-hand column too.
+        Assert.Contains(lines, Function(l) l.Contains("Menu-Option") And l.Contains("GL20"))
+        Assert.Contains(lines, Function(l) l.Contains("Project Status") And l.Contains("RESEARCH"))
+        ' With the parts list, the call goes through the text file PrintCall2 writes; its comment lines stand one below the other.
+        Answer(Sub(f)
+                   CType(f, PrinterSelection).CheckPrintParts.Checked = True
+                   PickPrinter(f)
+               End Sub)
+        lines = Printed(Sub() Click(cs.PrintCallToolStripMenuItem))
+        c = Array.FindIndex(lines, Function(l) l.StartsWith("Asked for the journal register."))
+        Assert.StartsWith("Customer reports the trial balance", lines(c - 1))
+        Assert.StartsWith("CMSUSER", lines(c + 1))
     End Sub
 
     <Fact>
