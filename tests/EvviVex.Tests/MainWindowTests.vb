@@ -103,7 +103,8 @@ Public Class MainWindowTests
 
     <Fact>
     Sub Closing_asks_first_and_dont_ask_clears_the_prompt()
-        S.ClosePrompt = True
+        ' As on a new install: the setting's own default, whatever an earlier run saved.
+        S.ClosePrompt = S.Properties("ClosePrompt").DefaultValue
         Dim m = ShowMain()
         Try
             Answer(Function(f) TypeOf f Is EvviVex.CloseApp, Sub(f) CType(f, EvviVex.CloseApp).Cancel_Button.PerformClick())
