@@ -193,6 +193,8 @@ Namespace Global.System.Data.OleDb
 
     ' Buffered: the whole result is read at once, with dates, times and timestamps as IBMDA400 hands them (DB2 text).
     Public Class OleDbDataReader
+        Implements IDisposable
+
         Private ReadOnly rows As New List(Of Object())
         Private ReadOnly names As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
         Private row As Integer = -1
@@ -240,6 +242,9 @@ Namespace Global.System.Data.OleDb
         End Property
 
         Public Sub Close()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
     End Class
 
