@@ -5,7 +5,7 @@ Public NotInheritable Class AboutBox
     Private Sub AboutBox_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Dim version As System.Diagnostics.FileVersionInfo =
-            System.Diagnostics.FileVersionInfo.GetVersionInfo("EvviVex.exe")
+            System.Diagnostics.FileVersionInfo.GetVersionInfo(Path.Combine(My.Application.Info.DirectoryPath, "EvviVex.exe"))
 
             ' Initialize all of the text displayed on the About Box.
             Me.LabelProductName.Text = My.Application.Info.ProductName
