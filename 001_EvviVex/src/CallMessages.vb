@@ -166,7 +166,8 @@ Public Class CallMessages
             Next
 
         Catch ex As Exception
-
+            err.Trap(ex, "GetQueueList")
+            ButtonOK.Enabled = False
         End Try
 
 
@@ -200,9 +201,13 @@ Public Class CallMessages
                     DataGridProbs.Rows.Add(qq, True)
                 End While
             End If
+            rst.Close()
 
         Catch ex As Exception
             err.Trap(ex, "GetCallList")
+
+        Finally
+            conn.Close()
 
         End Try
 
