@@ -68,10 +68,11 @@ Partial Public Class CallSystem
     End Sub
 
     Private Sub ButtonNotifications_Click(sender As Object, e As EventArgs) Handles ButtonNotifications.Click
-        Dim cm As New CallMessages
-        ' ShowDialog is modal and blocks this queue window until the messages dialog closes,
-        ' unlike the modeless edit window.
-        cm.ShowDialog()
+        Using cm As New CallMessages
+            ' ShowDialog is modal and blocks this queue window until the messages dialog closes,
+            ' unlike the modeless edit window.
+            cm.ShowDialog()
+        End Using
     End Sub
 
     Private Sub ButtonNotifications_MouseHover(sender As Object, e As EventArgs) Handles ButtonNotifications.MouseHover
