@@ -75,11 +75,13 @@ Public Class DownloadCalls
         Try
             ' Keeps the previous sync timestamp in prevts before updatets is overwritten with the
             ' newest one.
-            If My.Settings.updatets <> Nothing Then
-                My.Settings.prevts = My.Settings.updatets
+            If e.Error Is Nothing Then
+                If My.Settings.updatets <> Nothing Then
+                    My.Settings.prevts = My.Settings.updatets
+                End If
+                My.Settings.updatets = gd.MaxTimeStamp()
+                My.Settings.Save()
             End If
-            My.Settings.updatets = gd.MaxTimeStamp()
-            My.Settings.Save()
             done = True
             ' Setting DialogResult closes the modal dialog with OK.
             DialogResult = DialogResult.OK
