@@ -8,20 +8,19 @@ Public Class Email
     End Sub
 
     ''' <summary>
-    ''' TextTo must hold one valid address and smtpport must be numeric; both are parsed before the
-    ''' Try, so a failure there is not passed to err.Trap.
+    ''' TextTo must hold one valid address and smtpport must be numeric; both are parsed inside the
+    ''' Try, so a failure there is passed to err.Trap.
     ''' </summary>
     Private Sub SendEmail()
-        Dim mFrom As New Net.Mail.MailAddress(My.Settings.email)
-        Dim mTo As New Net.Mail.MailAddress(TextTo.Text)
-        Dim mail As New System.Net.Mail.MailMessage(mFrom, mTo)
-        Dim SmtpClient As New System.Net.Mail.SmtpClient(My.Settings.smtpserver, CInt(My.Settings.smtpport))
-        Dim NetCred As New System.Net.NetworkCredential(My.Settings.smtpuser, My.Settings.smtppw)
         Dim e As String
 
         Try
-            ' Every question mark in the body is sent escaped, so "Why?" goes out as "Why%3F".
-            e = TextBody.Text.Replace("?", "%3F")
+            Dim mFrom As New Net.Mail.MailAddress(My.Settings.email)
+            Dim mTo As New Net.Mail.MailAddress(TextTo.Text)
+            Using mail As New System.Net.Mail.MailMessage(mFrom, mTo), SmtpClient As New System.Net.Mail.SmtpClient(My.Settings.smtpserver, CInt(My.Settings.smtpport))
+            Dim NetCred As New System.Net.NetworkCredential(My.Settings.smtpuser, My.Settings.smtppw)
+            ' The body is sent exactly as typed.
+            e = TextBody.Text
             mail.Subject = TextSubject.Text
             mail.Body = e
             ' An empty BCC adds no recipient; Add also accepts a comma-separated list.
@@ -30,6 +29,7 @@ Public Class Email
             End If
             SmtpClient.Credentials = NetCred
             SmtpClient.Send(mail)
+            End Using
         Catch ex As Exception
             err.Trap(ex, "Email", False, Nothing, Nothing)
         End Try
