@@ -4,12 +4,11 @@ Imports System.ComponentModel
 Partial Public Class GetData
 
     ''' <summary>
-    ''' DeleteAll empties the stored table first, so an error before Update leaves the local
-    ''' Prospects table empty rather than holding the old rows.
+    ''' DeleteAll empties the stored table just before Update, so an error while reading leaves
+    ''' the local Prospects table holding the old rows.
     ''' </summary>
     Public Function DownloadProspects(data As Data, con As OleDbConnection)
         Try
-            dtProspect.DeleteAll()
             ' Rows.Clear drops rows without marking them Deleted, so Update cannot remove stored
             ' rows. That removal depends on DeleteAll having run first.
             data.Tables("Prospects").Rows.Clear()
@@ -25,6 +24,7 @@ Partial Public Class GetData
             Dim dta As OleDbDataReader
             Dim prow As Data.ProspectsRow
             dta = cdm.ExecuteReader()
+            Using dta
             Dim i As Int32
             If dta.HasRows Then
                 Do While dta.Read
@@ -59,10 +59,12 @@ Partial Public Class GetData
                 Loop
             End If
             dta.Close()
+            End Using
             If BackgroundWorkerEnabled Then
                 bwt.ReportProgress(100, "Saving Prospects")
             End If
             ' Every row here is in the Added state, so Update sends one insert per prospect.
+            dtProspect.DeleteAll()
             dtProspect.Update(data.Tables("Prospects"))
             cdm.Dispose()
         Catch ex As Exception
@@ -72,7 +74,6 @@ Partial Public Class GetData
 
     Public Function DownloadQueues(data As Data, con As OleDbConnection)
         Try
-            dtq.DELETE1()
             data.Tables("QUEUES").Rows.Clear()
 
             Dim sql As String = "SELECT count(*) from CMSQNAMES"
@@ -126,6 +127,7 @@ Partial Public Class GetData
             If BackgroundWorkerEnabled Then
                 bwt.ReportProgress(100, "Saving Queues")
             End If
+            dtq.DELETE1()
             dtq.Update(data.Tables("QUEUES"))
         Catch ex As Exception
             err.Trap(ex, "DownloadQueues")
@@ -184,7 +186,6 @@ Partial Public Class GetData
 
     Public Function DownloadUsers(data As Data, con As OleDbConnection)
         Try
-            dtSCID.DeleteAll()
             data.Tables("SPRDATA").Rows.Clear()
             Dim sql = "SELECT count(*) FROM CMSSUPID  WHERE AVAIL = 'Y'"
             Dim cdm As New OleDbCommand(sql, con)
@@ -228,6 +229,7 @@ Partial Public Class GetData
             If BackgroundWorkerEnabled Then
                 bwt.ReportProgress(100, "Saving Users")
             End If
+            dtSCID.DeleteAll()
             dtSCID.Update(data.SPRDATA)
         Catch ex As Exception
             err.Trap(ex, "DownloadUsers")
@@ -238,7 +240,7 @@ Partial Public Class GetData
         ' {0} is the customer number and {1} is My.Settings.datalib, which is placed inside the
         ' function's library name. over120 is the sum of every bucket from b150 through b360.
         Dim sql As String = String.Format("SELECT b30,b60,b90,b120,b150+b180+b210+b240+b270+b330+b300+b360 as over120, nbal from table(co{1}data.balances('Y',{0},0,0,0,0)) as t1", cno, My.Settings.datalib)
-        Dim con As New OleDbConnection(constr)
+        Using con As New OleDbConnection(constr)
 
         Dim cdm As OleDbCommand = New OleDbCommand(sql, con)
         con.Open()
@@ -253,7 +255,9 @@ Partial Public Class GetData
             aging = String.Format("{0}-{1}-{2}-{3}-{4}-{5}", CDbl(dta("b30")), CDbl(dta("b60")), CDbl(dta("b90")), CDbl(dta("b120")), CDbl(dta("over120")), CDbl(dta("nbal")))
         Loop
 
+        dta.Close()
         Return aging
+        End Using
     End Function
 
     Public Function getContactPrbnbr(prbnbr As Integer)
@@ -261,7 +265,7 @@ Partial Public Class GetData
             Dim dt As New Data.Customer_ContactDataTable
             Dim dta As New DataTableAdapters.Customer_ContactTableAdapter
             Dim drow As Data.Customer_ContactRow
-            Dim con As New OleDbConnection(constr)
+            Using con As New OleDbConnection(constr)
             Dim cno As String
             Dim cntname As String
             Dim sql As String
@@ -314,6 +318,7 @@ Partial Public Class GetData
             End If
             rdr.Close()
             cmd.Dispose()
+            End Using
         Catch ex As Exception
             err.Trap(ex, "DownloadContactPrbnbr")
         End Try
@@ -322,7 +327,7 @@ Partial Public Class GetData
     Public Function GetCreditLimit(cno As Long)
         Dim creditlimit As Double
         Dim sql As String = String.Format("select cscrlm from u4cstmr where cscno ={0}", cno)
-        Dim con As New OleDbConnection(constr)
+        Using con As New OleDbConnection(constr)
         Dim cmd As New OleDbCommand(sql, con)
         con.Open()
         Uasetlibl(con)
@@ -331,6 +336,7 @@ Partial Public Class GetData
         ' cscrlm throws instead.
         creditlimit = cmd.ExecuteScalar()
         Return creditlimit
+        End Using
     End Function
 
     Public Function GetCurrentUser(con As OleDbConnection)
