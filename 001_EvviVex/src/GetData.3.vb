@@ -24,9 +24,8 @@ Partial Public Class GetData
         Try
             If bwtOn Then
                 Dim ctr As Integer = 0
-                ' The table is emptied before anything is read. If a later step throws, the Update
-                ' below is skipped and the local table stays empty.
-                dtaCh.DeleteAll()
+                ' The table is emptied only after every row has been read. If a step throws first,
+                ' the local table keeps its previous rows.
                 cn.Open()
                 Helper.Uasetlibl(cn)
                 ' This count only serves as the denominator for progress. It is not filtered by
@@ -235,9 +234,7 @@ Partial Public Class GetData
                 End While
                 If BackgroundWorkerEnabled Then bwt.ReportProgress(100)
             Else
-                ' This branch sets neither chmail nor custType. Those columns keep their defaults
-                ' in rows saved from here.
-                dtaCh.DeleteAll()
+                ' This branch also sets chmail and custType in rows saved from here.
                 cn.Open()
         Helper.Uasetlibl(cn)
         sql = "select prbnbr,CH#EFA,CH#EFB,CHMAIL,major,CUSNUM,CHAUID,PRBSEV,FUPIND,TRKCNT,CALINF,MCHTYP,CUSNME,CUSCON,QUEUE,CALTYP,CHTOPN,CHDOPN,CALSTS,CUSPHN,PHNEXT,CHUDF3,CHUDF4,CHUDF5,CHUDF7,CHUDF1,CH#EF1,CH#EF2,CH#EF3,CH#EF4,SCID,time,date,APRBNR,INTCNT,CHSTRN,CHBRKL,CHRTCC,CUSARA,CHUDF9,optfl1,optfl2,rmtown,ch#ef4,chudf2, (SELECT sprnme FROM calltrack WHERE prbnbr = t1.prbnbr and TCOUNT = 1) as sprnme, (select count(*) from cmsdocs where cdprob = prbnbr and cdcno = cusnum) as cmdocs  from callhist as t1 where calsts = 'P' order by PRBSEV, PRBNBR"
@@ -323,6 +320,7 @@ Partial Public Class GetData
             Else
                 dr.lastupdate = ""
             End If
+            dr.chmail = dra("CHMAIL")
             dr.updated = dra("date")
             If dra("CH#EFA") <> 0 Then
                 dr.TargetDate = Helper.Julian2Gregorian(dra("prbnbr"), dra("CH#EFA"))
@@ -368,6 +366,7 @@ Partial Public Class GetData
                     dr.DocText = ""
             End Select
 
+            dr.custType = dra("MAJOR")
             If dra("CUSARA") = 1 Then
                 dr.docs = "Y"
             End If
@@ -408,6 +407,7 @@ Partial Public Class GetData
             ' Writes the rows just added to dta through the table adapter into the emptied local
             ' table.
             If BackgroundWorkerEnabled Then bwt.ReportProgress(100, "Saving Call Data...")
+            dtaCh.DeleteAll()
             dtaCh.Update(dta)
         ' Resets the progress display once the save has finished.
         If BackgroundWorkerEnabled Then bwt.ReportProgress(0, "Ready")
