@@ -470,6 +470,7 @@ Partial Public Class GetData
                                     drCallHistory.Documentation = -1
                                     drCallHistory.DocText = ""
                             End Select
+                            drCallHistory.custType = dr("MAJOR")
                             If dr("CUSARA") = 1 Then
                                 drCallHistory.docs = ("Y")
                             End If
