@@ -56,7 +56,7 @@ Partial Public Class GetData
             ' again for the second query.
             myConn.Close()
 
-            mySelQuery = String.Format("SELECT DISTINCT PRBNBR,TRKSTS,DATMTH,DATDAY,TIMCAL,DURTIM,SPRNME,TCOUNT,DEPT#,PRBSEV,TRKQUE,TRKPQ FROM CALLTRACK WHERE PRBNBR in(select prbnbr from callhistts where chgts > {0}) order by PRBNBR,TCOUNT", My.Settings.updatets)
+            mySelQuery = String.Format("SELECT DISTINCT PRBNBR,TRKSTS,DATMTH,DATDAY,TIMCAL,DURTIM,SPRNME,TCOUNT,DEPT#,PRBSEV,TRKQUE,TRKPQ FROM CALLTRACK WHERE PRBNBR in(select prbnbr from callhistts where chgts >= {0}) order by PRBNBR,TCOUNT", My.Settings.updatets)
 
             myCmd2 = New OleDbCommand(mySelQuery, myConn)
             myConn.Open()
@@ -136,6 +136,9 @@ Partial Public Class GetData
         Catch ex As Exception
             err.Trap(ex, "Get Tracking Info Update")
 
+        Finally
+            myConn.Close()
+            myConn.Dispose()
 
         End Try
     End Function
@@ -143,11 +146,11 @@ Partial Public Class GetData
     ''' Same delete-then-reload pattern as GetTrackDataQueue, applied to call comments.
     ''' </summary>
     Public Function GetCommentDataQueue()
+        Dim myConn As New OleDbConnection(constr)
         Try
             Dim dtComment As New Data.CommentsDataTable
             Dim cmntRow As Data.CommentsRow
             Dim daComment As New DataTableAdapters.CommentsTableAdapter
-            Dim myConn As New OleDbConnection(constr)
             Dim mycmd As New OleDbCommand
 
             Dim reader As OleDbDataReader
@@ -170,7 +173,7 @@ Partial Public Class GetData
             mycmd.Dispose()
             myConn.Close()
 
-            query = String.Format("SELECT distinct * FROM CALLCMNT WHERE PRBNBR IN(SELECT PRBNBR FROM CALLHISTTS WHERE CHGTS > {0}) ORDER BY PRBNBR,CCOUNT", My.Settings.updatets)
+            query = String.Format("SELECT distinct * FROM CALLCMNT WHERE PRBNBR IN(SELECT PRBNBR FROM CALLHISTTS WHERE CHGTS >= {0}) ORDER BY PRBNBR,CCOUNT", My.Settings.updatets)
 
             mycmd.CommandText = query
             mycmd.Connection = myConn
@@ -201,6 +204,10 @@ Partial Public Class GetData
 
         Catch ex As Exception
             err.Trap(ex, "GetCommentDataUpdate")
+
+        Finally
+            myConn.Close()
+            myConn.Dispose()
 
         End Try
     End Function
@@ -442,6 +449,7 @@ Partial Public Class GetData
             My.Settings.Save()
 
         Catch ex As Exception
+            My.Settings.isBusy = False
             ' Exceptions whose text mentions an open DataReader are not passed to err.Trap.
             If Not ex.ToString.Contains("open DataReader ") Then
                 err.Trap(ex, "Load Calls")

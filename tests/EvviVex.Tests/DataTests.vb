@@ -26,6 +26,22 @@ Public Class DataTests
     End Sub
 
     <Fact>
+    Sub A_refresh_from_the_stored_timestamp_keeps_the_tracking_and_comments_of_the_call_changed_then()
+        ' As the queue window pulls: updatets is the newest change, and that call's rows are deleted and fetched again.
+        Sql("update callhistts set chgts = '2099-01-01 00:00:00' where prbnbr = 510002")
+        Try
+            Dim gd As New EvviVex.GetData
+            EvviVex.My.MySettings.Default.updatets = gd.MaxTimeStamp()
+            gd.GetTrackDataQueue()
+            gd.GetCommentDataQueue()
+            Assert.Equal(3L, CLng(Sql("select count(*) from calltrack where prbnbr = 510002", "data")))
+            Assert.Equal(1L, CLng(Sql("select count(*) from comments where prbnbr = 510002", "data")))
+        Finally
+            Sql("update callhistts set chgts = '2024-12-17 11:20:00' where prbnbr = 510002")
+        End Try
+    End Sub
+
+    <Fact>
     Sub GetNextPrbNbr_hands_out_a_new_number_each_time()
         Dim a As Integer = EvviVex.helper.GetNextPrbNbr()
         Assert.Equal(a + 1, EvviVex.helper.GetNextPrbNbr())
