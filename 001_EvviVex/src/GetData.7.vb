@@ -9,6 +9,8 @@ Partial Public Class GetData
     ''' entries, then its header. Any exception goes to err.Trap and the function returns Nothing.
     ''' </summary>
     Public Function GetClosedCall(prbnbr As Integer)
+        Dim con As OleDbConnection = Nothing
+        Dim sdr As OleDbDataReader = Nothing
         Try
             Dim chdt As New Data.CALLHISTDataTable
             Dim chrw As Data.CALLHISTRow
@@ -21,9 +23,8 @@ Partial Public Class GetData
             Dim crw As Data.CommentsRow
             Dim cta As New DataTableAdapters.CommentsTableAdapter
 
-            Dim con As OleDbConnection = New OleDbConnection(Parms.constr)
+            con = New OleDbConnection(Parms.constr)
             Dim cmd As OleDbCommand = New OleDbCommand
-            Dim sdr As OleDbDataReader
             Dim strsql As String
             Dim trkdate As String
 
@@ -275,6 +276,9 @@ Partial Public Class GetData
 
         Catch ex As Exception
             err.Trap(ex, "GetClosedCall", True, Nothing, Nothing)
+        Finally
+            If sdr IsNot Nothing Then sdr.Close()
+            If con IsNot Nothing Then con.Dispose()
         End Try
     End Function
 
@@ -282,17 +286,13 @@ Partial Public Class GetData
     Public Function GetCustomerRestrictions(con As OleDbConnection)
         Dim csrw As Data.cmsauthRow
         Dim cmd As OleDbCommand = New OleDbCommand
-        Dim sdr As OleDbDataReader
+        Dim sdr As OleDbDataReader = Nothing
         Dim csdt As New Data.cmsauthDataTable
         Dim cstda As New DataTableAdapters.cmsauthTableAdapter
         Dim strsql As String
         Dim cnt As Integer
 
         Try
-            ' Every local restriction is removed first. If the remote read then fails, the local
-            ' table stays empty until the next successful run.
-            cstda.DeleteAll()
-
             helper.Uasetlibl(con)
 
             strsql = String.Format("Select count(*) from cmsauth")
@@ -316,10 +316,15 @@ Partial Public Class GetData
                     If bwtOn = True Then bwt.ReportProgress((cnt / count) * 100, "Downloading Customer Restrictions...")
                 End While
                 If bwtOn = True Then bwt.ReportProgress(100)
-                cstda.Update(csdt)
             End If
+            sdr.Close()
+            ' Every local restriction is removed only once the remote read has completed.
+            cstda.DeleteAll()
+            cstda.Update(csdt)
         Catch ex As Exception
             err.Trap(ex, "GetCustomerRestrictions", False, Nothing, Nothing)
+        Finally
+            If sdr IsNot Nothing Then sdr.Close()
         End Try
 
     End Function
@@ -329,9 +334,10 @@ Partial Public Class GetData
     ''' </summary>
     Public Function MaxTimeStamp()
         Dim maxTS As String
+        Dim conn As OleDbConnection = Nothing
         Try
             Dim p As New Parms
-            Dim conn As OleDbConnection = New OleDbConnection(Parms.constr)
+            conn = New OleDbConnection(Parms.constr)
             conn.Open()
 
             helper.Uasetlibl(conn)
@@ -350,14 +356,13 @@ Partial Public Class GetData
                 End If
             End While
             sdr.Close()
-            ' bef keeps the first 11 characters ("yyyy-MM-dd-") and hrs reads the next two as a
-            ' number. beh starts after the hour and stops one character short of the end. A
-            ' 26-character stamp therefore comes back as 25 characters, so "...-9.05.00.123456"
+            ' bef keeps the first 11 characters ("yyyy-MM-dd-") and hrs reads the digits up to
+            ' the next "." as a number. beh runs from that "." to the end, so "...-9.05.00.123456"
             ' style hours become "09".
-            Dim lent As Integer = maxTS.Length
             Dim bef As String = maxTS.Substring(0, 11)
-            Dim hrs As Integer = maxTS.Substring(11, 2)
-            Dim beh As String = maxTS.Substring(13, lent - 14)
+            Dim hrEnd As Integer = maxTS.IndexOf(".", 11)
+            Dim hrs As Integer = maxTS.Substring(11, hrEnd - 11)
+            Dim beh As String = maxTS.Substring(hrEnd)
             If hrs < 10 Then
                 maxTS = String.Format("{0}0{1}{2}", bef, hrs, beh)
             Else
@@ -367,6 +372,8 @@ Partial Public Class GetData
 
         Catch ex As Exception
 
+        Finally
+            If conn IsNot Nothing Then conn.Dispose()
         End Try
     End Function
     Public Function GetComments(prbnbr)
@@ -572,7 +579,7 @@ Partial Public Class GetData
         'hook into the as400
         Dim conn As OleDbConnection = New OleDbConnection("Provider=IBMDA400;Data Source=as400.example;Default Collection=COADATA;User ID=<user>;Password=<password>;Block Size=128")
         Dim cmd As New OleDbCommand
-        Dim sdr As OleDbDataReader
+        Dim sdr As OleDbDataReader = Nothing
         Dim sql As String
         Dim rec As String = Nothing
         Dim ttr As String = Nothing
@@ -619,6 +626,9 @@ Partial Public Class GetData
         Catch ex As Exception
             ' Errors are shown in a message box, and the function then returns Nothing.
             MsgBox(ex.ToString)
+        Finally
+            If sdr IsNot Nothing Then sdr.Close()
+            conn.Close()
         End Try
     End Function
 End Class

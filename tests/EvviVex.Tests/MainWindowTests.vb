@@ -48,8 +48,7 @@ Public Class MainWindowTests
             Dim m As New EvviVex.MainCMS
             m.DownloadCallsToolStripMenuItem.PerformClick()
             Assert.Equal("2000-01-01-00.00.00.000000", S.prevts)
-            ' MaxTimeStamp drops the stamp's last digit.
-            Assert.Equal(Left(Sql("select date_format(max(chgts), '%Y-%m-%d-%H.%i.%s.%f') from callhistts"), 25), S.updatets)
+            Assert.Equal(Sql("select date_format(max(chgts), '%Y-%m-%d-%H.%i.%s.%f') from callhistts"), S.updatets)
             Assert.Equal(1L, Sql("select count(*) from callhist where probnum = 9990031", "data"))
         Finally
             Sql("delete from callhist where prbnbr = 9990031")
