@@ -55,6 +55,8 @@ Partial Public Class GetData
 
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            con.Close()
         End Try
     End Function
 
@@ -124,8 +126,11 @@ Partial Public Class GetData
                 ' cleared table empty.
                 dta.Update(ifs)
             End If
+            reader.Close()
         Catch ex As Exception
             err.Trap(ex, "GetTokens", False, Nothing, Nothing)
+        Finally
+            myConnectionA9.Close()
         End Try
     End Function
     Public Function GetZendPath(data As Data, con As System.Data.OleDb.OleDbConnection)
@@ -153,7 +158,7 @@ Partial Public Class GetData
                 End If
             Next
         Catch ex As Exception
-
+            err.Trap(ex, "updateDocList", False, Nothing, Nothing)
         End Try
     End Function
     Public Function getMsgBoardCats()
@@ -178,6 +183,7 @@ Partial Public Class GetData
                 Loop
             End If
             rdr.Close()
+            con.Close()
             Return strResults
         Catch ex As Exception
 
@@ -221,6 +227,7 @@ Partial Public Class GetData
                 Loop
                 If bwtOn Then bwt.ReportProgress(100, "Saving Instance Details")
             End If
+            reader.Close()
             cmd.Dispose()
             dta.Update(DT)
         Catch ex As Exception
@@ -251,6 +258,8 @@ Partial Public Class GetData
                     DT.Rows.Add(row)
                 Loop
             End If
+            reader.Close()
+            con.Close()
             cmd.Dispose()
             dta.Update(DT)
         Catch ex As Exception
@@ -271,6 +280,7 @@ Partial Public Class GetData
             ' string is returned.
             strPlan = cmd.ExecuteScalar
             cmd.Dispose()
+            con.Close()
 
         Catch ex As Exception
             err.Trap(ex, "getTestPlan", False, Nothing, Nothing)
@@ -317,6 +327,7 @@ Partial Public Class GetData
                 Loop
             End If
             rdr.Close()
+            con.Close()
 
         Catch ex As Exception
             err.Trap(ex, "getNotifications", True, Nothing, Nothing)
@@ -352,6 +363,8 @@ Partial Public Class GetData
 
         Catch ex As Exception
             err.Trap(ex, "mapPULSECallSevs", True, Nothing, Nothing)
+        Finally
+            If con IsNot Nothing Then con.Close()
         End Try
         Return pulseData
     End Function
