@@ -42,12 +42,13 @@ Partial Public Class GetData
             Return queuename
         End Get
     End Property
+    Private cnt As Integer
     Public Property Count() As Integer
         Set(ByVal value As Integer)
-            Count = value
+            cnt = value
         End Set
         Get
-            Count = Count
+            Return cnt
         End Get
     End Property
     Public Property rval() As String
@@ -63,8 +64,9 @@ Partial Public Class GetData
     ''' background worker.
     ''' </summary>
     Public Function filltables(ByVal data As Data, Optional ByVal ClearCustomers As Boolean = False)
+        Dim con As System.Data.OleDb.OleDbConnection = Nothing
         Try
-            Dim con As New System.Data.OleDb.OleDbConnection(Parms.constr)
+            con = New System.Data.OleDb.OleDbConnection(Parms.constr)
             con.Open()
             ' This runs on the shared connection before any download, so every query below sees
             ' its effect. DownloadCustomers repeats it on the same connection.
@@ -109,6 +111,10 @@ Partial Public Class GetData
             If ex.ToString.Contains("DB_E_ERRORSOCCURRED(0x80040E21") = False Then
                 err.Trap(ex, "Fill Table Data")
             End If
+        Finally
+            If con IsNot Nothing Then
+                con.Dispose()
+            End If
         End Try
     End Function
     ''' <summary>
@@ -116,11 +122,12 @@ Partial Public Class GetData
     ''' 10452 gives 10453. On any error it returns Nothing.
     ''' </summary>
     Public Function NewCustomer()
+        Dim con As System.Data.OleDb.OleDbConnection = Nothing
+        Dim dr As OleDbDataReader = Nothing
         Try
             Dim cmd As New OleDbCommand
-            Dim con As New System.Data.OleDb.OleDbConnection(Parms.constr)
+            con = New System.Data.OleDb.OleDbConnection(Parms.constr)
             cmd.Connection = con
-            Dim dr As OleDbDataReader
             Dim cnumber As Long
             con.Open()
             cmd.CommandText = "SELECT MAX(CUSNUM) FROM CUSTOMER WHERE CUSNUM <> '99999999999'"
@@ -133,6 +140,13 @@ Partial Public Class GetData
             Return cnumber
         Catch ex As Exception
             err.Trap(ex, "New Customer", True)
+        Finally
+            If dr IsNot Nothing Then
+                dr.Close()
+            End If
+            If con IsNot Nothing Then
+                con.Dispose()
+            End If
         End Try
     End Function
     '-----------------------------------------------------------------------------------
@@ -194,9 +208,6 @@ Partial Public Class GetData
     Public Function DownloadCategories(ByVal data As Data, ByVal con As OleDbConnection)
         Try
             data.Tables("cms_categories").Rows.Clear()
-            ' Local categories are deleted before the source is read, so a failed read leaves the
-            ' local table empty.
-            dtCMS_Categories.DeleteAll()
             Dim d As Data.cms_categoriesRow
             Dim sql As String
             sql = "SELECT count(*) from CMSCATS"
@@ -229,6 +240,9 @@ Partial Public Class GetData
             If BackgroundWorkerEnabled Then
                 bwt.ReportProgress(100, "Saving Categories")
             End If
+            ' Local categories are deleted only once the source has been read, so a failed read
+            ' keeps them.
+            dtCMS_Categories.DeleteAll()
             dtCMS_Categories.Update(data.Tables("cms_categories"))
             cmd.Dispose()
         Catch ex As Exception
@@ -359,7 +373,12 @@ Partial Public Class GetData
                         End If
                     End While
                 End If
-                sql = String.Format("select * from u4cstmr where csact <> 'I' and cscno in({0})", cno)
+                dr.Close()
+                If cno = Nothing Then
+                    sql = "select * from u4cstmr where 1 = 0"
+                Else
+                    sql = String.Format("select * from u4cstmr where csact <> 'I' and cscno in({0})", cno)
+                End If
                 cmd = New OleDbCommand(sql, con)
             Else
                 sql = "select count(*) from u4cstmr where csact <> 'I'"
@@ -446,10 +465,11 @@ Partial Public Class GetData
     ''' Opens its own connection instead of sharing the one used by filltables.
     ''' </summary>
     Public Function DownloadMessageBoard(ByVal msgbrd As DataTable)
+        Dim con As System.Data.OleDb.OleDbConnection = Nothing
         Try
             msgbrd.Rows.Clear()
             Dim rw1 As DataRow
-            Dim con As New System.Data.OleDb.OleDbConnection(Parms.constr)
+            con = New System.Data.OleDb.OleDbConnection(Parms.constr)
             Dim sql As String
             Dim cmd As OleDbCommand
             ' Each distinct Entitl of an active product fills both the prod and tag columns, so
@@ -468,8 +488,13 @@ Partial Public Class GetData
                     msgbrd.Rows.Add(rw1)
                 End While
             End If
+            dr.Close()
         Catch ex As Exception
             err.Trap(ex, "DownloadPulseProd")
+        Finally
+            If con IsNot Nothing Then
+                con.Dispose()
+            End If
         End Try
         ' This return is outside the Try, so msgbrd is returned even after an error, possibly
         ' partly filled.
