@@ -99,9 +99,9 @@ Public Class Notifications
             prods.Columns.Add("prodid", GetType(String))
             prods.Columns.Add("desc", GetType(String))
             prods.Columns.Add("board", GetType(String))
-            Dim dc(1) As DataColumn
+            Dim dc(0) As DataColumn
 
-            dc(1) = prods.Columns("prodid")
+            dc(0) = prods.Columns("prodid")
             prods.PrimaryKey = dc
 
         Catch ex As Exception
@@ -265,7 +265,9 @@ Public Class Notifications
             .Multiselect = True
 
             If .ShowDialog() = DialogResult.OK Then
-                helper.uploadFiles(PRBNBR, .FileName, CStr(helper.fileURL(.FileName)))
+                For Each selectedFile As String In .FileNames
+                    helper.uploadFiles(PRBNBR, selectedFile, CStr(helper.fileURL(selectedFile)))
+                Next
             End If
         End With
 
