@@ -76,7 +76,7 @@ Public Class PrinterSelection
             Return bPrintParts
         End Get
     End Property
-    Public ReadOnly Property PrintTracking As String
+    Public ReadOnly Property PrintTracking As Boolean
         Get
             Return bPrintTracking
         End Get
@@ -85,9 +85,9 @@ Public Class PrinterSelection
 
     Private Sub ButtonPrint_Click(sender As Object, e As EventArgs) Handles ButtonPrint.Click
 
-        ' Without a selection or numeric copies, the dialog simply stays open. "2.5" passes
+        ' Without a selection or numeric copies of at least one, the dialog simply stays open. "2.5" passes
         ' IsNumeric and CInt rounds it to 2.
-        If ComboPrinter.SelectedIndex <> -1 And IsNumeric(TextCopies.Text) Then
+        If ComboPrinter.SelectedIndex <> -1 AndAlso IsNumeric(TextCopies.Text) AndAlso Math.Round(CDbl(TextCopies.Text)) >= 1 AndAlso Math.Round(CDbl(TextCopies.Text)) <= Integer.MaxValue Then
             '---  return the printer to use and the number of copies to print
 
             sPrinter = ComboPrinter.Text
