@@ -65,8 +65,8 @@ Public Class Settings
 
                                 .WriteAttributeString("Value", sValue)
                             Case "selectedRowColor"
-                                ' Color.ToString gives text like "Color [Red]" rather than a value
-                                ' that converts straight back.
+                                ' Color.ToString gives text like "Color [Red]"; import converts the
+                                ' name in the brackets back.
                                 .WriteAttributeString("Type", "System.Drawing.Color")
                                 .WriteAttributeString("Value", My.Settings(p.Name).ToString)
                             Case Else
@@ -103,10 +103,11 @@ Public Class Settings
     ''' </summary>
     Public Sub ImportMySettings()
 
+        Dim mySettingsReader As Xml.XmlTextReader = Nothing
+
         Try
 
             Dim mySettingsFile As String = "settings.xml"
-            Dim mySettingsReader As Xml.XmlTextReader
 
             If mySettingsFile <> Nothing And System.IO.File.Exists(mySettingsFile) Then
 
@@ -215,6 +216,11 @@ Public Class Settings
 
                                         ' Types not listed here keep the raw attribute string.
                                         Select Case type
+                                            Case "System.Drawing.Color"
+                                                Try
+                                                    value = System.ComponentModel.TypeDescriptor.GetConverter(GetType(System.Drawing.Color)).ConvertFromInvariantString(CStr(value).Replace("Color [", "").TrimEnd("]"c))
+                                                Catch ex As Exception
+                                                End Try
                                             Case "System.String"
                                                 ' A string-typed value that is exactly "True" or
                                                 ' "False" becomes a Boolean.
@@ -283,6 +289,9 @@ Public Class Settings
             ' Import errors are reported under this label and swallowed.
             err.Trap(ex, "Import Settings", False, Nothing, Nothing)
         Finally
+            If mySettingsReader IsNot Nothing Then
+                mySettingsReader.Close()
+            End If
         End Try
 
     End Sub
