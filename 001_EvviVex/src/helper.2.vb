@@ -50,7 +50,7 @@ Partial Public Class helper
                 Dim lineText As String
                 lineText = sr.ReadLine
 
-                If lineText <> "" Or lineText <> vbCrLf Then
+                If lineText <> "" And lineText <> vbCrLf Then
                     If Not lineText.Contains("------------------------------------") Then
                         ''only print text with actuall text in it 
                         If lineText.Contains("Comments:") Then
@@ -303,6 +303,12 @@ Partial Public Class helper
             End If
 
             doc.Print(copies, False, printer, False)
+            cellFont.Dispose()
+            cellFontBold.Dispose()
+            f8.Dispose()
+            f8b.Dispose()
+            headerFont.Dispose()
+            headerFontbold.Dispose()
 
 #End Region
 
