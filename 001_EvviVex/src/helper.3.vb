@@ -125,20 +125,21 @@ Partial Public Class helper
 
                 ' Status codes 0, 1 and 2 map to text. Anything else blanks the status, and its
                 ' line is left out.
+                Dim statusLabel As String = ""
                 Select Case evalStatus
                     Case 0
-                        evalStatus = "Approved"
+                        statusLabel = "Approved"
                     Case 1
-                        evalStatus = "Denied"
+                        statusLabel = "Denied"
                     Case 2
-                        evalStatus = "Needs More Information"
+                        statusLabel = "Needs More Information"
                     Case Else
-                        evalStatus = ""
+                        statusLabel = ""
                 End Select
 
-                If evalStatus <> "" Then
+                If statusLabel <> "" Then
                     pf.Add("Eval Status: ", pf12b, Brushes.Black, 25, pf12b.GetHeight, stringformatleft, False)
-                    pf.Add(Trim(evalStatus), pf10b, Brushes.Black, 175, pf10b.GetHeight, stringformatleft, True)
+                    pf.Add(Trim(statusLabel), pf10b, Brushes.Black, 175, pf10b.GetHeight, stringformatleft, True)
                 End If
 
                 pf.Add(Pens.Gray, 25, 775, 0)
@@ -148,13 +149,13 @@ Partial Public Class helper
                 Dim s = evaldesc
                 Dim line As String
                 ' Text is cut into fixed 75-character pieces, even mid-word. Line breaks become
-                ' spaces and double spaces are removed entirely. For example, a 160-character
+                ' spaces and double spaces become single spaces. For example, a 160-character
                 ' description with no breaks prints as 75, 75 and then 10 characters. evaldesc
                 ' must not be Nothing here.
                 While s.Length > 75
-                    line = s.Substring(0, 75).Replace(vbCrLf, " ").Replace("  ", "")
+                    line = s.Substring(0, 75).Replace(vbCrLf, " ").Replace("  ", " ")
                     pf.Add(line, pf10b, Brushes.Black, 25, pf10b.GetHeight, stringformatleft, True)
-                    s = s.Remove(0, 75).Replace(vbCrLf, " ").Replace("  ", "")
+                    s = s.Remove(0, 75).Replace(vbCrLf, " ").Replace("  ", " ")
                     currheight = currheight + 2
                 End While
                 pf.Add(25)
@@ -169,9 +170,9 @@ Partial Public Class helper
                 ' Uses the same 75-character wrapping as the description. evaloutline must not be
                 ' Nothing.
                 While s2.Length > 75
-                    line2 = s2.Substring(0, 75).Replace(vbCrLf, " ").Replace("  ", "")
+                    line2 = s2.Substring(0, 75).Replace(vbCrLf, " ").Replace("  ", " ")
                     pf.Add(line2, pf10b, Brushes.Black, 25, pf10b.GetHeight, stringformatleft, True)
-                    s2 = s2.Remove(0, 75).Replace(vbCrLf, " ").Replace("  ", "")
+                    s2 = s2.Remove(0, 75).Replace(vbCrLf, " ").Replace("  ", " ")
                     currheight = currheight + 2
                 End While
                 pf.Add(s2.Replace(vbCrLf, " "), pf10b, Brushes.Black, 25, pf10b.GetHeight, stringformatleft, True)
@@ -219,6 +220,12 @@ Partial Public Class helper
 
             ' All calls go to the printer as a single job. copies must convert to an integer.
             pf.Print(CInt(copies), False, printer, False)
+            pf12.Dispose()
+            pf8b.Dispose()
+            pf10b.Dispose()
+            pf12b.Dispose()
+            fn.Dispose()
+            fb.Dispose()
             Exit Function
 
         Catch ex As Exception
@@ -231,11 +238,12 @@ Partial Public Class helper
 
     Public Shared Function ArchCalls(archDate As String)
 
+        Dim parmsConnection As OleDbConnection = Nothing
         Try
             Dim parms As New EvviVex.Parms
             Dim getScalarValue As String = Nothing
 
-            Dim parmsConnection As New OleDbConnection(parms.constr)
+            parmsConnection = New OleDbConnection(parms.constr)
             ' DATE is in double quotes so it is read as a column name and not the keyword. Rows
             ' are copied to the archive table, but this statement does not remove them from
             ' callhist.
@@ -277,10 +285,11 @@ Partial Public Class helper
             parmsConnection.Close()
             parmsConnection.Dispose()
 
-            ' Any error is swallowed, and the function then returns Nothing.
+            ' Any error closes the connection and is shown; the function then returns Nothing.
             Return getScalarValue
         Catch ex As Exception
-
+            If parmsConnection IsNot Nothing Then parmsConnection.Dispose()
+            MsgBox(ex.ToString)
         End Try
 
     End Function
@@ -410,9 +419,10 @@ Partial Public Class helper
     ''' time. Message-board mode returns only the newest comment's raw text.
     ''' </summary>
     Public Shared Function GetComments(prbnbr As Long, Optional msgBoard As Boolean = False)
+        Dim Conn As OleDbConnection = Nothing
         Try
 
-            Dim Conn As New OleDbConnection(Parms.constr)
+            Conn = New OleDbConnection(Parms.constr)
             Dim Command As OleDbCommand
 
             Dim Reader As OleDbDataReader
@@ -498,6 +508,7 @@ Partial Public Class helper
         Catch ex As Exception
             ' After the message box the function returns Nothing.
             MsgBox(ex.ToString)
+            If Conn IsNot Nothing Then Conn.Dispose()
         End Try
 
     End Function
@@ -525,6 +536,8 @@ Partial Public Class helper
 
         newPrbNbr = command.Parameters("@NextPrbNbr").Value
 
+        parmsConnection.Close()
+        parmsConnection.Dispose()
         Return newPrbNbr
 
     End Function
@@ -540,6 +553,8 @@ Partial Public Class helper
         Dim currentTime As Date
         command.Prepare()
         currentTime = decodeSystemTimestamp(command.ExecuteScalar)
+        parmsConnection.Close()
+        parmsConnection.Dispose()
         Return currentTime
     End Function
 
@@ -556,6 +571,8 @@ Partial Public Class helper
 
         command.Prepare()
         version = command.ExecuteScalar
+        parmsConnection.Close()
+        parmsConnection.Dispose()
         Return version
 
     End Function
