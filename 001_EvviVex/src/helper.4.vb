@@ -87,12 +87,13 @@ Partial Public Class helper
     End Function
 
     Shared Function UnLockCall(prbnbr As Integer)
+        Dim lcon As OleDbConnection = Nothing
         Try
 
 
             Dim p As New Parms
             Dim gData As New GetData
-            Dim lcon As New OleDbConnection(Parms.constr())
+            lcon = New OleDbConnection(Parms.constr())
             Dim lsource, bsource, hsource As Object
             Dim lcmd As OleDbCommand
             'added to CallHistTs table
@@ -128,13 +129,16 @@ Partial Public Class helper
 
         Catch ex As Exception
 
+        Finally
+            If lcon IsNot Nothing Then lcon.Dispose()
         End Try
     End Function
 
     Shared Function UpdateCallRecords(prbnbr As Integer, PRBSEV As Double, ext As Integer, durtim As Double, cusnum As String, dept As String, queue As String, mchtyp As String, caltyp As String, cusnme As String, cuscon As String, cusphn As String, calinf As String, calsts As String, calts As String, trksts As String, fldcal As String, sprnme As String, scid As String, commnt As String, bluecmnt As String, assign As Integer, status As String, task As String, menuopt As String, release As String, prog As String, chanam As String, chauid As String, chadpt As String, recall As String, expand As String)
+        Dim con As OleDbConnection = Nothing
         Try
             Dim errWrtr As New ErrorWriter
-            Dim con As New OleDbConnection(Parms.constr())
+            con = New OleDbConnection(Parms.constr())
             con.Open()
             Uasetlibl(con)
             Dim source As String
@@ -256,6 +260,8 @@ Partial Public Class helper
                 MessageBox.Show(String.Format("{0}", ex), "Update Call Records", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
 
+        Finally
+            If con IsNot Nothing Then con.Dispose()
         End Try
     End Function
 
@@ -286,7 +292,9 @@ Partial Public Class helper
             con.Close()
             cmd.Dispose()
         Catch ex As Exception
-
+            MessageBox.Show(String.Format("{0}", ex), "Update Contact Records", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Dispose()
         End Try
 
     End Function
@@ -324,6 +332,8 @@ Partial Public Class helper
         Catch ex As Exception
             ret = False
 
+        Finally
+            con.Dispose()
         End Try
         Return ret
 
@@ -381,6 +391,9 @@ Partial Public Class helper
             End If
         End While
 
+        rdr.Close()
+        cmd.Dispose()
+        _con.Close()
         Return r
     End Function
 
@@ -425,6 +438,8 @@ Partial Public Class helper
             Return "Success"
         Catch ex As Exception
             Return $"Customer change failed at statment {step1}"
+        Finally
+            con.Dispose()
         End Try
 
     End Function
@@ -496,10 +511,11 @@ Partial Public Class helper
         'returns 1 if a document has been attached for this call, otherwise 0
         Dim source As String
         Dim returnVal As Integer = 0
+        Dim con As OleDbConnection = Nothing
         Try
 
             source = String.Format("select count(*) from cmsdocs where cdprob = {0} and cdcno ={1}", prbnbr, cno)
-            Dim con As New OleDbConnection(Parms.constr())
+            con = New OleDbConnection(Parms.constr())
             con.Open()
             Dim cmd As New OleDbCommand(source, con)
             cmd.Prepare()
@@ -512,6 +528,8 @@ Partial Public Class helper
             con.Close()
         Catch ex As Exception
 
+        Finally
+            If con IsNot Nothing Then con.Dispose()
         End Try
         Return returnVal
     End Function
@@ -519,8 +537,9 @@ Partial Public Class helper
     Private Shared Function GetTrackInfo(prbnbr As Int64)
 
         Dim trackcount As Integer
+        Dim tcon As OleDbConnection = Nothing
         Try
-            Dim tcon As New OleDbConnection(Parms.constr())
+            tcon = New OleDbConnection(Parms.constr())
             Dim dateString, source As String
             'new table holds trackfile info 
             Dim newth As New DataTable
@@ -606,6 +625,8 @@ Partial Public Class helper
             Return newth
         Catch ex As Exception
 
+        Finally
+            If tcon IsNot Nothing Then tcon.Dispose()
         End Try
 
 
