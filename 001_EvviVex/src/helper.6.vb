@@ -11,7 +11,7 @@ Partial Public Class helper
     Function postExists(prbnbr As Int64) As Boolean
         Dim myError As New ErrorWriter
         Try
-            Dim m_cn As New OleDb.OleDbConnection(Parms.constr8)
+            Using m_cn As New OleDb.OleDbConnection(Parms.constr8)
             Dim sql As String, m_cmd As OleDbCommand
             sql = "select count(*) from msgbpost where mbpost = " & prbnbr
             m_cmd = New OleDbCommand(sql, m_cn)
@@ -21,6 +21,7 @@ Partial Public Class helper
             m_cmd.Prepare()
             Dim response As Boolean = m_cmd.ExecuteScalar
             Return response
+            End Using
         Catch ex As Exception
             myError.Trap(ex, "postExists")
         End Try
@@ -37,7 +38,7 @@ Partial Public Class helper
                     fixOrEnhancement = "ENHANCEMENT"
             End Select
             If msgboardTopic = 0 Then
-                Dim m_cn As New OleDb.OleDbConnection(Parms.constr8)
+                Using m_cn As New OleDb.OleDbConnection(Parms.constr8)
                 Dim m_cmd As OleDbCommand
                 m_cmd = New OleDbCommand(sql, m_cn)
                 m_cmd.CommandText = sql
@@ -50,8 +51,9 @@ Partial Public Class helper
                 If m_cn.State <> ConnectionState.Open Then m_cn.Open()
                 m_cmd.Prepare()
                 m_cmd.ExecuteNonQuery()
+                End Using
             Else
-                Dim m_cn As New OleDb.OleDbConnection(Parms.constr8)
+                Using m_cn As New OleDb.OleDbConnection(Parms.constr8)
                 Dim m_cmd As OleDbCommand
                 Dim approvalText As String = ""
                 If Approval = True And updatedPost = False Then
@@ -67,6 +69,7 @@ Partial Public Class helper
                 If m_cn.State <> ConnectionState.Open Then m_cn.Open()
                 m_cmd.Prepare()
                 m_cmd.ExecuteNonQuery()
+                End Using
             End If
             Return "Success," & prbnbr
         Catch ex As Exception
@@ -79,7 +82,7 @@ Partial Public Class helper
         Dim myError As New ErrorWriter
         Try
             'msgbfiles mfid, mfseq, mffile) value
-            Dim m_cn As New OleDb.OleDbConnection(Parms.constr8)
+            Using m_cn As New OleDb.OleDbConnection(Parms.constr8)
             Dim seq As Int64 = 1, sql As String
             sql = "select coalesce(max(mfseq)+1,1) from msgbfiles where mfid = " & prbnbr
             Dim m_cmd As New OleDbCommand(sql, m_cn)
@@ -101,6 +104,7 @@ Partial Public Class helper
                 m_cmd.Prepare()
                 m_cmd.ExecuteNonQuery()
             Catch ex As Exception
+                Throw
             End Try
 
             'wite pulse file to disk
@@ -136,6 +140,7 @@ Partial Public Class helper
             If m_cn.State <> ConnectionState.Open Then m_cn.Open()
             m_cmd.Prepare()
             m_cmd.ExecuteNonQuery()
+            End Using
 
         Catch ex As Exception
             myError.Trap(ex, "uploadFiles")
@@ -145,7 +150,7 @@ Partial Public Class helper
     Sub deleteFile(prbnbr As Int64, seq As Int64)
         Dim myError As New ErrorWriter
         Try
-            Dim m_cn As New OleDb.OleDbConnection(Parms.constr8)
+            Using m_cn As New OleDb.OleDbConnection(Parms.constr8)
             Dim sql As String = "", seq1 As Int64 = 1
             Dim m_cmd As New OleDbCommand
 
@@ -156,6 +161,7 @@ Partial Public Class helper
             If m_cn.State <> ConnectionState.Open Then m_cn.Open()
             m_cmd.Prepare()
             m_cmd.ExecuteNonQuery()
+            End Using
 
         Catch ex As Exception
             myError.Trap(ex, "deleteFiles")
@@ -166,7 +172,7 @@ Partial Public Class helper
         Dim myError As New ErrorWriter
         Try
             If postID Like "*[!0-9 ,']*" Then Return False
-            Dim m_cn As New OleDb.OleDbConnection(Parms.constr8)
+            Using m_cn As New OleDb.OleDbConnection(Parms.constr8)
             Dim sql As String
             sql = String.Format("update msgbpost set mbapprove = '{1}' where mbpost in ({0})", postID, Replace(approveStatus, "'", "''"))
 
@@ -177,6 +183,7 @@ Partial Public Class helper
             m_cmd.Prepare()
             m_cmd.ExecuteNonQuery()
             Return True
+            End Using
         Catch ex As Exception
             myError.Trap(ex, "bulkApproveNotification")
         End Try
@@ -186,7 +193,7 @@ Partial Public Class helper
     Sub deleteGA(gaid As Int64)
         Dim myError As New ErrorWriter
         Try
-            Dim m_cn As New OleDb.OleDbConnection(Parms.constr8)
+            Using m_cn As New OleDb.OleDbConnection(Parms.constr8)
             Dim sql As String
             sql = String.Format("delete from edgega where egid = " & gaid)
 
@@ -196,6 +203,7 @@ Partial Public Class helper
             If m_cn.State <> ConnectionState.Open Then m_cn.Open()
             m_cmd.Prepare()
             m_cmd.ExecuteNonQuery()
+            End Using
 
         Catch ex As Exception
             myError.Trap(ex, "deleteGA")
@@ -206,7 +214,7 @@ Partial Public Class helper
         Dim myError As New ErrorWriter
         Try
             setInactives(lastgaid)
-            Dim m_cn As New OleDb.OleDbConnection(Parms.constr8)
+            Using m_cn As New OleDb.OleDbConnection(Parms.constr8)
             Dim sql As String
             sql = String.Format("select * from edgega order by egid")
 
@@ -215,7 +223,7 @@ Partial Public Class helper
             m_cmd.Connection = m_cn
             If m_cn.State <> ConnectionState.Open Then m_cn.Open()
             m_cmd.Prepare()
-            Dim rs As OleDbDataReader = m_cmd.ExecuteReader
+            Using rs As OleDbDataReader = m_cmd.ExecuteReader
             If rs.HasRows Then
                 dtGA.Rows.Clear()
                 Do While rs.Read
@@ -264,6 +272,8 @@ Partial Public Class helper
                     dtGA.Rows.Add(row)
                 Loop
             End If
+            End Using
+            End Using
         Catch ex As Exception
             myError.Trap(ex, "getGAListing")
         End Try
@@ -274,7 +284,7 @@ Partial Public Class helper
         Dim myError As New ErrorWriter
         Dim nextid As Int64 = 1
         Try
-            Dim m_cn As New OleDb.OleDbConnection(Parms.constr8)
+            Using m_cn As New OleDb.OleDbConnection(Parms.constr8)
             Dim sql As String
             sql = String.Format("select coalesce(max(egid),1) from edgega")
 
@@ -284,6 +294,7 @@ Partial Public Class helper
             If m_cn.State <> ConnectionState.Open Then m_cn.Open()
             m_cmd.Prepare()
             nextid = m_cmd.ExecuteScalar + 1
+            End Using
 
         Catch ex As Exception
             myError.Trap(ex, "getNextGAID")
@@ -294,7 +305,7 @@ Partial Public Class helper
     Sub saveGA(id As Long, sev As Long, body As String, system As String, user As String, expire As Long, start As Long, _end As Long, url As String, urltext As String, isNew As Boolean, active As Long, prod As String)
         Dim myError As New ErrorWriter
         Try
-            Dim m_cn As New OleDb.OleDbConnection(Parms.constr8)
+            Using m_cn As New OleDb.OleDbConnection(Parms.constr8)
             Select Case prod
                 Case "Edge Energy", "Edge Energy Dispatch"
                     prod = "U7"
@@ -386,6 +397,7 @@ Partial Public Class helper
                 m_cmd.Prepare()
                 m_cmd.ExecuteNonQuery()
             End If
+            End Using
         Catch ex As Exception
             myError.Trap(ex, "saveGA")
         End Try
@@ -394,7 +406,7 @@ Partial Public Class helper
     Function updateGAStatus(id As Long, status As Long)
         Dim myError As New ErrorWriter
         Try
-            Dim m_cn As New OleDb.OleDbConnection(Parms.constr8)
+            Using m_cn As New OleDb.OleDbConnection(Parms.constr8)
             Dim sql As String
             sql = String.Format("update edgega set egactive = {0}, egtimestamp = CURRENT_TIMESTAMP where egid = {1}", status, id)
             Dim m_cmd As New OleDbCommand(sql, m_cn)
@@ -403,6 +415,7 @@ Partial Public Class helper
             If m_cn.State <> ConnectionState.Open Then m_cn.Open()
             m_cmd.Prepare()
             m_cmd.ExecuteNonQuery()
+            End Using
         Catch ex As Exception
             myError.Trap(ex, "updateGAStatus")
         End Try
