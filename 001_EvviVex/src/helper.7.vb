@@ -4,9 +4,10 @@ Partial Public Class helper
 
     Public Sub setInactives(ByVal lastGaID As Long)
         Dim Err As New ErrorWriter
+        Dim ogconn As OleDb.OleDbConnection = Nothing
         Try
             Dim stale As String = Nothing
-            Dim ogconn = New OleDb.OleDbConnection(CType(Parms.constr8(), String))
+            ogconn = New OleDb.OleDbConnection(CType(Parms.constr8(), String))
             Dim sql As String = String.Format("select egid, egtimestamp, egexpire, egend from edgega where egactive =1")
             Dim ogcmd As OleDb.OleDbCommand = New OleDb.OleDbCommand(sql, ogconn)
             ogcmd.CommandText = sql
@@ -37,6 +38,7 @@ Partial Public Class helper
                     End If
                 End If
             End While
+            ogred.Close()
             ogcmd.Dispose()
             If IsNothing(stale) Then Exit Sub
             If stale.StartsWith(",") Then stale = stale.Substring(1, stale.Length - 1)
@@ -60,6 +62,8 @@ Partial Public Class helper
             ogcmd.ExecuteNonQuery()
         Catch ex As Exception
             Err.Trap(ex, "setInactives", True, Nothing, Nothing)
+        Finally
+            If ogconn IsNot Nothing Then ogconn.Dispose()
         End Try
     End Sub
     Function getThemeColors(themeType As String)
@@ -118,12 +122,14 @@ Partial Public Class helper
             End Try
 
             httpRes = CType(res, System.Net.HttpWebResponse)
+            Try
             If httpRes.StatusCode = 200 Then
 
 
-                Dim reader As System.IO.Stream = req.GetResponse.GetResponseStream
+                Dim reader As System.IO.Stream = res.GetResponseStream
                 Dim mem As System.IO.MemoryStream = New IO.MemoryStream
                 reader.CopyTo(mem)
+                reader.Close()
 
                 Dim fs As IO.FileStream = New IO.FileStream(fullpath, IO.FileMode.Create, IO.FileAccess.Write)
                 mem.WriteTo(fs)
@@ -136,6 +142,9 @@ Partial Public Class helper
             Else
                 Return False
             End If
+            Finally
+                res.Close()
+            End Try
             Return True
         Catch ex2 As UnauthorizedAccessException
             MsgBox(ex2.ToString)
@@ -153,7 +162,7 @@ Partial Public Class helper
             Try
                 IO.File.Copy(fullpath, newPath, True)
             Catch ex As Exception
-
+                MsgBox("Please verify that AldeRia Call Management has been closed prior to running the update.", MsgBoxStyle.Exclamation, "AldeRia Call Management Update Error")
             End Try
         Catch ex As Exception
 
