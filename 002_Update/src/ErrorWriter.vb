@@ -45,14 +45,6 @@ Public Class ErrorWriter
                 .WriteLine()
                 ' Closed before the dialog, so the entry is saved while the modal box waits.
                 .Close()
-                If surpress = False Then
-                    MessageBox.Show("An error has occured and the current process has been terminated." & vbCrLf &
-                                    "If you continue to receive this message, please contact support." & vbCrLf & vbCrLf &
-                                    "The details of the message are as follows:" & vbCrLf & ex.Message,
-                                    "AldeRia CMS " & routine,
-                                    MessageBoxButtons.OK,
-                                    MessageBoxIcon.Error)
-                End If
             End With
 
         Catch ex1 As Exception
@@ -61,6 +53,15 @@ Public Class ErrorWriter
             sw.Dispose()
 
         End Try
+
+        If surpress = False Then
+            MessageBox.Show("An error has occured and the current process has been terminated." & vbCrLf &
+                            "If you continue to receive this message, please contact support." & vbCrLf & vbCrLf &
+                            "The details of the message are as follows:" & vbCrLf & ex.Message,
+                            "AldeRia CMS " & routine,
+                            MessageBoxButtons.OK,
+                            MessageBoxIcon.Error)
+        End If
     End Sub
 
 End Class
