@@ -38,8 +38,11 @@ Public Class FormMain
 
         Text = "AldeRia CMS Update"
 
-        getUpdateHost()
-        download()
+        If getUpdateHost() Then
+            download()
+        Else
+            enableButton()
+        End If
     End Sub
 
     Private Sub download()
@@ -73,6 +76,11 @@ Public Class FormMain
 
     Private Sub DownloadComplete(ByVal sender As Object, ByVal e As AsyncCompletedEventArgs)
         Try
+            If e.Error IsNot Nothing OrElse e.Cancelled Then
+                If e.Error IsNot Nothing Then err.Trap(e.Error, "Download complete", False)
+                enableButton()
+                Exit Sub
+            End If
             Dim strTempfilepath As String = String.Format("{0}\{1}", My.Computer.FileSystem.SpecialDirectories.Temp, filename)
             Dim strfilepath As String = String.Format("{0}\{1}", My.Application.Info.DirectoryPath, filename)
 
@@ -102,7 +110,7 @@ Public Class FormMain
     Private Sub download2()
         Dim webClient2 As New System.Net.WebClient
 
-        If ParseSQLUpdates() Then
+        If ImportSQLStatements() Then
             download3()
         Else
             AddHandler webClient2.DownloadFileCompleted, New System.ComponentModel.AsyncCompletedEventHandler(AddressOf Download2Complete)
@@ -139,6 +147,10 @@ Public Class FormMain
 
     Private Sub Download2Complete(ByVal sender As Object, ByVal e As AsyncCompletedEventArgs)
         Try
+            If e.Error IsNot Nothing OrElse e.Cancelled Then
+                download3()
+                Exit Sub
+            End If
             Dim strTempfilepath As String = String.Format("{0}\{1}", My.Computer.FileSystem.SpecialDirectories.Temp, filename2)
             Dim strfilepath As String = String.Format("{0}\{1}", My.Application.Info.DirectoryPath, filename2)
 
@@ -197,6 +209,11 @@ Public Class FormMain
 
     Private Sub Download3Complete(ByVal sender As Object, ByVal e As AsyncCompletedEventArgs)
         Try
+            If e.Error IsNot Nothing OrElse e.Cancelled Then
+                If e.Error IsNot Nothing Then err.Trap(e.Error, "Download SQL", False)
+                enableButton()
+                Exit Sub
+            End If
             Dim strTempfilepath As String = String.Format("{0}\{1}", My.Computer.FileSystem.SpecialDirectories.Temp, filename3)
             Dim strfilepath As String = String.Format("{0}\{1}", My.Application.Info.DirectoryPath, filename3)
 
@@ -240,6 +257,11 @@ Public Class FormMain
 
     Private Sub Download4Complete(ByVal sender As Object, ByVal e As AsyncCompletedEventArgs)
         Try
+            If e.Error IsNot Nothing OrElse e.Cancelled Then
+                If e.Error IsNot Nothing Then err.Trap(e.Error, "Download SQL", False)
+                enableButton()
+                Exit Sub
+            End If
             Dim strTempfilepath As String = String.Format("{0}\{1}", My.Computer.FileSystem.SpecialDirectories.Temp, filename4)
             Dim strfilepath As String = String.Format("{0}\{1}", My.Application.Info.DirectoryPath, filename4)
 
@@ -283,6 +305,10 @@ Public Class FormMain
 
     Private Sub Download5Complete(ByVal sender As Object, ByVal e As AsyncCompletedEventArgs)
         Try
+            If e.Error IsNot Nothing OrElse e.Cancelled Then
+                If e.Error IsNot Nothing Then err.Trap(e.Error, "Download SQL", False)
+                Exit Sub
+            End If
             Dim strTempfilepath As String = String.Format("{0}\{1}", My.Computer.FileSystem.SpecialDirectories.Temp, filename5)
             Dim strfilepath As String = String.Format("{0}\{1}", My.Application.Info.DirectoryPath, filename5)
 
@@ -346,7 +372,7 @@ Public Class FormMain
             Next
 
         Catch ex As Exception
-            If err.ToString.Contains("pipes") = False Then err.Trap(ex, "Parse SQL", False)
+            If ex.ToString.Contains("pipes") = False Then err.Trap(ex, "Parse SQL", False)
         Finally
             cmd.Dispose()
             conn.Dispose()
@@ -416,7 +442,12 @@ Public Class FormMain
 
             success = True
         Catch ex As Exception
+            err.Trap(ex, "Import SQL Statements", True)
             success = False
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            cmd3.Dispose()
+            conn3.Dispose()
         End Try
         Return success
     End Function
@@ -486,9 +517,14 @@ Public Class FormMain
 
             dr.Close()
             conn.Close()
+            success = True
 
         Catch ex As Exception
             err.Trap(ex, "Get Update Server Information", False)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            cmd.Dispose()
+            conn.Dispose()
         End Try
 
         Return success

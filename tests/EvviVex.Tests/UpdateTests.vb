@@ -49,17 +49,21 @@ Public Class UpdateTests
         For Each n In names.Skip(1)
             File.Delete(Path.Combine(dir, n))
         Next
+        ' An update script on the IBM i, run against the local database.
+        Sql("insert into update_scripts (us_package, us_uid, us_sql) values ('CMS', 1, 'insert into DBUpdates (db_lastUSuid) values (424242)')")
         Try
             Dim f As New Global.Update.FormMain
             Run(f, Function() names.All(Function(n) File.Exists(Path.Combine(dir, n))))
             Assert.Equal("YOUR_PASSWORD", f.GetType().GetField("_password", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
             Assert.Null(said)
+            Assert.Equal(1L, CLng(Sql("select count(*) from DBUpdates where db_lastUSuid = 424242", "data")))
             Dim web As New WebClient With {.Credentials = New NetworkCredential("update_user", "YOUR_PASSWORD")}
             For Each n In names
                 Assert.Equal(web.DownloadData("http://updates.example/CMS/" & n), File.ReadAllBytes(Path.Combine(dir, n)))
             Next
         Finally
             File.WriteAllBytes(exe, keep)
+            Sql("delete from update_scripts; delete from data.DBUpdates where db_lastUSuid = 424242")
         End Try
     End Sub
 
