@@ -124,6 +124,12 @@ Partial Public Class helper
 
             ' CInt throws on a non-numeric copies value, and the Catch reports it.
             p.Print(CInt(copies), False, printer, False)
+            prntFont.Dispose()
+            prntFontBold.Dispose()
+            prntFontB10.Dispose()
+            prntFontB10B.Dispose()
+            prntFontB12.Dispose()
+            prntFontB12B.Dispose()
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
