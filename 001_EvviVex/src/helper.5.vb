@@ -701,6 +701,7 @@ Partial Public Class helper
                 Loop
             End If
             reader.Close()
+            conn.Close()
         Catch ex As Exception
             err.Trap(ex, "getNotificationProds", True, Nothing, Nothing)
         End Try
