@@ -1,4 +1,0 @@
-Partial Class FilterCalls
-    Inherits System.Windows.Forms.Form
-
-End Class
