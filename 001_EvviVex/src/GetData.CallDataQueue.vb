@@ -19,9 +19,9 @@ Partial Public Class GetData
         Dim dr As OleDbDataReader
         Dim sql As String
         Dim ts As String = My.Settings.updatets
-        Dim secondDT As String = Nothing
+        Dim changedPrbnbrs As String = Nothing
 
-        Dim importantField As Boolean = False
+        Dim isNewRow As Boolean = False
         Dim s As Integer = 0
         Dim stmp As String
         Dim timeStampField As String = ""
@@ -63,10 +63,10 @@ Partial Public Class GetData
                         If Not IsNumeric(p) Then Continue Do
                         ' Nothing and an empty string compare equal here. So the first number goes
                         ' in without a leading comma, for example "101,102,105".
-                        If secondDT <> Nothing Then
-                            secondDT = secondDT & "," & p
+                        If changedPrbnbrs <> Nothing Then
+                            changedPrbnbrs = changedPrbnbrs & "," & p
                         Else
-                            secondDT = secondDT & p
+                            changedPrbnbrs = changedPrbnbrs & p
                         End If
                     Loop
                 End If
@@ -75,8 +75,8 @@ Partial Public Class GetData
                 timeStampField = "closedCalls"
                 ' When nothing changed, the closed-call and main queries are skipped and only the
                 ' final save runs.
-                If secondDT <> Nothing Then
-                    sql = $"select prbnbr from callhist where calsts = 'C' and prbnbr in({secondDT})"
+                If changedPrbnbrs <> Nothing Then
+                    sql = $"select prbnbr from callhist where calsts = 'C' and prbnbr in({changedPrbnbrs})"
                     cmd = New OleDbCommand(sql, conn)
                     cmd.Prepare()
                     dr = cmd.ExecuteReader
@@ -94,7 +94,7 @@ Partial Public Class GetData
                     ' Pulls only changed calls still pending, ordered by severity then number.
                     ' sprnme comes from the call's first track entry (TCOUNT = 1). cmdocs counts
                     ' document rows for this call and customer.
-                    sql = $"select prbnbr,CH#EFA,CHMAIL,major,CH#EFB,CUSNUM,CHAUID,PRBSEV,FUPIND,TRKCNT,CALINF,MCHTYP,CUSNME,CUSCON,QUEUE,CALTYP,CHTOPN,CHDOPN,CALSTS,CUSPHN,PHNEXT,CHUDF3,CHUDF4,CHUDF5,CHUDF7,CHUDF1,CH#EF1,CH#EF2,CH#EF3,CH#EF4,SCID,time,date,APRBNR,INTCNT,CHSTRN,CHBRKL,CHRTCC,CUSARA,CHUDF9,optfl1,optfl2,rmtown,ch#ef4,chudf2,  (SELECT sprnme FROM calltrack WHERE prbnbr = t1.prbnbr and TCOUNT = 1) as sprnme, (select count(*) from cmsdocs where cdprob = prbnbr and cdcno = cusnum) as cmdocs  from callhist as t1 where prbnbr in ( {secondDT} ) and calsts ='P' order by prbsev,prbnbr"
+                    sql = $"select prbnbr,CH#EFA,CHMAIL,major,CH#EFB,CUSNUM,CHAUID,PRBSEV,FUPIND,TRKCNT,CALINF,MCHTYP,CUSNME,CUSCON,QUEUE,CALTYP,CHTOPN,CHDOPN,CALSTS,CUSPHN,PHNEXT,CHUDF3,CHUDF4,CHUDF5,CHUDF7,CHUDF1,CH#EF1,CH#EF2,CH#EF3,CH#EF4,SCID,time,date,APRBNR,INTCNT,CHSTRN,CHBRKL,CHRTCC,CUSARA,CHUDF9,optfl1,optfl2,rmtown,ch#ef4,chudf2,  (SELECT sprnme FROM calltrack WHERE prbnbr = t1.prbnbr and TCOUNT = 1) as sprnme, (select count(*) from cmsdocs where cdprob = prbnbr and cdcno = cusnum) as cmdocs  from callhist as t1 where prbnbr in ( {changedPrbnbrs} ) and calsts ='P' order by prbsev,prbnbr"
                     cmd = New OleDbCommand(sql, conn)
                     cmd.Prepare()
                     dr = cmd.ExecuteReader
@@ -103,8 +103,8 @@ Partial Public Class GetData
                         ' existing calls by problem number. Find needs a primary key on the table.
                         dtaCh.Fill(dtCallHistory)
                         Do While dr.Read()
-                            Dim changedCategory As Boolean = False
-                            importantField = False
+                            Dim datesCleared As Boolean = False
+                            isNewRow = False
                             drCallHistory = dtCallHistory.Rows.Find(New Object() {dr("prbnbr")})
                             If drCallHistory IsNot Nothing Then
                                 ' A target or due date cleared at the source (zero) while the
@@ -112,9 +112,9 @@ Partial Public Class GetData
                                 ' The assignments below only set TargetDate and DueDate when the
                                 ' source value is nonzero, so updating the row in place would keep
                                 ' the old date.
-                                If dr("CH#EFA") = 0 And Not drCallHistory.IsTargetDateNull Then changedCategory = True
-                                If dr("CH#EFB") = 0 And Not drCallHistory.IsDueDateNull Then changedCategory = True
-                                If changedCategory Then
+                                If dr("CH#EFA") = 0 And Not drCallHistory.IsTargetDateNull Then datesCleared = True
+                                If dr("CH#EFB") = 0 And Not drCallHistory.IsDueDateNull Then datesCleared = True
+                                If datesCleared Then
                                     drCallHistory.Delete()
                                     dtaCh.Update(drCallHistory)
 
@@ -128,7 +128,7 @@ Partial Public Class GetData
                             If drCallHistory Is Nothing Then
                                 ' Marks a row that is not yet in the table, so it is added before
                                 ' saving.
-                                importantField = True
+                                isNewRow = True
                                 drCallHistory = dtCallHistory.NewCALLHISTRow
                             End If
 
@@ -293,7 +293,7 @@ Partial Public Class GetData
                             End If
                             ' Only rows built new here are added. The row is saved at once, so
                             ' calls processed before an error are kept.
-                            If importantField Then dtCallHistory.Rows.Add(drCallHistory)
+                            If isNewRow Then dtCallHistory.Rows.Add(drCallHistory)
                             dtaCh.Update(drCallHistory)
                             s += 1
                             ' Percentage of pending calls processed, for example 30 of 120 gives
@@ -324,17 +324,17 @@ Partial Public Class GetData
                     Do While dr.Read()
                         Dim p As String = dr("prbnbr")
                         If Not IsNumeric(p) Then Continue Do
-                        If secondDT <> Nothing Then
-                            secondDT = secondDT & "," & p
+                        If changedPrbnbrs <> Nothing Then
+                            changedPrbnbrs = changedPrbnbrs & "," & p
                         Else
-                            secondDT = secondDT & p
+                            changedPrbnbrs = changedPrbnbrs & p
                         End If
                     Loop
                 End If
                 dr.Close()
                 cmd.Dispose()
-                If secondDT <> Nothing Then
-                    sql = $"select prbnbr from callhist where calsts = 'C' and prbnbr in({secondDT})"
+                If changedPrbnbrs <> Nothing Then
+                    sql = $"select prbnbr from callhist where calsts = 'C' and prbnbr in({changedPrbnbrs})"
                     cmd = New OleDbCommand(sql, conn)
                     cmd.Prepare()
                     dr = cmd.ExecuteReader
@@ -346,7 +346,7 @@ Partial Public Class GetData
                     dr.Close()
                     cmd.Dispose()
 
-                    sql = $"select prbnbr,CH#EFA,CHMAIL,major,CH#EFB,CUSNUM,CHAUID,PRBSEV,FUPIND,TRKCNT,CALINF,MCHTYP,CUSNME,CUSCON,QUEUE,CALTYP,CHTOPN,CHDOPN,CALSTS,CUSPHN,PHNEXT,CHUDF3,CHUDF4,CHUDF5,CHUDF7,CHUDF1,CH#EF1,CH#EF2,CH#EF3,CH#EF4,SCID,time,date,APRBNR,INTCNT,CHSTRN,CHBRKL,CHRTCC,CUSARA,CHUDF9,optfl1,optfl2,rmtown,ch#ef4,chudf2,  (SELECT sprnme FROM calltrack WHERE prbnbr = t1.prbnbr and TCOUNT = 1) as sprnme, (select count(*) from cmsdocs where cdprob = prbnbr and cdcno = cusnum) as cmdocs  from callhist as t1 where prbnbr in ( {secondDT} ) and calsts ='P' order by prbsev,prbnbr"
+                    sql = $"select prbnbr,CH#EFA,CHMAIL,major,CH#EFB,CUSNUM,CHAUID,PRBSEV,FUPIND,TRKCNT,CALINF,MCHTYP,CUSNME,CUSCON,QUEUE,CALTYP,CHTOPN,CHDOPN,CALSTS,CUSPHN,PHNEXT,CHUDF3,CHUDF4,CHUDF5,CHUDF7,CHUDF1,CH#EF1,CH#EF2,CH#EF3,CH#EF4,SCID,time,date,APRBNR,INTCNT,CHSTRN,CHBRKL,CHRTCC,CUSARA,CHUDF9,optfl1,optfl2,rmtown,ch#ef4,chudf2,  (SELECT sprnme FROM calltrack WHERE prbnbr = t1.prbnbr and TCOUNT = 1) as sprnme, (select count(*) from cmsdocs where cdprob = prbnbr and cdcno = cusnum) as cmdocs  from callhist as t1 where prbnbr in ( {changedPrbnbrs} ) and calsts ='P' order by prbsev,prbnbr"
 
                     cmd = New OleDbCommand(sql, conn)
                     cmd.Prepare()
@@ -354,15 +354,15 @@ Partial Public Class GetData
                     If dr.HasRows Then
                         dtaCh.Fill(dtCallHistory)
                         Do While dr.Read()
-                            Dim changedCategory As Boolean = False
-                            importantField = False
+                            Dim datesCleared As Boolean = False
+                            isNewRow = False
                             ' Same cleared-date rule as the progress branch. A row is rebuilt when
                             ' its target or due date was zeroed at the source.
                             drCallHistory = dtCallHistory.Rows.Find(New Object() {dr("prbnbr")})
                             If drCallHistory IsNot Nothing Then
-                                If dr("CH#EFA") = 0 And Not drCallHistory.IsTargetDateNull Then changedCategory = True
-                                If dr("CH#EFB") = 0 And Not drCallHistory.IsDueDateNull Then changedCategory = True
-                                If changedCategory Then
+                                If dr("CH#EFA") = 0 And Not drCallHistory.IsTargetDateNull Then datesCleared = True
+                                If dr("CH#EFB") = 0 And Not drCallHistory.IsDueDateNull Then datesCleared = True
+                                If datesCleared Then
                                     drCallHistory.Delete()
                                     dtaCh.Update(drCallHistory)
 
@@ -373,7 +373,7 @@ Partial Public Class GetData
                             ' saved.
                             drCallHistory = dtCallHistory.Rows.Find(New Object() {dr("prbnbr")})
                             If drCallHistory Is Nothing Then
-                                importantField = True
+                                isNewRow = True
                                 drCallHistory = dtCallHistory.NewCALLHISTRow
                             End If
 
@@ -508,7 +508,7 @@ Partial Public Class GetData
                                 drCallHistory.docs = ""
                             End If
 
-                            If importantField Then dtCallHistory.Rows.Add(drCallHistory)
+                            If isNewRow Then dtCallHistory.Rows.Add(drCallHistory)
                             dtaCh.Update(drCallHistory)
 
 

@@ -255,9 +255,9 @@ Partial Public Class GetData
 
                     ' rework and originalCall are set only when the column is numeric; otherwise
                     ' they keep the column default.
-                    If IsNumeric(sdr.Item("rmtown")) = True Then chrw.rework = New Decimal(CLng(sdr.Item("rmtown")))
+                    If IsNumeric(sdr.Item("rmtown")) = True Then chrw.rework = CLng(sdr.Item("rmtown"))
 
-                    If IsNumeric(sdr.Item("Ch#ef4")) = True Then chrw.originalCall = New Decimal(CLng(sdr.Item("ch#ef4")))
+                    If IsNumeric(sdr.Item("Ch#ef4")) = True Then chrw.originalCall = CLng(sdr.Item("ch#ef4"))
 
                     chdt.Rows.Add(chrw)
                 End While
@@ -378,7 +378,6 @@ Partial Public Class GetData
     End Function
     Public Function GetComments(prbnbr)
         'get comments for a call
-        Dim comnts As String
 
         Try
             Dim con As OleDbConnection = New OleDbConnection(Parms.constr)
@@ -406,7 +405,7 @@ Partial Public Class GetData
                     'them below is a string
                     ts = helper.DDate(ts)
 
-                    Dim tockie As String = String.Format("{0} - {1}", sdr.Item("USRID"), ts)
+                    Dim stampLine As String = String.Format("{0} - {1}", sdr.Item("USRID"), ts)
 
                     ' Each comment is followed by a "USRID - stamp" line. A row with no comment
                     ' text adds only the stamp line. With no rows, ncm is never assigned and the
@@ -414,10 +413,10 @@ Partial Public Class GetData
                     If sdr.Item("CMMNT") <> Nothing Or sdr.Item("CMMNT") <> "" Then
                         ncm = ncm + sdr.Item("CMMNT")
                         ncm = ncm & vbCrLf
-                        ncm = ncm + tockie
+                        ncm = ncm + stampLine
                         ncm = ncm & vbCrLf
                     Else
-                        ncm = ncm + tockie
+                        ncm = ncm + stampLine
                         ncm = ncm & vbCrLf
                     End If
 
@@ -428,8 +427,7 @@ Partial Public Class GetData
             sdr.Close()
             con.Close()
             con.Dispose()
-            comnts = ncm
-            Return comnts
+            Return ncm
         Catch ex As Exception
             err.Trap(ex, "GetCommentInfo", True, Nothing, Nothing)
         End Try

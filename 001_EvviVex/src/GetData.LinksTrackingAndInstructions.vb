@@ -106,41 +106,41 @@ Partial Public Class GetData
 
             ' DISTINCT compares every listed column, so a problem number can still appear more
             ' than once if any of its other columns differ.
-            Dim queuSQL = "SELECT DISTINCT PRBNBR,TRKSTS,DATMTH,DATDAY,TIMCAL,DURTIM,SPRNME,TCOUNT,DEPT#,PRBSEV,TRKQUE,TRKPQ FROM CALLTRACK " & _
+            Dim trackSQL = "SELECT DISTINCT PRBNBR,TRKSTS,DATMTH,DATDAY,TIMCAL,DURTIM,SPRNME,TCOUNT,DEPT#,PRBSEV,TRKQUE,TRKPQ FROM CALLTRACK " & _
                            "WHERE PRBNBR in(select prbnbr from CALLBUSY)"
 
-            Dim queuCommand As New OleDbCommand(queuSQL, cn)
-            queuCommand.Connection = cn
+            Dim trackCommand As New OleDbCommand(trackSQL, cn)
+            trackCommand.Connection = cn
             cn.Open()
-            queuCommand.Prepare()
+            trackCommand.Prepare()
 
-            Dim queuReader As OleDbDataReader = queuCommand.ExecuteReader
+            Dim trackReader As OleDbDataReader = trackCommand.ExecuteReader
 
 
             Dim dt As DateTime
 
-            While queuReader.Read
+            While trackReader.Read
 
                 CallTrackRows = calltrack.NewCallTrackRow
 
 
-                CallTrackRows.prbnbr = queuReader("PRBNBR")
-                Dim ltrkid As Integer = queuReader("PRBNBR")
+                CallTrackRows.prbnbr = trackReader("PRBNBR")
+                Dim ltrkid As Integer = trackReader("PRBNBR")
 
 
-                CallTrackRows.TRKSTS = queuReader("TRKSTS")
-                CallTrackRows.sprname = queuReader("SPRNME")
-                CallTrackRows.dept = queuReader("DEPT#")
+                CallTrackRows.TRKSTS = trackReader("TRKSTS")
+                CallTrackRows.sprname = trackReader("SPRNME")
+                CallTrackRows.dept = trackReader("DEPT#")
                 ' Stored as text with two decimals and thousands grouping, so 3 becomes "3.00" and
                 ' 1234 becomes "1,234.00".
-                CallTrackRows.prbsev = FormatNumber(queuReader("PRBSEV"), 2)
-                CallTrackRows.trkque = queuReader("TRKQUE")
-                CallTrackRows.trkpq = queuReader("TRKPQ")
-                CallTrackRows.trckcount = queuReader("TCOUNT")
+                CallTrackRows.prbsev = FormatNumber(trackReader("PRBSEV"), 2)
+                CallTrackRows.trkque = trackReader("TRKQUE")
+                CallTrackRows.trkpq = trackReader("TRKPQ")
+                CallTrackRows.trckcount = trackReader("TCOUNT")
 
 
-                trkdate = queuReader("DATDAY")
-                trkmonth = queuReader("DATMTH")
+                trkdate = trackReader("DATDAY")
+                trkmonth = trackReader("DATMTH")
 
                 ' The year and month sit at different offsets depending on how long DATMTH is.
                 ' "202403" gives month "03" and year "2024". A seven-character value such as
@@ -148,16 +148,16 @@ Partial Public Class GetData
                 ' "24-03" gives month "03" and year "24".
                 Select Case trkmonth.Length
                     Case 6
-                        trkmonth = queuReader("DATMTH").ToString.Substring(4, 2)
-                        trkyear = queuReader("DATMTH").ToString.Substring(0, 4)
+                        trkmonth = trackReader("DATMTH").ToString.Substring(4, 2)
+                        trkyear = trackReader("DATMTH").ToString.Substring(0, 4)
                     Case Is > 6
-                        trkmonth = queuReader("DATMTH").ToString.Substring(5, 2)
-                        trkyear = queuReader("DATMTH").ToString.Substring(0, 4)
+                        trkmonth = trackReader("DATMTH").ToString.Substring(5, 2)
+                        trkyear = trackReader("DATMTH").ToString.Substring(0, 4)
                     ' A value shorter than five characters makes Substring throw, and the whole
                     ' refresh is then abandoned in the handler below.
                     Case Else
-                        trkmonth = queuReader("DATMTH").ToString.Substring(3, 2)
-                        trkyear = queuReader("DATMTH").ToString.Substring(0, 2)
+                        trkmonth = trackReader("DATMTH").ToString.Substring(3, 2)
+                        trkyear = trackReader("DATMTH").ToString.Substring(0, 2)
 
                 End Select
 
@@ -168,8 +168,8 @@ Partial Public Class GetData
 
                 CallTrackRows.trkdate = sdate
 
-                CallTrackRows.trktime = queuReader("timcal")
-                Dim trktim As String = queuReader("durtim")
+                CallTrackRows.trktime = trackReader("timcal")
+                Dim trktim As String = trackReader("durtim")
                 CallTrackRows.trkdur = trktim
 
 
@@ -179,8 +179,8 @@ Partial Public Class GetData
 
             calltracka.Update(calltrack)
 
-            queuReader.Close()
-            queuCommand.Dispose()
+            trackReader.Close()
+            trackCommand.Dispose()
             cn.Close()
             cn.Dispose()
 

@@ -14,10 +14,7 @@ Partial Public Class GetData
 
         Dim daTrack As New DataTableAdapters.CallTrackTableAdapter
 
-        Dim todaysdate As String
-        Dim dtoday = DateAndTime.Today
-        dtoday = dtoday.AddYears(-1)
-        todaysdate = dtoday.ToString("yyyyMMdd")
+        Dim trkdate As String
 
         Try
             Dim trkRow As Data.CallTrackRow
@@ -106,12 +103,11 @@ Partial Public Class GetData
 
 
                     End If
-                    ' Builds a month/day/year string, for example "03/15/2024". This reuses the
-                    ' todaysdate variable.
-                    todaysdate = $"{mth}/{day}/{yr}"
+                    ' Builds a month/day/year string, for example "03/15/2024".
+                    trkdate = $"{mth}/{day}/{yr}"
 
 
-                    trkRow.trkdate = todaysdate
+                    trkRow.trkdate = trkdate
                     trkRow.trktime = reader("timcal")
                     Dim duration As String = reader("durtim")
 
@@ -301,11 +297,11 @@ Partial Public Class GetData
                         row.caltyp = Trim(reader("CALTYP"))
 
                         Dim time As String = DecodeTime(reader("CHTOPN"))
-                        Dim todaysdate As String = DecodeDate(reader("CHDOPN"))
+                        Dim opendate As String = DecodeDate(reader("CHDOPN"))
 
                         ' Parsed with the current culture. A value that cannot be parsed throws,
                         ' and since the local copy was already deleted, the call is left absent.
-                        Dim dts As Date = Date.Parse(Trim($"{todaysdate} {time}"))
+                        Dim dts As Date = Date.Parse(Trim($"{opendate} {time}"))
                         row.CHDOPN = dts
                         row.CALSTS = Trim(reader("CALSTS"))
 
@@ -360,10 +356,9 @@ Partial Public Class GetData
 
                         row.ptflist = reader("INTCNT")
 
-                        Dim msgr As Object = reader("CHSTRN")
                         ' "0" and "1" are the only recognised codes. Anything else gives -1 and
                         ' blank text.
-                        Select Case msgr
+                        Select Case reader("CHSTRN")
                             Case "0"
                                 row.MsgBoard = 0
                                 row.MsgBoardText = "Message board needed"
@@ -377,8 +372,7 @@ Partial Public Class GetData
                         End Select
                         row.category = Trim(reader("CHBRKL"))
 
-                        Dim drop As Object = reader("CHRTCC")
-                        Select Case drop
+                        Select Case reader("CHRTCC")
                             Case "0"
                                 row.Documentation = 0
                                 row.DocText = "Documentation needed"

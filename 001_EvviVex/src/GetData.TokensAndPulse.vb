@@ -344,9 +344,9 @@ Partial Public Class GetData
             For Each row As DataRow In pulseData.Rows
                 ' The post ID is used as the call's problem number.
                 id = row("postID")
-                Dim cmd As String = "select queue from callhist where prbnbr = " & row("postID")
-                Dim getq As New OleDbCommand(cmd, con)
-                getq.CommandText = cmd
+                Dim sql As String = "select queue from callhist where prbnbr = " & row("postID")
+                Dim getq As New OleDbCommand(sql, con)
+                getq.CommandText = sql
                 getq.Connection = con
                 ' One connection is opened on the first row and reused for the rest.
                 If con.State <> ConnectionState.Open Then
