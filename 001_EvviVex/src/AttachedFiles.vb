@@ -5,7 +5,6 @@ Imports Microsoft.Office.Interop
 Imports System.Net
 Imports System.IO.Compression
 Imports System.Web
-Imports self = System.Windows.Forms.Control
 Imports System.IO
 
 Public Class AttachedFiles
@@ -254,19 +253,19 @@ Public Class AttachedFiles
         Try
 
             Dim posted As New ListViewItem
-            Dim durand As Long = 3
+            Dim retryCount As Long = 3
 
-            Dim posts As String = Nothing
+            Dim existingFiles As String = Nothing
             Dim files() As String
             Dim filepath As String = Nothing
             For Each itm As ListViewItem In ListViewDocs.Items
-                If IsNothing(posts) Then
+                If IsNothing(existingFiles) Then
                     ' Builds "name-size" entries from the list, with underscores shown as spaces,
                     ' for example "report v1.pdf-12 KB". The attachment loop uses them to skip
                     ' files already on the call.
-                    posts = String.Format("{0}-{1}", itm.SubItems(1).Text.Replace("_", " "), itm.SubItems(2).Text)
+                    existingFiles = String.Format("{0}-{1}", itm.SubItems(1).Text.Replace("_", " "), itm.SubItems(2).Text)
                 Else
-                    posts = String.Format("{0},{1}", posts, String.Format("{0}-{1}", itm.SubItems(1).Text.Replace("_", " "), itm.SubItems(2).Text))
+                    existingFiles = String.Format("{0},{1}", existingFiles, String.Format("{0}-{1}", itm.SubItems(1).Text.Replace("_", " "), itm.SubItems(2).Text))
                 End If
             Next
 
@@ -286,15 +285,15 @@ Public Class AttachedFiles
 
                         ' Outlook attachment collections are 1-based.
                         For f As Integer = 1 To attachments
-' Retry target. durand starts at 3, so the retry runs at most once: after the increment to 4, a
+' Retry target. retryCount starts at 3, so the retry runs at most once: after the increment to 4, a
 ' second failure skips this attachment without saving it.
 RetryAttachment:
                             Dim filename As String = em.Attachments(f).FileName
                             Dim filesize As Long = em.Attachments(f).Size
                             Dim ispresent As Boolean = False
 
-                            If Not IsNothing(posts) Then
-                                Dim filesarray() As String = posts.Split(",")
+                            If Not IsNothing(existingFiles) Then
+                                Dim filesarray() As String = existingFiles.Split(",")
                                 For Each flist In filesarray
                                     Dim fl As String = flist(0)
                                     Dim fs As String = flist(1)
@@ -315,7 +314,7 @@ RetryAttachment:
                                 em.Attachments(f).SaveAsFile(filepath)
                                 att.Add(filepath)
                             Catch ex As Exception
-                                If durand <= 3 Then
+                                If retryCount <= 3 Then
                                     Try
                                         ' Before retrying, this removes any temp files that start
                                         ' with the attachment's base name. Errors here are ignored
@@ -331,7 +330,7 @@ RetryAttachment:
                                     End Try
 
 
-                                    durand += 1
+                                    retryCount += 1
                                     GoTo RetryAttachment
                                 End If
 
@@ -677,13 +676,13 @@ RetryAttachment:
                 wClient.UploadString(uriString, String.Format("topicid={0}&filename={1}", topicID, Path.GetFileName(fileName)))
             End Using
 
-            Return String.Format("Success")
+            Return "Success"
 
 
         Catch ex As Exception
             Dim err As New ErrorWriter
             err.Trap(ex, "UpdateMessageBoardDocs")
-            Return String.Format("Failed,{0}", 0)
+            Return "Failed,0"
         End Try
 
     End Function
@@ -700,7 +699,7 @@ RetryAttachment:
             For Each cc As Control In c.Controls
                 ' Only the direct children of a GroupBox are themed, one level below the form.
                 If c.GetType = GetType(GroupBox) Then
-                    For Each control As self In c.Controls
+                    For Each control As Control In c.Controls
                         control.BackColor = Color.FromArgb(37, 37, 38)
                         control.ForeColor = Color.FromName(clrs(3))
                     Next

@@ -251,10 +251,8 @@ Public Class CallMessages
     Private Sub setTheme()
         Dim helper As New helper
         Dim theme_info() As String
-        Dim dType As String
 
-        dType = "dark"
-        theme_info = CType(helper.getThemeColors(dType), String())
+        theme_info = CType(helper.getThemeColors("dark"), String())
 
         Me.BackColor = System.Drawing.Color.FromArgb(37, 37, 38)
 

@@ -12,17 +12,13 @@ Public Class Email
     ''' Try, so a failure there is passed to err.Trap.
     ''' </summary>
     Private Sub SendEmail()
-        Dim e As String
-
         Try
             Dim mFrom As New Net.Mail.MailAddress(My.Settings.email)
             Dim mTo As New Net.Mail.MailAddress(TextTo.Text)
             Using mail As New System.Net.Mail.MailMessage(mFrom, mTo), SmtpClient As New System.Net.Mail.SmtpClient(My.Settings.smtpserver, CInt(My.Settings.smtpport))
             Dim NetCred As New System.Net.NetworkCredential(My.Settings.smtpuser, My.Settings.smtppw)
-            ' The body is sent exactly as typed.
-            e = TextBody.Text
             mail.Subject = TextSubject.Text
-            mail.Body = e
+            mail.Body = TextBody.Text
             ' An empty BCC adds no recipient; Add also accepts a comma-separated list.
             If TextBcc.Text <> "" Then
                 mail.Bcc.Add(TextBcc.Text)

@@ -826,7 +826,6 @@ Partial Public Class FilterCalls
             End If
         End If
 
-        Dim strTemp As String = My.Settings.WatchProds
         With My.Settings
             ' This second Save writes the rebuilt list. Without it, the stored value would stay at
             ' the cleared state saved at the top of the method.

@@ -384,24 +384,24 @@ Public Class Notifications
 
 
     Private Sub setTheme()
-        Dim theme As New helper
+        Dim h As New helper
         Dim colors As String()
-        colors = theme.getThemeColors("dark")
-        Dim requestThemeBack As Color = Color.FromArgb(37, 37, 38)
+        colors = h.getThemeColors("dark")
+        Dim themeBack As Color = Color.FromArgb(37, 37, 38)
 
-        Dim requestTheme As Color = Color.FromName(colors(3))
-        Me.BackColor = requestThemeBack
+        Dim themeFore As Color = Color.FromName(colors(3))
+        Me.BackColor = themeBack
 
         For Each control As Control In Controls
-            control.BackColor = requestThemeBack
-            control.ForeColor = requestTheme
+            control.BackColor = themeBack
+            control.ForeColor = themeFore
             For Each subControl As Control In control.Controls
                 ' Only GroupBox children are recolored; children of other containers keep their
                 ' colors.
                 If control.GetType() Is GetType(GroupBox) Then
                     For Each con As Control In control.Controls
-                        con.BackColor = requestThemeBack
-                        con.ForeColor = requestTheme
+                        con.BackColor = themeBack
+                        con.ForeColor = themeFore
                     Next
                 End If
             Next

@@ -12,7 +12,7 @@ Public Class PrinterSelection
         Next
 
         Try
-            CheckPrintParts.Visible = sPartsList
+            CheckPrintParts.Visible = bShowParts
 
             ' The saved printer wins over DefaultPrinter. IndexOf returns -1 for a name that is
             ' not installed, which leaves no selection.
@@ -39,7 +39,7 @@ Public Class PrinterSelection
     End Sub
 
     Private bEval As Boolean
-    Private sPartsList As Boolean
+    Private bShowParts As Boolean
     Private bPrintParts As Boolean
     Private bPrintTracking As Boolean
     Private sPrinter As String
@@ -68,7 +68,7 @@ Public Class PrinterSelection
     End Property
     Public WriteOnly Property ShowParts As Boolean
         Set(ByVal value As Boolean)
-            sPartsList = value
+            bShowParts = value
         End Set
     End Property
     Public ReadOnly Property PrintPartsList As Boolean
@@ -121,15 +121,15 @@ Public Class PrinterSelection
         Dim h As New helper
         Dim s() As String
         s = h.getThemeColors("dark")
-        Me.BackColor = Drawing.Color.FromArgb(CInt(37), CInt(37), CInt(38))
+        Me.BackColor = Drawing.Color.FromArgb(37, 37, 38)
 
         For Each c As Control In Me.Controls
-            c.BackColor = Drawing.Color.FromArgb(CInt(37), CInt(37), CInt(38))
+            c.BackColor = Drawing.Color.FromArgb(37, 37, 38)
             c.ForeColor = Drawing.Color.FromName(s(3))
             For Each d As Control In c.Controls
                 If c.GetType Is GetType(GroupBox) Then
                     For Each r As Control In c.Controls
-                        r.BackColor = Drawing.Color.FromArgb(CInt(37), CInt(37), CInt(38))
+                        r.BackColor = Drawing.Color.FromArgb(37, 37, 38)
                         r.ForeColor = Drawing.Color.FromName(s(3))
                     Next
                 End If

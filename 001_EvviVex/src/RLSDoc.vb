@@ -76,15 +76,15 @@ Public Class RLSDoc
     Private Sub setTheme()
         Dim helper As New helper
         Dim theme() As String = helper.getThemeColors("dark")
-        Me.BackColor = Color.FromArgb(CType(CType(37, Byte), Integer), CType(CType(37, Byte), Integer), CType(CType(38, Byte), Integer))
+        Me.BackColor = Color.FromArgb(37, 37, 38)
         For Each ChildControl As Control In Me.Controls
-            ChildControl.BackColor = Color.FromArgb(CType(CType(37, Byte), Integer), CType(CType(37, Byte), Integer), CType(CType(38, Byte), Integer))
+            ChildControl.BackColor = Color.FromArgb(37, 37, 38)
             ChildControl.ForeColor = Color.FromName(theme(3))
             ' Group boxes hold the combos and checkbox, so their children are recoloured too.
             For Each c As Control In ChildControl.Controls
                 If ChildControl.GetType Is GetType(GroupBox) Then
                     For Each innerControl As Control In ChildControl.Controls
-                        innerControl.BackColor = Color.FromArgb(CType(CType(37, Byte), Integer), CType(CType(37, Byte), Integer), CType(CType(38, Byte), Integer))
+                        innerControl.BackColor = Color.FromArgb(37, 37, 38)
                         innerControl.ForeColor = Color.FromName(theme(3))
                     Next
                 End If

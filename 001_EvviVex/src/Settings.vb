@@ -229,11 +229,6 @@ Public Class Settings
                                                 Else
                                                     value = CStr(value)
                                                 End If
-                                                Try
-                                                    value = CObj(value)
-                                                Catch ex As Exception
-
-                                                End Try
                                             Case "System.Boolean"
                                                 Try
                                                     value = CBool(value)

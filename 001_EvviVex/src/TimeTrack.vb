@@ -22,10 +22,10 @@ Public Class TimeTrack
     Private Sub setTheme()
         Dim c As New helper
         Dim clrs() As String = c.getThemeColors("dark")
-        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(37, Byte), Integer), CType(CType(37, Byte), Integer), CType(CType(38, Byte), Integer))
+        Me.BackColor = System.Drawing.Color.FromArgb(37, 37, 38)
 
         For Each childControl As Control In Me.Controls
-            childControl.BackColor = System.Drawing.Color.FromArgb(CType(CType(37, Byte), Integer), CType(CType(37, Byte), Integer), CType(CType(38, Byte), Integer))
+            childControl.BackColor = System.Drawing.Color.FromArgb(37, 37, 38)
             ' getThemeColors must return at least four names, or indexing throws; clrs(3) is used
             ' as the text colour.
             childControl.ForeColor = Color.FromName(clrs(3))
@@ -34,7 +34,7 @@ Public Class TimeTrack
             For Each ctl As Control In childControl.Controls
                 If childControl.GetType Is GetType(GroupBox) Then
                     For Each opt As Control In childControl.Controls
-                        opt.BackColor = System.Drawing.Color.FromArgb(CType(CType(37, Byte), Integer), CType(CType(37, Byte), Integer), CType(CType(38, Byte), Integer))
+                        opt.BackColor = System.Drawing.Color.FromArgb(37, 37, 38)
                         opt.ForeColor = Color.FromName(clrs(3))
                     Next
                 End If
