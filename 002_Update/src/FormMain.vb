@@ -41,7 +41,7 @@ Public Class FormMain
         If getUpdateHost() Then
             download()
         Else
-            enableButton()
+            startEvviVex()
         End If
     End Sub
 
@@ -78,7 +78,7 @@ Public Class FormMain
         Try
             If e.Error IsNot Nothing OrElse e.Cancelled Then
                 If e.Error IsNot Nothing Then err.Trap(e.Error, "Download complete", False)
-                enableButton()
+                startEvviVex()
                 Exit Sub
             End If
             Dim strTempfilepath As String = String.Format("{0}\{1}", My.Computer.FileSystem.SpecialDirectories.Temp, filename)
@@ -96,7 +96,7 @@ Public Class FormMain
                 End If
                 download2()
             Else
-                enableButton()
+                startEvviVex()
             End If
         Catch UnAuthEx As UnauthorizedAccessException
             MsgBox("Please verify that AldeRia Call Management has been closed prior to running the update.", MsgBoxStyle.Exclamation, "AldeRia Call Management Update Error")
@@ -211,7 +211,7 @@ Public Class FormMain
         Try
             If e.Error IsNot Nothing OrElse e.Cancelled Then
                 If e.Error IsNot Nothing Then err.Trap(e.Error, "Download SQL", False)
-                enableButton()
+                startEvviVex()
                 Exit Sub
             End If
             Dim strTempfilepath As String = String.Format("{0}\{1}", My.Computer.FileSystem.SpecialDirectories.Temp, filename3)
@@ -259,7 +259,7 @@ Public Class FormMain
         Try
             If e.Error IsNot Nothing OrElse e.Cancelled Then
                 If e.Error IsNot Nothing Then err.Trap(e.Error, "Download SQL", False)
-                enableButton()
+                startEvviVex()
                 Exit Sub
             End If
             Dim strTempfilepath As String = String.Format("{0}\{1}", My.Computer.FileSystem.SpecialDirectories.Temp, filename4)
@@ -324,7 +324,7 @@ Public Class FormMain
         Catch ex As Exception
             err.Trap(ex, "Download SQL", False)
         Finally
-            enableButton()
+            startEvviVex()
         End Try
 
     End Sub
@@ -394,7 +394,7 @@ Public Class FormMain
     End Sub
 
     <MethodImpl(MethodImplOptions.NoInlining Or MethodImplOptions.NoOptimization)>
-    Private Sub enableButton()
+    Private Sub startEvviVex()
 
         Shell("EvviVex.exe", AppWinStyle.MinimizedFocus, False, -1)
         End
