@@ -401,7 +401,7 @@ Partial Public Class helper
     Shared Function ChangeCustomer(prbnbr As Integer, oCustno As Integer, nCustno As Integer, nCustName As String)
         Dim source As String = Nothing
         Dim con As New OleDbConnection(Parms.constr())
-        Dim step1 As String = "CMSDocs"
+        Dim stage As String = "CMSDocs"
         Try
             con.Open()
             Uasetlibl(con)
@@ -413,7 +413,7 @@ Partial Public Class helper
             cmd.Prepare()
             cmd.ExecuteNonQuery()
 
-            step1 = "CallTrack"
+            stage = "CallTrack"
             source = String.Format("Update calltrack set cusnum = '{0}' where prbnbr = {1} and cusnum = '{2}'", nCustno, prbnbr, oCustno)
             cmd = New OleDbCommand(source, con)
 
@@ -422,7 +422,7 @@ Partial Public Class helper
 
             ' Each update commits on its own. If a later statement fails, the earlier ones keep
             ' the new customer number, and the returned message names the stage that failed.
-            step1 = "CallHist"
+            stage = "CallHist"
             ' The name is padded and cut to exactly 36 characters before quotes are doubled, so
             ' the cut can never split an escaped '' pair. A 40-character name is stored as its
             ' first 36 characters, with trailing spaces trimmed.
@@ -437,7 +437,7 @@ Partial Public Class helper
             con.Dispose()
             Return "Success"
         Catch ex As Exception
-            Return $"Customer change failed at statment {step1}"
+            Return $"Customer change failed at statment {stage}"
         Finally
             con.Dispose()
         End Try
@@ -465,11 +465,11 @@ Partial Public Class helper
             Return False
         End Try
 
-        Dim httpRespCode As HttpWebResponse
-        httpRespCode = CType(edgeresp, HttpWebResponse)
-        If httpRespCode.StatusCode = HttpStatusCode.OK Then
-            Dim requestStream As Stream = edgeresp.GetResponseStream()
-            Dim edgeReader As New StreamReader(requestStream)
+        Dim httpResp As HttpWebResponse
+        httpResp = CType(edgeresp, HttpWebResponse)
+        If httpResp.StatusCode = HttpStatusCode.OK Then
+            Dim responseStream As Stream = edgeresp.GetResponseStream()
+            Dim edgeReader As New StreamReader(responseStream)
             Dim myData = edgeReader.ReadToEnd()
 
             edgeReader.Close()
@@ -519,10 +519,10 @@ Partial Public Class helper
             con.Open()
             Dim cmd As New OleDbCommand(source, con)
             cmd.Prepare()
-            Dim img = cmd.ExecuteScalar
+            Dim docCount = cmd.ExecuteScalar
             ' Any non-zero count gives 1, and an error also leaves 0, so 0 does not prove there
             ' are no documents.
-            If img <> 0 Then
+            If docCount <> 0 Then
                 returnVal = 1
             End If
             con.Close()
@@ -536,7 +536,7 @@ Partial Public Class helper
     'Added new table creation that captures the CALLTRACK Entries with the time they were made
     Private Shared Function GetTrackInfo(prbnbr As Int64)
 
-        Dim trackcount As Integer
+        Dim totalDuration As Integer
         Dim tcon As OleDbConnection = Nothing
         Try
             tcon = New OleDbConnection(Parms.constr())
@@ -594,7 +594,7 @@ Partial Public Class helper
                 Dim tmcal As Date = DecodeTime(trd("TIMCAL"))
                 Dim tmdur As String = trd("durtim")
                 ' This running total is not returned; only the table is.
-                trackcount += trd("durtim")
+                totalDuration += trd("durtim")
                 Dim tsprname As String = trd("SPRNME")
                 Dim ttcount As Integer = trd("TCOUNT")
                 Dim tdept As String = trd("DEPT#")

@@ -8,12 +8,12 @@ Partial Public Class helper
     Public Shared Function PrintCallEvalNotes(prbnbr As String, printer As String, copies As String, callOpen As Boolean, Optional evaldesc As String = Nothing, Optional evaloutline As String = Nothing, Optional evalBenefit As String = Nothing, Optional evalCustom As String = Nothing, Optional evalFiles As String = Nothing, Optional evalFixOrEnhancement As String = Nothing, Optional evalScale As String = Nothing, Optional evalStatus As String = Nothing)
         Try
             Dim pf As New Document
-            Dim pf12 As New Font("Courier New", 8, FontStyle.Regular)
-            Dim pf8b As New Font("Courier New", 8, FontStyle.Bold)
-            Dim pf10b As New Font("Courier New", 10, FontStyle.Regular)
-            Dim pf12b As New Font("Courier New", 10, FontStyle.Bold)
-            Dim fn As New Font("Courier New", 12, FontStyle.Regular)
-            Dim fb As New Font("Courier New", 12, FontStyle.Bold)
+            Dim font8 As New Font("Courier New", 8, FontStyle.Regular)
+            Dim font8Bold As New Font("Courier New", 8, FontStyle.Bold)
+            Dim font10 As New Font("Courier New", 10, FontStyle.Regular)
+            Dim font10Bold As New Font("Courier New", 10, FontStyle.Bold)
+            Dim font12 As New Font("Courier New", 12, FontStyle.Regular)
+            Dim font12Bold As New Font("Courier New", 12, FontStyle.Bold)
             Dim stringformatleft As New StringFormat
             Dim stringformatleftc As New StringFormat
             Dim stringformatright As New StringFormat
@@ -42,42 +42,42 @@ Partial Public Class helper
                 If IsNothing(callhistrow) Then
                     Continue For
                 End If
-                pf.Add("Eval Details for Call " & CStr(num), fb, Brushes.Black, 25, pf12b.GetHeight, stringformatleft, True)
+                pf.Add("Eval Details for Call " & CStr(num), font12Bold, Brushes.Black, 25, font10Bold.GetHeight, stringformatleft, True)
                 pf.Add(15)
-                pf.Add("Call #:", pf12b, Brushes.Black, 25, pf12b.GetHeight, stringformatleft, False)
-                pf.Add(Trim(callhistrow.PROBNUM), pf10b, Brushes.Black, 175, pf10b.GetHeight, stringformatleft, True)
-                pf.Add("Customer:", pf12b, Brushes.Black, 25, pf12b.GetHeight, stringformatleft, False)
-                pf.Add(Trim(callhistrow.CUSNME), pf10b, Brushes.Black, 175, pf10b.GetHeight, stringformatleft, True)
-                pf.Add("Phone:", pf12b, Brushes.Black, 25, pf12b.GetHeight, stringformatleft, False)
-                pf.Add(Trim(callhistrow.cusphn), pf10b, Brushes.Black, 175, pf10b.GetHeight, stringformatleft, True)
-                pf.Add("Product:", pf12b, Brushes.Black, 25, pf12b.GetHeight, stringformatleft, False)
-                pf.Add(Trim(callhistrow.PRODUCT), pf10b, Brushes.Black, 175, pf10b.GetHeight, stringformatleft, False)
-                pf.Add("Release/Update:", pf12b, Brushes.Black, 460, pf12b.GetHeight, stringformatleft, False)
-                pf.Add(Trim(callhistrow.release), pf10b, Brushes.Black, 615, pf10b.GetHeight, stringformatleft, True)
-                pf.Add("Call Type:", pf12b, Brushes.Black, 25, pf12b.GetHeight, stringformatleft, False)
-                pf.Add(Trim(callhistrow.caltyp), pf10b, Brushes.Black, 175, pf10b.GetHeight, stringformatleft, False)
-                pf.Add("Menu-Option:", pf12b, Brushes.Black, 460, pf12b.GetHeight, stringformatleft, False)
-                pf.Add(Trim(callhistrow.menuopt), pf10b, Brushes.Black, 615, pf10b.GetHeight, stringformatleft, True)
-                pf.Add("Call Status:", pf12b, Brushes.Black, 25, pf12b.GetHeight, stringformatleft, False)
-                pf.Add(Trim(callhistrow.CALSTS), pf10b, Brushes.Black, 175, pf10b.GetHeight, stringformatleft, False)
-                pf.Add("Project Status:", pf12b, Brushes.Black, 460, pf12b.GetHeight, stringformatleft, False)
-                pf.Add(Trim(callhistrow.status), pf10b, Brushes.Black, 615, pf10b.GetHeight, stringformatleft, True)
-                pf.Add("Queue:", pf12b, Brushes.Black, 25, pf12b.GetHeight, stringformatleft, False)
-                pf.Add(Trim(callhistrow.QUEUE), pf10b, Brushes.Black, 175, pf10b.GetHeight, stringformatleft, False)
-                pf.Add("Program:", pf12b, Brushes.Black, 460, pf12b.GetHeight, stringformatleft, False)
-                pf.Add(Trim(callhistrow.prog), pf10b, Brushes.Black, 615, pf10b.GetHeight, stringformatleft, True)
-                pf.Add("Last Updated By:", pf12b, Brushes.Black, 25, pf12b.GetHeight, stringformatleft, False)
-                pf.Add(Trim(callhistrow.lastupdate), pf10b, Brushes.Black, 175, pf10b.GetHeight, stringformatleft, False)
-                pf.Add("Task:", pf12b, Brushes.Black, 460, pf12b.GetHeight, stringformatleft, False)
-                pf.Add(Trim(callhistrow.task), pf10b, Brushes.Black, 615, pf10b.GetHeight, stringformatleft, True)
-                pf.Add("Assigned To:", pf12b, Brushes.Black, 25, pf12b.GetHeight, stringformatleft, False)
-                pf.Add(Trim(callhistrow.SCID), pf10b, Brushes.Black, 175, pf10b.GetHeight, stringformatleft, True)
-                pf.Add("Coder:", pf12b, Brushes.Black, 25, pf12b.GetHeight, stringformatleft, False)
-                pf.Add(Trim(callhistrow.coder), pf10b, Brushes.Black, 175, pf10b.GetHeight, stringformatleft, True)
-                pf.Add("Tester:", pf12b, Brushes.Black, 25, pf12b.GetHeight, stringformatleft, False)
-                pf.Add(Trim(callhistrow.tester), pf10b, Brushes.Black, 175, pf10b.GetHeight, stringformatleft, True)
-                pf.Add("Abstract:", pf12b, Brushes.Black, 25, pf12b.GetHeight, stringformatleft, False)
-                pf.Add(Trim(callhistrow.ABSTRACT), pf10b, Brushes.Black, 175, pf10b.GetHeight, stringformatleft, True)
+                pf.Add("Call #:", font10Bold, Brushes.Black, 25, font10Bold.GetHeight, stringformatleft, False)
+                pf.Add(Trim(callhistrow.PROBNUM), font10, Brushes.Black, 175, font10.GetHeight, stringformatleft, True)
+                pf.Add("Customer:", font10Bold, Brushes.Black, 25, font10Bold.GetHeight, stringformatleft, False)
+                pf.Add(Trim(callhistrow.CUSNME), font10, Brushes.Black, 175, font10.GetHeight, stringformatleft, True)
+                pf.Add("Phone:", font10Bold, Brushes.Black, 25, font10Bold.GetHeight, stringformatleft, False)
+                pf.Add(Trim(callhistrow.cusphn), font10, Brushes.Black, 175, font10.GetHeight, stringformatleft, True)
+                pf.Add("Product:", font10Bold, Brushes.Black, 25, font10Bold.GetHeight, stringformatleft, False)
+                pf.Add(Trim(callhistrow.PRODUCT), font10, Brushes.Black, 175, font10.GetHeight, stringformatleft, False)
+                pf.Add("Release/Update:", font10Bold, Brushes.Black, 460, font10Bold.GetHeight, stringformatleft, False)
+                pf.Add(Trim(callhistrow.release), font10, Brushes.Black, 615, font10.GetHeight, stringformatleft, True)
+                pf.Add("Call Type:", font10Bold, Brushes.Black, 25, font10Bold.GetHeight, stringformatleft, False)
+                pf.Add(Trim(callhistrow.caltyp), font10, Brushes.Black, 175, font10.GetHeight, stringformatleft, False)
+                pf.Add("Menu-Option:", font10Bold, Brushes.Black, 460, font10Bold.GetHeight, stringformatleft, False)
+                pf.Add(Trim(callhistrow.menuopt), font10, Brushes.Black, 615, font10.GetHeight, stringformatleft, True)
+                pf.Add("Call Status:", font10Bold, Brushes.Black, 25, font10Bold.GetHeight, stringformatleft, False)
+                pf.Add(Trim(callhistrow.CALSTS), font10, Brushes.Black, 175, font10.GetHeight, stringformatleft, False)
+                pf.Add("Project Status:", font10Bold, Brushes.Black, 460, font10Bold.GetHeight, stringformatleft, False)
+                pf.Add(Trim(callhistrow.status), font10, Brushes.Black, 615, font10.GetHeight, stringformatleft, True)
+                pf.Add("Queue:", font10Bold, Brushes.Black, 25, font10Bold.GetHeight, stringformatleft, False)
+                pf.Add(Trim(callhistrow.QUEUE), font10, Brushes.Black, 175, font10.GetHeight, stringformatleft, False)
+                pf.Add("Program:", font10Bold, Brushes.Black, 460, font10Bold.GetHeight, stringformatleft, False)
+                pf.Add(Trim(callhistrow.prog), font10, Brushes.Black, 615, font10.GetHeight, stringformatleft, True)
+                pf.Add("Last Updated By:", font10Bold, Brushes.Black, 25, font10Bold.GetHeight, stringformatleft, False)
+                pf.Add(Trim(callhistrow.lastupdate), font10, Brushes.Black, 175, font10.GetHeight, stringformatleft, False)
+                pf.Add("Task:", font10Bold, Brushes.Black, 460, font10Bold.GetHeight, stringformatleft, False)
+                pf.Add(Trim(callhistrow.task), font10, Brushes.Black, 615, font10.GetHeight, stringformatleft, True)
+                pf.Add("Assigned To:", font10Bold, Brushes.Black, 25, font10Bold.GetHeight, stringformatleft, False)
+                pf.Add(Trim(callhistrow.SCID), font10, Brushes.Black, 175, font10.GetHeight, stringformatleft, True)
+                pf.Add("Coder:", font10Bold, Brushes.Black, 25, font10Bold.GetHeight, stringformatleft, False)
+                pf.Add(Trim(callhistrow.coder), font10, Brushes.Black, 175, font10.GetHeight, stringformatleft, True)
+                pf.Add("Tester:", font10Bold, Brushes.Black, 25, font10Bold.GetHeight, stringformatleft, False)
+                pf.Add(Trim(callhistrow.tester), font10, Brushes.Black, 175, font10.GetHeight, stringformatleft, True)
+                pf.Add("Abstract:", font10Bold, Brushes.Black, 25, font10Bold.GetHeight, stringformatleft, False)
+                pf.Add(Trim(callhistrow.ABSTRACT), font10, Brushes.Black, 175, font10.GetHeight, stringformatleft, True)
 
                 ' Eval fields come from the database only when callOpen is False. Otherwise the
                 ' values passed in are used.
@@ -138,12 +138,12 @@ Partial Public Class helper
                 End Select
 
                 If statusLabel <> "" Then
-                    pf.Add("Eval Status: ", pf12b, Brushes.Black, 25, pf12b.GetHeight, stringformatleft, False)
-                    pf.Add(Trim(statusLabel), pf10b, Brushes.Black, 175, pf10b.GetHeight, stringformatleft, True)
+                    pf.Add("Eval Status: ", font10Bold, Brushes.Black, 25, font10Bold.GetHeight, stringformatleft, False)
+                    pf.Add(Trim(statusLabel), font10, Brushes.Black, 175, font10.GetHeight, stringformatleft, True)
                 End If
 
                 pf.Add(Pens.Gray, 25, 775, 0)
-                pf.Add("Description", fb, Brushes.Black, 25, pf12b.GetHeight, stringformatleftc, True)
+                pf.Add("Description", font12Bold, Brushes.Black, 25, font10Bold.GetHeight, stringformatleftc, True)
                 pf.Add(15)
                 currheight = currheight + 34
                 Dim s = evaldesc
@@ -154,15 +154,15 @@ Partial Public Class helper
                 ' must not be Nothing here.
                 While s.Length > 75
                     line = s.Substring(0, 75).Replace(vbCrLf, " ").Replace("  ", " ")
-                    pf.Add(line, pf10b, Brushes.Black, 25, pf10b.GetHeight, stringformatleft, True)
+                    pf.Add(line, font10, Brushes.Black, 25, font10.GetHeight, stringformatleft, True)
                     s = s.Remove(0, 75).Replace(vbCrLf, " ").Replace("  ", " ")
                     currheight = currheight + 2
                 End While
                 pf.Add(25)
-                pf.Add(s.Replace(vbCrLf, " "), pf10b, Brushes.Black, 25, pf10b.GetHeight, stringformatleft, True)
+                pf.Add(s.Replace(vbCrLf, " "), font10, Brushes.Black, 25, font10.GetHeight, stringformatleft, True)
                 pf.Add(15)
 
-                pf.Add("Outline", fb, Brushes.Black, 25, pf12b.GetHeight, stringformatleftc, True)
+                pf.Add("Outline", font12Bold, Brushes.Black, 25, font10Bold.GetHeight, stringformatleftc, True)
                 pf.Add(15)
                 currheight = currheight + 31
                 Dim s2 = evaloutline
@@ -171,38 +171,38 @@ Partial Public Class helper
                 ' Nothing.
                 While s2.Length > 75
                     line2 = s2.Substring(0, 75).Replace(vbCrLf, " ").Replace("  ", " ")
-                    pf.Add(line2, pf10b, Brushes.Black, 25, pf10b.GetHeight, stringformatleft, True)
+                    pf.Add(line2, font10, Brushes.Black, 25, font10.GetHeight, stringformatleft, True)
                     s2 = s2.Remove(0, 75).Replace(vbCrLf, " ").Replace("  ", " ")
                     currheight = currheight + 2
                 End While
-                pf.Add(s2.Replace(vbCrLf, " "), pf10b, Brushes.Black, 25, pf10b.GetHeight, stringformatleft, True)
+                pf.Add(s2.Replace(vbCrLf, " "), font10, Brushes.Black, 25, font10.GetHeight, stringformatleft, True)
                 pf.Add(20)
 
-                pf.Add("Will this benefit other customers: ", pf12b, Brushes.Black, 25, pf12b.GetHeight, stringformatleft, False)
-                pf.Add(evalBenefit, pf10b, Brushes.Black, 350, pf10b.GetHeight, stringformatleft, True)
+                pf.Add("Will this benefit other customers: ", font10Bold, Brushes.Black, 25, font10Bold.GetHeight, stringformatleft, False)
+                pf.Add(evalBenefit, font10, Brushes.Black, 350, font10.GetHeight, stringformatleft, True)
                 pf.Add(15)
-                pf.Add("Is this a custom interface: ", pf12b, Brushes.Black, 25, pf12b.GetHeight, stringformatleft, False)
-                pf.Add(evalCustom, pf10b, Brushes.Black, 350, pf10b.GetHeight, stringformatleft, True)
+                pf.Add("Is this a custom interface: ", font10Bold, Brushes.Black, 25, font10Bold.GetHeight, stringformatleft, False)
+                pf.Add(evalCustom, font10, Brushes.Black, 350, font10.GetHeight, stringformatleft, True)
                 pf.Add(15)
-                pf.Add("List of files impacted: ", pf12b, Brushes.Black, 25, pf12b.GetHeight, stringformatleft, False)
-                pf.Add(evalFiles, pf10b, Brushes.Black, 350, pf10b.GetHeight, stringformatleft, True)
+                pf.Add("List of files impacted: ", font10Bold, Brushes.Black, 25, font10Bold.GetHeight, stringformatleft, False)
+                pf.Add(evalFiles, font10, Brushes.Black, 350, font10.GetHeight, stringformatleft, True)
                 pf.Add(25)
                 Dim evalfe As String = "Fix"
                 ' Only an exact "E" prints Enhancement. An empty or any other value prints Fix.
                 If evalFixOrEnhancement = "E" Then
                     evalfe = "Enhancement"
                 End If
-                pf.Add("Is this a fix or an enhancement: ", pf12b, Brushes.Black, 25, pf12b.GetHeight, stringformatleft, False)
-                pf.Add(evalfe, pf10b, Brushes.Black, 350, pf10b.GetHeight, stringformatleft, True)
+                pf.Add("Is this a fix or an enhancement: ", font10Bold, Brushes.Black, 25, font10Bold.GetHeight, stringformatleft, False)
+                pf.Add(evalfe, font10, Brushes.Black, 350, font10.GetHeight, stringformatleft, True)
                 pf.Add(15)
-                pf.Add("How highly is this recommended: ", pf12b, Brushes.Black, 25, pf12b.GetHeight, stringformatleft, False)
-                pf.Add(evalScale, pf10b, Brushes.Black, 350, pf10b.GetHeight, stringformatleft, True)
+                pf.Add("How highly is this recommended: ", font10Bold, Brushes.Black, 25, font10Bold.GetHeight, stringformatleft, False)
+                pf.Add(evalScale, font10, Brushes.Black, 350, font10.GetHeight, stringformatleft, True)
                 pf.Add(35)
                 ' Only entries equal to the first listed number skip the separator. Because that
                 ' number prints last, the separator falls between calls and not after the final
                 ' one.
                 If num <> lastNbr Then
-                    pf.Add("=================================================================================", pf12b, Brushes.Black, 25, pf12b.GetHeight, stringformatleft, True)
+                    pf.Add("=================================================================================", font10Bold, Brushes.Black, 25, font10Bold.GetHeight, stringformatleft, True)
                     pf.Add(35)
                 End If
                 ' Clearing the fields after each call stops one call's eval text from carrying
@@ -220,12 +220,12 @@ Partial Public Class helper
 
             ' All calls go to the printer as a single job. copies must convert to an integer.
             pf.Print(CInt(copies), False, printer, False)
-            pf12.Dispose()
-            pf8b.Dispose()
-            pf10b.Dispose()
-            pf12b.Dispose()
-            fn.Dispose()
-            fb.Dispose()
+            font8.Dispose()
+            font8Bold.Dispose()
+            font10.Dispose()
+            font10Bold.Dispose()
+            font12.Dispose()
+            font12Bold.Dispose()
             Exit Function
 
         Catch ex As Exception

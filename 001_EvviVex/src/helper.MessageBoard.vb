@@ -552,8 +552,7 @@ Partial Public Class helper
                 .WriteLine(parms.edgePW)
                 .WriteLine("cd /agvwapache/pulse/")
                 ' The quotes let put take a path containing spaces.
-                Dim x = String.Format("put ""{0}"" ", fname)
-                .WriteLine(x)
+                .WriteLine(String.Format("put ""{0}"" ", fname))
                 .WriteLine("quit")
                 .Flush()
                 .Close()
@@ -572,13 +571,13 @@ Partial Public Class helper
             End With
             Dim retries = 0
             If retries < 3 Then
-                Dim myProcess As New ProcessStartInfo("pulseFTP.bat")
-                myProcess.WindowStyle = ProcessWindowStyle.Hidden
-                Dim myprocess2 As New Process
-                myprocess2.StartInfo = myProcess
+                Dim startInfo As New ProcessStartInfo("pulseFTP.bat")
+                startInfo.WindowStyle = ProcessWindowStyle.Hidden
+                Dim ftpProcess As New Process
+                ftpProcess.StartInfo = startInfo
 
-                myprocess2.Start()
-                myprocess2.WaitForExit()
+                ftpProcess.Start()
+                ftpProcess.WaitForExit()
 
             End If
         Catch ex As Exception

@@ -19,8 +19,7 @@ Partial Public Class helper
             m_cmd.Connection = m_cn
             If m_cn.State <> ConnectionState.Open Then m_cn.Open()
             m_cmd.Prepare()
-            Dim response As Boolean = m_cmd.ExecuteScalar
-            Return response
+            Return m_cmd.ExecuteScalar
             End Using
         Catch ex As Exception
             myError.Trap(ex, "postExists")

@@ -18,8 +18,8 @@ Partial Public Class helper
 
             Dim cellFont As New Font("Courier New", 8, FontStyle.Regular)
             Dim cellFontBold As New Font("Courier New", 8, FontStyle.Bold)
-            Dim f8 As New Font("Courier New", 10, FontStyle.Regular)
-            Dim f8b As New Font("Courier New", 10, FontStyle.Bold)
+            Dim f10 As New Font("Courier New", 10, FontStyle.Regular)
+            Dim f10b As New Font("Courier New", 10, FontStyle.Bold)
 
             Dim headerFont As New Font("Courier New", 12, FontStyle.Regular)
             Dim headerFontbold As New Font("Courier New", 12, FontStyle.Bold)
@@ -34,7 +34,7 @@ Partial Public Class helper
             Dim rc As Integer
 
             'top of page
-            doc.Add(sr.ReadLine, headerFontbold, Brushes.Black, 200, f8b.GetHeight, sf, True)
+            doc.Add(sr.ReadLine, headerFontbold, Brushes.Black, 200, f10b.GetHeight, sf, True)
             doc.Add(15)
 
             rc = 1
@@ -76,32 +76,32 @@ Partial Public Class helper
                                 ' in the line matches, and a line matching two labels prints
                                 ' twice.
                                 If lineText.Contains("Product:") Then
-                                    doc.Add(sectname, f8b, Brushes.Black, 25, f8b.GetHeight, sf, False)
-                                    doc.Add(Trim(sectcontent), f8, Brushes.Black, 175, f8.GetHeight, sf, False)
+                                    doc.Add(sectname, f10b, Brushes.Black, 25, f10b.GetHeight, sf, False)
+                                    doc.Add(Trim(sectcontent), f10, Brushes.Black, 175, f10.GetHeight, sf, False)
                                     sectionDetail = True
                                     printtitlecolon = False
                                 End If
                                 If lineText.Contains("Call Type:") Then
-                                    doc.Add(sectname, f8b, Brushes.Black, 25, f8b.GetHeight, sf, False)
-                                    doc.Add(Trim(sectcontent), f8, Brushes.Black, 175, f8.GetHeight, sf, False)
+                                    doc.Add(sectname, f10b, Brushes.Black, 25, f10b.GetHeight, sf, False)
+                                    doc.Add(Trim(sectcontent), f10, Brushes.Black, 175, f10.GetHeight, sf, False)
                                     sectionDetail = True
                                     printtitlecolon = False
                                 End If
                                 If lineText.Contains("Call Status:") Then
-                                    doc.Add(sectname, f8b, Brushes.Black, 25, f8b.GetHeight, sf, False)
-                                    doc.Add(Trim(sectcontent), f8, Brushes.Black, 175, f8.GetHeight, sf, False)
+                                    doc.Add(sectname, f10b, Brushes.Black, 25, f10b.GetHeight, sf, False)
+                                    doc.Add(Trim(sectcontent), f10, Brushes.Black, 175, f10.GetHeight, sf, False)
                                     sectionDetail = True
                                     printtitlecolon = False
                                 End If
                                 If lineText.Contains("Queue:") Then
-                                    doc.Add(sectname, f8b, Brushes.Black, 25, f8b.GetHeight, sf, False)
-                                    doc.Add(Trim(sectcontent), f8, Brushes.Black, 175, f8.GetHeight, sf, False)
+                                    doc.Add(sectname, f10b, Brushes.Black, 25, f10b.GetHeight, sf, False)
+                                    doc.Add(Trim(sectcontent), f10, Brushes.Black, 175, f10.GetHeight, sf, False)
                                     sectionDetail = True
                                     printtitlecolon = False
                                 End If
                                 If lineText.Contains("Last Updated By:") Then
-                                    doc.Add(sectname, f8b, Brushes.Black, 25, f8b.GetHeight, sf, False)
-                                    doc.Add(Trim(sectcontent), f8, Brushes.Black, 175, f8.GetHeight, sf, False)
+                                    doc.Add(sectname, f10b, Brushes.Black, 25, f10b.GetHeight, sf, False)
+                                    doc.Add(Trim(sectcontent), f10, Brushes.Black, 175, f10.GetHeight, sf, False)
                                     sectionDetail = True
                                     printtitlecolon = False
                                 End If
@@ -110,39 +110,39 @@ Partial Public Class helper
                                     ' Right-column fields sit at 460/615 and pass True, ending the
                                     ' row. The left-column fields above pass False so they can
                                     ' share a row with the next right-column field.
-                                    doc.Add(sectname, f8b, Brushes.Black, 460, f8b.GetHeight, sf, False)
-                                    doc.Add(Trim(sectcontent), f8, Brushes.Black, 615, f8.GetHeight, sf, True)
+                                    doc.Add(sectname, f10b, Brushes.Black, 460, f10b.GetHeight, sf, False)
+                                    doc.Add(Trim(sectcontent), f10, Brushes.Black, 615, f10.GetHeight, sf, True)
                                     sectionDetail = True
                                     printtitlecolon = False
                                 End If
                                 If lineText.Contains("Menu-Option:") Then
-                                    doc.Add(sectname, f8b, Brushes.Black, 460, f8b.GetHeight, sf, False)
-                                    doc.Add(Trim(sectcontent), f8, Brushes.Black, 615, f8.GetHeight, sf, True)
+                                    doc.Add(sectname, f10b, Brushes.Black, 460, f10b.GetHeight, sf, False)
+                                    doc.Add(Trim(sectcontent), f10, Brushes.Black, 615, f10.GetHeight, sf, True)
                                     sectionDetail = True
                                     printtitlecolon = False
                                 End If
                                 If lineText.Contains("Project Status:") Then
-                                    doc.Add(sectname, f8b, Brushes.Black, 460, f8b.GetHeight, sf, False)
-                                    doc.Add(Trim(sectcontent), f8, Brushes.Black, 615, f8.GetHeight, sf, True)
+                                    doc.Add(sectname, f10b, Brushes.Black, 460, f10b.GetHeight, sf, False)
+                                    doc.Add(Trim(sectcontent), f10, Brushes.Black, 615, f10.GetHeight, sf, True)
                                     sectionDetail = True
                                     printtitlecolon = False
                                 End If
                                 If lineText.Contains("Program:") Then
-                                    doc.Add(sectname, f8b, Brushes.Black, 460, f8b.GetHeight, sf, False)
-                                    doc.Add(Trim(sectcontent), f8, Brushes.Black, 615, f8.GetHeight, sf, True)
+                                    doc.Add(sectname, f10b, Brushes.Black, 460, f10b.GetHeight, sf, False)
+                                    doc.Add(Trim(sectcontent), f10, Brushes.Black, 615, f10.GetHeight, sf, True)
                                     sectionDetail = True
                                     printtitlecolon = False
                                 End If
                                 If lineText.Contains("Task:") Then
-                                    doc.Add(sectname, f8b, Brushes.Black, 460, f8b.GetHeight, sf, False)
-                                    doc.Add(Trim(sectcontent), f8, Brushes.Black, 615, f8.GetHeight, sf, True)
+                                    doc.Add(sectname, f10b, Brushes.Black, 460, f10b.GetHeight, sf, False)
+                                    doc.Add(Trim(sectcontent), f10, Brushes.Black, 615, f10.GetHeight, sf, True)
                                     sectionDetail = True
                                     printtitlecolon = False
                                 End If
 
                                 ' Any label not listed above prints in the left column and ends
                                 ' its own row.
-                                If printtitlecolon Then doc.Add(Trim(sectname), f8b, Brushes.Black, 25, f8b.GetHeight, sf, False) : doc.Add(Trim(sectcontent), f8, Brushes.Black, 175, f8.GetHeight, sf, True)
+                                If printtitlecolon Then doc.Add(Trim(sectname), f10b, Brushes.Black, 25, f10b.GetHeight, sf, False) : doc.Add(Trim(sectcontent), f10, Brushes.Black, 175, f10.GetHeight, sf, True)
                             End If
 
 
@@ -150,13 +150,13 @@ Partial Public Class helper
                             ' Only the exact line "Comments:" becomes the bold heading. Every
                             ' other line in this section is indented to 45.
                             If lineText = "Comments:" Then
-                                doc.Add(Trim(lineText), f8b, Brushes.Black, 25, f8b.GetHeight, sf, True)
+                                doc.Add(Trim(lineText), f10b, Brushes.Black, 25, f10b.GetHeight, sf, True)
                                 doc.Add(15)
                             Else
 
                                 lineText = lineText.Replace(vbCrLf, "")
                                 ' like regular comments had to pad it the other comments are padded already
-                                doc.Add(Trim(lineText), f8, Brushes.Black, 45, f8.GetHeight, sf, True)
+                                doc.Add(Trim(lineText), f10, Brushes.Black, 45, f10.GetHeight, sf, True)
 
                             End If
 
@@ -305,8 +305,8 @@ Partial Public Class helper
             doc.Print(copies, False, printer, False)
             cellFont.Dispose()
             cellFontBold.Dispose()
-            f8.Dispose()
-            f8b.Dispose()
+            f10.Dispose()
+            f10b.Dispose()
             headerFont.Dispose()
             headerFontbold.Dispose()
 

@@ -7,7 +7,7 @@ Partial Public Class helper
         Dim ogconn As OleDb.OleDbConnection = Nothing
         Try
             Dim stale As String = Nothing
-            ogconn = New OleDb.OleDbConnection(CType(Parms.constr8(), String))
+            ogconn = New OleDb.OleDbConnection(Parms.constr8)
             Dim sql As String = String.Format("select egid, egtimestamp, egexpire, egend from edgega where egactive =1")
             Dim ogcmd As OleDb.OleDbCommand = New OleDb.OleDbCommand(sql, ogconn)
             ogcmd.CommandText = sql
@@ -123,7 +123,7 @@ Partial Public Class helper
 
             httpRes = CType(res, System.Net.HttpWebResponse)
             Try
-            If httpRes.StatusCode = 200 Then
+            If httpRes.StatusCode = System.Net.HttpStatusCode.OK Then
 
 
                 Dim reader As System.IO.Stream = res.GetResponseStream
