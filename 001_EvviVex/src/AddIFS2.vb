@@ -112,6 +112,8 @@ Public Class AddIFS2
         Dim rdr As OleDb.OleDbDataReader
         sql = String.Format("select * from table(qgpl.dirlist('{0}')) as t1  where objtype <> '*DIR' order by objtype,name", dir.Replace("'", "''"))
         cmd = New OleDb.OleDbCommand(sql, con)
+        con.Close()
+        con.Open()
         cmd.Prepare()
         rdr = cmd.ExecuteReader()
         ' The list is cleared only after the query succeeds, so a failed query leaves the previous

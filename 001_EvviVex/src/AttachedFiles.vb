@@ -279,9 +279,9 @@ Public Class AttachedFiles
                 ' A FileGroupDescriptor means the drop carries no disk paths. The attachments are
                 ' read from the current Outlook selection instead of from the drop data.
                 If e.Data.GetDataPresent("FileGroupDescriptor") Then
+                    Dim att As New List(Of String)
                     For Each em As Outlook.MailItem In ol.ActiveExplorer().Selection
                         Dim attachments As Long = em.Attachments.Count
-                        Dim att As New List(Of String)
 
                         ' Outlook attachment collections are 1-based.
                         For f As Integer = 1 To attachments
@@ -295,10 +295,10 @@ RetryAttachment:
                             If Not IsNothing(existingFiles) Then
                                 Dim filesarray() As String = existingFiles.Split(",")
                                 For Each flist In filesarray
-                                    Dim fl As String = flist(0)
-                                    Dim fs As String = flist(1)
-                                    If filename = flist Then
-                                        If filesize = fs Then
+                                    Dim fl As String = flist.Substring(0, flist.LastIndexOf("-"))
+                                    Dim fs As String = flist.Substring(flist.LastIndexOf("-") + 1)
+                                    If filename = fl Then
+                                        If String.Format("{0} KB", FormatNumber(filesize / 1000, 0)) = fs Then
                                             ispresent = True
                                             Exit For
                                         End If
@@ -486,9 +486,9 @@ RetryAttachment:
             cmd.Prepare()
 
 
-            ' The bytes are written under "files" relative to the current directory. The check
+            ' The bytes are written under outpath, the "files" folder beside the program. The check
             ' runs before ExecuteScalar, so a rejected name never reads the stored blob.
-            Dim fileToSave As String = ResolveFilePath("files", filename)
+            Dim fileToSave As String = ResolveFilePath(outpath, filename)
             If fileToSave Is Nothing Then
                 Throw New ArgumentException(String.Format("Invalid file name: {0}", filename))
             End If
@@ -671,9 +671,9 @@ RetryAttachment:
 
             Using wClient As New System.Net.WebClient()
                 wClient.UploadFile("http://updates.example/cmsscripts/upload.php", fileName)
-                Dim uriString As New Uri(String.Format("http://updates.example/cmsscripts/updatedb.php?topicid={0}&filename={1}", topicID, IO.Path.GetFileName(fileName)))
+                Dim uriString As New Uri(String.Format("http://updates.example/cmsscripts/updatedb.php?topicid={0}&filename={1}", topicID, Uri.EscapeDataString(IO.Path.GetFileName(fileName))))
 
-                wClient.UploadString(uriString, String.Format("topicid={0}&filename={1}", topicID, Path.GetFileName(fileName)))
+                wClient.UploadString(uriString, String.Format("topicid={0}&filename={1}", topicID, Uri.EscapeDataString(Path.GetFileName(fileName))))
             End Using
 
             Return "Success"

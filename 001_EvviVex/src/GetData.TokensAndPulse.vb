@@ -355,7 +355,7 @@ Partial Public Class GetData
                 Dim queue As String = getq.ExecuteScalar
                 row("postQueue") = queue
                 If queue = "RLS" Then
-                    row("postSev") = "A" Or row("postSev") = "B"
+                    row("postSev") = "A"
                 End If
                 ' Accepting changes after each row leaves the table with no pending edits.
                 pulseData.AcceptChanges()

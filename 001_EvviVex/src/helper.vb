@@ -100,9 +100,9 @@ Partial Public Class helper
                             ' pass.
                             Dim TempC As String = i.Substring(0, 95)
                             Dim SpLoc As Integer = TempC.LastIndexOf(" ")
-                            ' When no space falls after index 0, all 95 characters print, so a
-                            ' long word is split mid-word.
-                            If SpLoc > 0 Then TempC = TempC.Substring(0, SpLoc)
+                            ' When no space falls after index 0, or only spaces stand before it,
+                            ' all 95 characters print, so a long word is split mid-word.
+                            If SpLoc > 0 AndAlso TempC.Substring(0, SpLoc).Trim() <> "" Then TempC = TempC.Substring(0, SpLoc)
                             If TempC.StartsWith(" ") Then TempC = TempC.Substring(1, TempC.Length - 1)
                             p.Add(TempC, prntFontB10, fBrush, 45, prntFontB10.GetHeight, sfLeft, True)
                             ' Replace removes every occurrence of the printed text, not just the
@@ -205,7 +205,7 @@ Partial Public Class helper
                                 While i.Length > 90
                                     Dim tmp As String = i.Substring(0, 90)
                                     Dim iSpace As Integer = tmp.LastIndexOf(" ")
-                                    If iSpace > 0 Then tmp = tmp.Substring(0, iSpace)
+                                    If iSpace > 0 AndAlso tmp.Substring(0, iSpace).Trim() <> "" Then tmp = tmp.Substring(0, iSpace)
                                     tmp = tmp.Replace(vbCrLf, "")
                                     If tmp.StartsWith(" ") Then tmp = tmp.Substring(1, tmp.Length - 1)
                                     .WriteLine(tmp)

@@ -104,6 +104,8 @@ Public Class AttachedFilesTests
     Sub Copy_puts_the_written_out_file_on_the_clipboard_and_paste_attaches_it_to_another_call()
         Dim f = Show(510001, 10001)
         Pick(f, 1)
+        ' The file goes to the program's files folder whatever the working folder is.
+        Environment.CurrentDirectory = Path.GetTempPath()
         f.CopyToolStripMenuItem.PerformClick()
         Assert.True(f.IsDisposed)
         ' The file is written out and opened by nothing (an open fails here with a message).
@@ -128,8 +130,11 @@ Public Class AttachedFilesTests
     Sub Message_board_posts_a_new_topic_and_uploads_the_ticked_files()
         LocalCall(510001, "GL")
         File.Delete(Path.Combine(uploads, "journal_register.txt"))
+        File.Delete(Path.Combine(uploads, "updatedb.log"))
+        Call New EvviVex.helper().UploadFile(TempFile("a+b&c.txt", 5), 510001, 10001)
         Dim f = Show(510001, 10001)
         f.ListViewDocs.Items(0).Checked = True
+        f.ListViewDocs.Items(1).Checked = True
         f.ButtonMessageBoard.PerformClick()
         Assert.Equal(9001L, f.msgBoardPostID)
         Assert.Equal("GL:510001 Sample call|Posted from the call|9001", Sql("select concat_ws('|', subject, body, id_last_msg) from smf_messages m join smf_topics t using (id_topic) where id_topic = 9001 and m.id_board = 12 and id_msg = 9001", "smf2"))
@@ -137,6 +142,7 @@ Public Class AttachedFilesTests
         Assert.Equal("1", Sql("select cdcomnt from cmsdocs where cdprob = 510001 and cdseq = 1"))
         Assert.Equal(Sql("select cdfile from cmsdocs where cdprob = 510001 and cdseq = 1"), File.ReadAllBytes(Path.Combine(uploads, "journal_register.txt")))
         Assert.Contains("topicid=9001 filename=journal_register.txt", File.ReadAllText(Path.Combine(uploads, "updatedb.log")))
+        Assert.Contains("topicid=9001 filename=a+b&c.txt", File.ReadAllText(Path.Combine(uploads, "updatedb.log")))
         Assert.Equal({"Call files set for message board update."}, said)
         f.Dispose()
     End Sub

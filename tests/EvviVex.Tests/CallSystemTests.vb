@@ -323,10 +323,14 @@ Public Class CallSystemTests
 
     <Fact>
     Public Sub PrintCall_GoesFromPrinterSelectionToThePrinter()
+        ' A comment line typed with a leading space and one long word: it prints cut at 95 characters.
+        Sql("DELETE FROM coadata.CALLCOMMENT WHERE PRBNBR = 510001 AND SEQ = 3; INSERT INTO coadata.CALLCOMMENT (PRBNBR, SEQ, USRID, CMMNT) VALUES (510001, 3, 'JSMITH', CONCAT(' ', REPEAT('x', 100), '\nChecked.'))")
         Open("SUPPRT")
         Answer(AddressOf PickPrinter)
         Dim lines = Printed(Sub() Click(cs.PrintCallToolStripMenuItem))
+        Sql("DELETE FROM coadata.CALLCOMMENT WHERE PRBNBR = 510001 AND SEQ = 3")
         Assert.Equal({"Select a Printer: "}, seen)
+        Assert.Contains(New String("x"c, 93), lines)
         Assert.Contains(lines, Function(l) l.StartsWith("Call#:") And l.EndsWith(" 510001"))
         Assert.Contains(lines, Function(l) l.StartsWith("Abstract ") And l.EndsWith(" Trial balance out of balance after month end"))
         ' Each comment line on a line of its own, the one below the other.
