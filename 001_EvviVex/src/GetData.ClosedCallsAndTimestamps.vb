@@ -571,11 +571,11 @@ Partial Public Class GetData
         'it contains activation information
         'this eliminates the old uaplcfil file
         'it has a UAPCLICL view showing only basic key info: company, key cd, desc, activation count
-        Dim mconn As New MySqlConnection("Server=mysql.example;Uid=<user>;Pwd=<password>;Database=alderiapc;")
+        Dim mconn As New MySqlConnection(System.Configuration.ConfigurationManager.ConnectionStrings("alderiapc").ConnectionString)
         Dim mcmd As New MySqlCommand
         Dim myr As MySqlDataReader
         'hook into the as400
-        Dim conn As OleDbConnection = New OleDbConnection("Provider=IBMDA400;Data Source=as400.example;Default Collection=COADATA;User ID=<user>;Password=<password>;Block Size=128")
+        Dim conn As OleDbConnection = New OleDbConnection(System.Configuration.ConfigurationManager.ConnectionStrings("as400").ConnectionString)
         Dim cmd As New OleDbCommand
         Dim sdr As OleDbDataReader = Nothing
         Dim sql As String

@@ -7,7 +7,7 @@ Partial Public Class GetData
     Public Function GetETAInfo(custno As Long, edgelink As String)
 
         Dim cmd As New MySqlCommand
-        Dim con As New MySqlConnection("Server=eta.example;Uid=USERNAME_PLACEHOLDER;Pwd=PASSWORD_PLACEHOLDER;Database=access;")
+        Dim con As New MySqlConnection(System.Configuration.ConfigurationManager.ConnectionStrings("eta").ConnectionString)
         Dim rdr As MySqlDataReader
         Dim strSQL As String
         Dim strResults As String = Nothing

@@ -23,8 +23,8 @@ Public Class FormMain
     Dim filename5 As String = "queuedoc.csv"
     Dim dbase As String = String.Format("Data Source=.\SQLEXPRESS;AttachDbFilename={0}\Data.mdf;Integrated Security=True;User Instance=True", My.Application.Info.DirectoryPath)
 
-    Dim _conn As String = "Server=updates.example;Uid=update_user;Pwd=YOUR_PASSWORD;Database=apcupdate;"
-    Dim c2 As String = "Provider=IBMDA400;Data Source=as400.example;Default Collection=COADATA;User ID =cms_user;Password=YOUR_PASSWORD;Block Size=128"
+    Dim _conn As String = System.Configuration.ConfigurationManager.ConnectionStrings("apcupdate").ConnectionString
+    Dim c2 As String = System.Configuration.ConfigurationManager.ConnectionStrings("coadata").ConnectionString
 
     Dim _mode As Int64 = 0
 

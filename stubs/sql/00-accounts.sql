@@ -1,4 +1,4 @@
--- Stands in for the accounts of the IBM i, SQL Server and MySQL servers: the users the code's connection strings name.
+-- Stands in for the accounts of the IBM i, SQL Server and MySQL servers: the users the connection strings name.
 CREATE USER IF NOT EXISTS 'YOUR_USER_ID'@'localhost', 'YOUR_USER_ID'@'%', 'cms_user'@'localhost', 'cms_user'@'%',
   'update_user'@'localhost', 'update_user'@'%', 'USERNAME_PLACEHOLDER'@'localhost', 'USERNAME_PLACEHOLDER'@'%',
   'CMSUSER'@'localhost', 'CMSUSER'@'%';
